@@ -1,0 +1,51 @@
+Partial Class frmBaciasDissipacao
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents imgTipoI As System.Windows.Forms.PictureBox
+    Public WithEvents lblm9_bacias As System.Windows.Forms.Label
+    Public WithEvents lblIII_bacias As System.Windows.Forms.Label
+    Public WithEvents lblL3_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespLIII_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespD_bacias As System.Windows.Forms.Label
+    Public WithEvents lblD_bacias As System.Windows.Forms.Label
+    Public WithEvents lblm8_bacias As System.Windows.Forms.Label
+    Public WithEvents lbl4_bacias As System.Windows.Forms.Label
+    Public WithEvents lblh4_bacias As System.Windows.Forms.Label
+    Public WithEvents lblm7_bacias As System.Windows.Forms.Label
+    Public WithEvents lbl333_bacias As System.Windows.Forms.Label
+    Public WithEvents lblh3_bacias As System.Windows.Forms.Label
+    Public WithEvents lblResph3_bacias As System.Windows.Forms.Label
+    Public WithEvents lblm6_bacias As System.Windows.Forms.Label
+    Public WithEvents lbl111_bacias As System.Windows.Forms.Label
+    Public WithEvents lblh1_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespS3_bacias As System.Windows.Forms.Label
+    Public WithEvents lblm5_bacias As System.Windows.Forms.Label
+    Public WithEvents lbl33_bacias As System.Windows.Forms.Label
+    Public WithEvents lblS3_bacias As System.Windows.Forms.Label
+    Public WithEvents lbl1_bacias As System.Windows.Forms.Label
+    Public WithEvents lblw1_bacias As System.Windows.Forms.Label
+    Public WithEvents lblm1_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespw1_bacias As System.Windows.Forms.Label
+    Public WithEvents lblA_bacias As System.Windows.Forms.Label
+    Public WithEvents lblB_bacias As System.Windows.Forms.Label
+    Public WithEvents lblC_bacias As System.Windows.Forms.Label
+    Public WithEvents lblS1_bacias As System.Windows.Forms.Label
+    Public WithEvents lbl11_bacias As System.Windows.Forms.Label
+    Public WithEvents lblm4_bacias As System.Windows.Forms.Label
+    Public WithEvents lblm2_bacias As System.Windows.Forms.Label
+    Public WithEvents lblw3_bacias As System.Windows.Forms.Label
+    Public WithEvents lbl3_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespA_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespw3_bacias As System.Windows.Forms.Label
+    Public WithEvents lblResph4_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespB_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespS1_bacias As System.Windows.Forms.Label
+    Public WithEvents lblRespC_bacias As System.Windows.Forms.Label
+    Public WithEvents lblResph1_bacias As System.Windows.Forms.Label
+    Public WithEvents fraEscadas5 As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTabBacias_TabPage2 As System.Windows.Forms.TabPage
+    Public WithEvents cmdTerminar3_bacias As System.Windows.Forms.Button
+    Public WithEvents fraEscadas7 As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTabBacias_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents SSTabBacias As System.Windows.Forms.TabControl
+End Class

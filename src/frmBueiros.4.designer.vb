@@ -1,0 +1,54 @@
+Partial Class frmBueiros
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents frabueiro44 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdManning_bueiro As System.Windows.Forms.Button
+    Public WithEvents txtbueiro8 As System.Windows.Forms.TextBox
+    Public WithEvents txtbueiro7 As System.Windows.Forms.TextBox
+    Public WithEvents txtbueiro6 As System.Windows.Forms.TextBox
+    Public WithEvents txtbueiro5 As System.Windows.Forms.TextBox
+    Public WithEvents txtbueiro1 As System.Windows.Forms.TextBox
+    Public WithEvents txtbueiro2 As System.Windows.Forms.TextBox
+    Public WithEvents txtbueiro3 As System.Windows.Forms.TextBox
+    Public WithEvents txtbueiro4 As System.Windows.Forms.TextBox
+    Public WithEvents lbbueiro8 As System.Windows.Forms.Label
+    Public WithEvents lbbueiro7 As System.Windows.Forms.Label
+    Public WithEvents lbbueiro6 As System.Windows.Forms.Label
+    Public WithEvents lbbueiro5 As System.Windows.Forms.Label
+    Public WithEvents lbbueiro1 As System.Windows.Forms.Label
+    Public WithEvents lbbueiro2 As System.Windows.Forms.Label
+    Public WithEvents lbbueiro3 As System.Windows.Forms.Label
+    Public WithEvents lbbueiro4 As System.Windows.Forms.Label
+    Public WithEvents FraBueiro4 As System.Windows.Forms.GroupBox
+    Public WithEvents txtCoef_saida As System.Windows.Forms.TextBox
+    Public WithEvents txtCoef_entrada As System.Windows.Forms.TextBox
+    Public WithEvents cmdbueiro_Coef_saida As System.Windows.Forms.Button
+    Public WithEvents cmdbueiro_Coef_entrada As System.Windows.Forms.Button
+    Public WithEvents cbocs_TabCoefCe As System.Windows.Forms.ComboBox
+    Public WithEvents LabeCe As System.Windows.Forms.Label
+    Public WithEvents lblCs As System.Windows.Forms.Label
+    Public WithEvents lbltipo1 As System.Windows.Forms.Label
+    Public WithEvents fraBueiro2 As System.Windows.Forms.GroupBox
+    Public WithEvents optConcreto As System.Windows.Forms.RadioButton
+    Public WithEvents optMetalico As System.Windows.Forms.RadioButton
+    Public WithEvents fraBueiro1 As System.Windows.Forms.GroupBox
+    Public WithEvents optCelular_triplo As System.Windows.Forms.RadioButton
+    Public WithEvents optTubular_triplo As System.Windows.Forms.RadioButton
+    Public WithEvents optTubular_Simples As System.Windows.Forms.RadioButton
+    Public WithEvents optTubular_duplo As System.Windows.Forms.RadioButton
+    Public WithEvents optCelular_simples As System.Windows.Forms.RadioButton
+    Public WithEvents optCelular_duplo As System.Windows.Forms.RadioButton
+    Public WithEvents FraBueiro3 As System.Windows.Forms.GroupBox
+    Public WithEvents optNao As System.Windows.Forms.RadioButton
+    Public WithEvents optSim As System.Windows.Forms.RadioButton
+    Public WithEvents lbl1 As System.Windows.Forms.Label
+    Public WithEvents cmdNova_Tentativa_bueiros As System.Windows.Forms.Button
+    Public WithEvents cmdCalcular_bueiro As System.Windows.Forms.Button
+    Public WithEvents cmdCancelar_bueiro As System.Windows.Forms.Button
+    Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Public WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Public WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents cmdExcel As System.Windows.Forms.Button
+    Public WithEvents imgCanal_subcritico As System.Windows.Forms.PictureBox
+End Class

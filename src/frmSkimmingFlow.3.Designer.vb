@@ -1,0 +1,54 @@
+Partial Class frmSkimmingFlow
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents cmdExcel As System.Windows.Forms.Button
+    Public WithEvents lblResp_Atrito_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblAtrito_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblParametros_Estradas As System.Windows.Forms.Label
+    Public WithEvents lblq_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblYc_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblConcent_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblY09_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblAlt_parede_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblVeloc_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblEnergia_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblResp_q_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblResp_Yc_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblResp_Concent_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblResp_Y09_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblResp_Alt_parede_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblResp_Veloc_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblResp_Energia_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblAngulo_Escadas As System.Windows.Forms.Label
+    Public WithEvents lblResp_Angulo_Escadas As System.Windows.Forms.Label
+    Public WithEvents cmdOk As System.Windows.Forms.Button
+    Public WithEvents lblVelocidadeAeradoText As System.Windows.Forms.Label
+    Public WithEvents lblVelocidadeAeradoResp As System.Windows.Forms.Label
+    Public WithEvents lblProfFinalEscText As System.Windows.Forms.Label
+    Public WithEvents lblProfFinalEscResp As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents cmdRelatorio3 As System.Windows.Forms.Button
+    Public WithEvents cmdTerminar4 As System.Windows.Forms.Button
+    Public WithEvents lblYaResp As System.Windows.Forms.Label
+    Public WithEvents lblYaText As System.Windows.Forms.Label
+    Public WithEvents lblkText As System.Windows.Forms.Label
+    Public WithEvents lblLaText As System.Windows.Forms.Label
+    Public WithEvents lblkResp As System.Windows.Forms.Label
+    Public WithEvents lblLaResp As System.Windows.Forms.Label
+    Public WithEvents cmdInicioEscoamento As System.Windows.Forms.Button
+    Public WithEvents lblVelocidadeInicioAeracaoText As System.Windows.Forms.Label
+    Public WithEvents lblVelocidadeCriticaAeracaoText As System.Windows.Forms.Label
+    Public WithEvents lblVelocidadeInicioAeracaoResp As System.Windows.Forms.Label
+    Public WithEvents lblVelocidadeCriticaAeracaoResp As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Button1 As System.Windows.Forms.Button
+    Public WithEvents Button2 As System.Windows.Forms.Button
+    Public WithEvents cmdInicioEscoamento2 As System.Windows.Forms.Button
+    Public WithEvents cmdRiscoCavitacao As System.Windows.Forms.Button
+End Class

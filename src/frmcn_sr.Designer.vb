@@ -1,0 +1,54 @@
+Partial Class frmcn_sr
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents _SSTabcn_sr_TabPage0 As System.Windows.Forms.TabPage
+    Public WithEvents lblsr_resultados1 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados2 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados3 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados4 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados5 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados6 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados7 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados8 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados9 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultadosx1 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados11 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados22 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados33 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados44 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados55 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados66 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados77 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados88 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultados99 As System.Windows.Forms.Label
+    Public WithEvents lblsr_resultadosx11 As System.Windows.Forms.Label
+    Public WithEvents frasr_5 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdsr_Relatório1 As System.Windows.Forms.Button
+    Public WithEvents cmdsr_terminar1 As System.Windows.Forms.Button
+    Public WithEvents cmdsr_Qp As System.Windows.Forms.Button
+    Public WithEvents frasr_6 As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTabcn_sr_TabPage1 As System.Windows.Forms.TabPage
+    Public WithEvents txtsr_bordalivre As System.Windows.Forms.TextBox
+    Public WithEvents lblsr_BLivre As System.Windows.Forms.Label
+    Public WithEvents frase_10 As System.Windows.Forms.GroupBox
+    Public WithEvents lblsr_profF_resultados As System.Windows.Forms.Label
+    Public WithEvents lblsr_Vcorte_resultados As System.Windows.Forms.Label
+    Public WithEvents lblsr_ARev_resultados As System.Windows.Forms.Label
+    Public WithEvents lblsr_ASup_resultados As System.Windows.Forms.Label
+    Public WithEvents lblsr_ProfFluxo As System.Windows.Forms.Label
+    Public WithEvents lblsr_VCorte As System.Windows.Forms.Label
+    Public WithEvents lblsr_ARevestimento As System.Windows.Forms.Label
+    Public WithEvents lblsr_ASuperficial As System.Windows.Forms.Label
+    Public WithEvents frasr_7 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdsr_Relatório2 As System.Windows.Forms.Button
+    Public WithEvents cmdsr_terminar2 As System.Windows.Forms.Button
+    Public WithEvents frasr_8 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdsr_calcular2 As System.Windows.Forms.Button
+    Public WithEvents frasr_9 As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTabcn_sr_TabPage2 As System.Windows.Forms.TabPage
+    Public WithEvents frasr_11 As System.Windows.Forms.GroupBox
+    Public WithEvents cmdsr_terminar3 As System.Windows.Forms.Button
+    Public WithEvents frasr_12 As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTabcn_sr_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents SSTabcn_sr As System.Windows.Forms.TabControl
+End Class
