@@ -69,7 +69,7 @@ Module Escadas
 
     End Function
 
-    Function coef_atrito_Escadas(ByVal Var_Escadas1, ByVal Var_Escadas2 As String, ByRef Var_Escadas3) As Single
+    Function coef_atrito_Escadas(ByVal Var_Escadas1 As Object, ByVal Var_Escadas2 As String, ByRef Var_Escadas3 As Object) As Single
 
         Dim kteta, coefatrito_max, coefatrito_curvatura, ycritico As Single
         Dim Theta As Double = Var_Escadas1
@@ -166,7 +166,7 @@ Module Escadas
         Return yWL
     End Function
 
-    Function Energ_residual_Escadas(ByVal Var_Escadas1, ByVal Var_Escadas2, ByVal Var_Escadas3, ByVal Var_Escadas4, ByVal Var_Escadas5, ByVal Var_Escadas6, ByVal Var_Escadas7 As String, ByVal Var_Escadas8 As String) As Single
+    Function Energ_residual_Escadas(ByVal Var_Escadas1 As Object, ByVal Var_Escadas2 As Object, ByVal Var_Escadas3 As Object, ByVal Var_Escadas4 As Object, ByVal Var_Escadas5 As Object, ByVal Var_Escadas6 As Object, ByVal Var_Escadas7 As String, ByVal Var_Escadas8 As String) As Single
         Dim H = CSng(Var_Escadas1)
         Dim Hvs, H1, H2, Nw As Single
         Dim Zwl As Double

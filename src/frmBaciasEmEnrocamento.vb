@@ -32,8 +32,22 @@ Partial Public Class frmBaciasEmEnrocamento
     Friend WithEvents Coluna2 As System.Windows.Forms.DataGridViewTextBoxColumn
 #End Region
 
+    'Aplicação, arquivo e planilha do Excel usados no dimensionamento
+    Dim xl As Excel.Application = New Excel.ApplicationClass
+    Dim xlw As Excel.Workbook = Nothing
+    Dim xsheet As Excel.Worksheet = Nothing
+
+    'Indica erro nos dados de entrada
+    Private existeErro As Boolean
+    'Curva escolhida: 1.1 (Envelope Curve) ou 1 (Best Fit Curve)
+    Private controlefroude As Double
+    'Dados de entrada
+    Private larguraMontante, profMontante, diametroMedio, nivelAgua, velocidadeMontante As Double
+    'Resultados
+    Private dMax, dMin, c0, d50_ye, fr, hs_d50, ls, lb, la, wb, espessuraInclinado, espessuraHorizontal As Double
+
 #Region "Rotina Load do formulário"
-    Private Sub frmBaciasEmEnrocamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmBaciasEmEnrocamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Define o frame de dados como não habilitado
         frameEntradaDados.Enabled = False

@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Partial Friend Class frmCurvas
+Partial Public Class frmCurvas
     Inherits System.Windows.Forms.Form
 
     Private Sub cmdCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalcular.Click

@@ -31,6 +31,7 @@ Partial Class frmRedesRamificadas
     Public WithEvents MSHFlexGrid3 As AxMSHierarchicalFlexGridLib.AxMSHFlexGrid
     Public DialogredeOpen As System.Windows.Forms.OpenFileDialog
     Public DialogredeSave As System.Windows.Forms.SaveFileDialog
+    Public Dialogrede As New MSComDlg.CommonDialog
     Public DialogpreOpen As System.Windows.Forms.OpenFileDialog
     Public DialogpreSave As System.Windows.Forms.SaveFileDialog
     Public WithEvents Label26 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray

@@ -47,8 +47,8 @@ Partial Friend Class frmcn_sr
                 largura_superfície = profundidade_base
                 ' The parentheses around y make VB pass a copy, so y keeps its computed value even
                 ' where the parameter is ByRef.
-                perímetro_molhado = Esc_Livres.Perímetro_Molhado(profundidade_base, (y), , "Retangular")
-                área_molhada = Esc_Livres.Área(profundidade_base, (y), , "Retangular")
+                perímetro_molhado = Esc_Livres.Perímetro_Molhado(profundidade_base, (y), 0, "Retangular")
+                área_molhada = Esc_Livres.Área(profundidade_base, (y), 0, "Retangular")
                 ' Depth is rounded to 4 decimals, perimeter and area to 3; for example 1,23456
                 ' shows as 1,2346.
                 Call Impressão_QP(Math.Round((y), 4), largura_superfície, Math.Round(perímetro_molhado, 3), Math.Round(área_molhada, 3))
@@ -79,9 +79,9 @@ Partial Friend Class frmcn_sr
                 y = largura_berma + borda_livre
                 ' Triangular sections take no bottom width: y comes first, the slope second, and
                 ' the third argument is omitted.
-                largura_superfície = Esc_Livres.Largura_Superficial((y), talude, , "Triangular")
-                perímetro_molhado = Esc_Livres.Perímetro_Molhado((y), talude, , "Triangular")
-                área_molhada = Esc_Livres.Área((y), talude, , "Triangular")
+                largura_superfície = Esc_Livres.Largura_Superficial((y), talude, 0, "Triangular")
+                perímetro_molhado = Esc_Livres.Perímetro_Molhado((y), talude, 0, "Triangular")
+                área_molhada = Esc_Livres.Área((y), talude, 0, "Triangular")
                 Call Impressão_QP(Math.Round((y), 4), Math.Round(largura_superfície, 4), Math.Round(perímetro_molhado, 3), Math.Round(área_molhada, 3))
                 Qp = 1
                 Relatório()

@@ -1,0 +1,12 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmRegimeEscoamentoLegenda
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ClientSize = New System.Drawing.Size(400, 200)
+        Me.Name = "frmRegimeEscoamentoLegenda"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Regime de Escoamento - Legenda"
+    End Sub
+End Class
