@@ -58,7 +58,7 @@ Public Class frmCondutosForcados
 
     End Sub
 
-    Private Sub optEscTransitorio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub optEscTransitorio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optEscTransitorio.CheckedChanged
         If sender.checked = True And optCSimples.Checked Then frameFinal.Enabled = True
     End Sub
 

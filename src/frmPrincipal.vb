@@ -19,8 +19,8 @@ Friend Class frmPrincipal
         ' A count above zero means a tunnel calculator is open and may still be using the files,
         ' so nothing is deleted.
         If q.Count > 0 Then
-        Else
-            ' Deletes every file directly in that folder. Subfolders are not touched.
+        ElseIf IO.Directory.Exists(frmTuneisUniformes.path) AndAlso IO.Directory.GetFiles(frmTuneisUniformes.path).Length > 0 Then
+            ' Deletes every file directly in that folder, when there is one. Subfolders are not touched.
             Kill(frmTuneisUniformes.path & "\*.*")
         End If
     End Sub

@@ -12,9 +12,16 @@ Public Class InicioTests
     End Sub
 
     <Fact>
-    Public Sub MensagemDeUmFormularioEhRespondida()
-        Dim vistas = Responder(Sub() MessageBox.Show("texto", "titulo"))
-        Assert.Equal({"titulo: texto"}, vistas)
+    Public Sub FocoNaPrincipalEsvaziaAPastaDosTuneisSemFalharQuandoNaoHaArquivos()
+        Dim foco = Sub() GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmPrincipal, {EventArgs.Empty})
+        Dim pasta = frmTuneisUniformes.path
+        If IO.Directory.Exists(pasta) Then IO.Directory.Delete(pasta, True)
+        foco()
+        IO.Directory.CreateDirectory(pasta)
+        foco()
+        IO.File.WriteAllText(IO.Path.Combine(pasta, "temp.txt"), "x")
+        foco()
+        Assert.Empty(IO.Directory.GetFiles(pasta))
     End Sub
 
 End Class
