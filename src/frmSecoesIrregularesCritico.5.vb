@@ -135,7 +135,7 @@ Partial Public Class frmSecoesIrregularesCritico
 
     End Sub
 
-    Private Sub GroupBox7_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox7_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox7.Enter
 
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

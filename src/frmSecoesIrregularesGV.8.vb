@@ -69,7 +69,7 @@ Partial Public Class frmSecoesIrregularesGV
 
     End Sub
 
-    Private Sub Label17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label17.Click
 
     End Sub
 
@@ -105,7 +105,7 @@ Partial Public Class frmSecoesIrregularesGV
 
     End Sub
 
-    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label9.Click
 
     End Sub
 
@@ -117,7 +117,7 @@ Partial Public Class frmSecoesIrregularesGV
         frmSecoesIrregularesTabM.Show()
     End Sub
 
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
 
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public Class frmSecoesIrregularesGV
 
     End Sub
 
-    Private Sub GroupBox7_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox7_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox7.Enter
 
     End Sub
 
