@@ -39,7 +39,7 @@ Partial Public Class frmBaciasEmEnrocamento
 
     'Indica erro nos dados de entrada
     Private existeErro As Boolean
-    'Curva escolhida: 1.1 (Envelope Curve) ou 1 (Best Fit Curve)
+    'Curva escolhida: 1.1 (Best Fit Curve) ou 1 (Envelope Curve)
     Private controlefroude As Double
     'Dados de entrada
     Private larguraMontante, profMontante, diametroMedio, nivelAgua, velocidadeMontante As Double

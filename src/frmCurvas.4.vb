@@ -311,7 +311,7 @@ Partial Public Class frmCurvas
                 Case 2
                     If txtVelocidade.Text = "" Or txtLarguraCanal.Text = "" _
                     Or txtRaioEixo.Text = "" Or txtNumeroFroude.Text = "" Or txtInclinacao.Text = "" _
-                    Or txtYnormal.Text = "" Then
+                    Or txtYnormal.Text = "" Or txtBaseMenor.Text = "" Then
                         SSTabCurvas.SelectedIndex = 0
                         MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         controleErro = 1
