@@ -191,14 +191,12 @@ L2:
         Dim a, b, c, d, e, g, i As String
 
         If eventSender.Checked Then
-            ' The Universal branch labels the diameter unknown in mm, while every other diameter
-            ' label here is in m.
             W = 2
             Select Case optcs_FUniversal.CausesValidation
                 Case Is = Not p
                     rotina1("Vazão (m³/s)", "Velocidade (m/s)", "Coeficiente C", " ", "Diâmetro (m)", "Perda de Carga Unitária (m/m)", " ")
                 Case Is = p
-                    rotina1("Vazão (m³/s)", "Velocidade (m/s)", "Aspereza Relativa (mm)", "Viscosidade Cinemática (m²/s)", "Diâmetro (mm)", "Perda de Carga Unitária (m/m)", "Coeficiente f")
+                    rotina1("Vazão (m³/s)", "Velocidade (m/s)", "Aspereza Relativa (mm)", "Viscosidade Cinemática (m²/s)", "Diâmetro (m)", "Perda de Carga Unitária (m/m)", "Coeficiente f")
             End Select
         End If
     End Sub

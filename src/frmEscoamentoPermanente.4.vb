@@ -133,8 +133,8 @@ Partial Friend Class frmEscoamentoPermanente
                         y = CSng(txtcs_variável2.Text)
                         b = CSng(txtcs_variável3.Text)
                         v = CSng(txtcs_variável4.Text)
-                        ' Roughness is divided by 1000 before use, and the divided value is what
-                        ' lblcs_resultados44 shows.
+                        ' Roughness is divided by 1000 before use (mm to m); lblcs_resultados44
+                        ' shows it back in mm.
                         b = b / 1000
                         Vazão = 4 * D / (3.141592654 * y ^ 2)
                         Re = Vazão * y / v
@@ -152,7 +152,7 @@ Partial Friend Class frmEscoamentoPermanente
                         E = J1 * Vazão ^ 2 / (19.62 * y)
                         lblcs_resultados22.Text = D
                         lblcs_resultados33.Text = y
-                        lblcs_resultados44.Text = b
+                        lblcs_resultados44.Text = b * 1000
                         lblcs_resultados55.Text = v
                         lblcs_resultados66.Text = Vazão
                         lblcs_resultados77.Text = E
@@ -180,7 +180,7 @@ Partial Friend Class frmEscoamentoPermanente
                         E = J1 * Y ^ 2 / (19.62 * Diam)
                         lblcs_resultados22.Text = D
                         lblcs_resultados33.Text = Y
-                        lblcs_resultados44.Text = b
+                        lblcs_resultados44.Text = b * 1000
                         lblcs_resultados55.Text = v
                         lblcs_resultados66.Text = Diam
                         lblcs_resultados77.Text = E
@@ -206,7 +206,7 @@ Partial Friend Class frmEscoamentoPermanente
                         E = J1 * y ^ 2 / (19.62 * D)
                         lblcs_resultados22.Text = D
                         lblcs_resultados33.Text = y
-                        lblcs_resultados44.Text = b
+                        lblcs_resultados44.Text = b * 1000
                         lblcs_resultados55.Text = v
                         lblcs_resultados66.Text = Vazão
                         lblcs_resultados77.Text = E
@@ -232,7 +232,7 @@ Partial Friend Class frmEscoamentoPermanente
                         J1 = 19.62 * (D * m) / Vel ^ 2
                         lblcs_resultados22.Text = D
                         lblcs_resultados33.Text = m
-                        lblcs_resultados44.Text = b
+                        lblcs_resultados44.Text = b * 1000
                         lblcs_resultados55.Text = v
                         lblcs_resultados66.Text = Vazão
                         lblcs_resultados77.Text = Vel
@@ -262,7 +262,7 @@ Partial Friend Class frmEscoamentoPermanente
                         Next
                         lblcs_resultados22.Text = m
                         lblcs_resultados33.Text = Y
-                        lblcs_resultados44.Text = b
+                        lblcs_resultados44.Text = b * 1000
                         lblcs_resultados55.Text = v
                         lblcs_resultados66.Text = D
                         lblcs_resultados77.Text = Vazão
@@ -290,7 +290,7 @@ Partial Friend Class frmEscoamentoPermanente
                         Next
                         lblcs_resultados22.Text = D
                         lblcs_resultados33.Text = y
-                        lblcs_resultados44.Text = b
+                        lblcs_resultados44.Text = b * 1000
                         lblcs_resultados55.Text = v
                         lblcs_resultados66.Text = Diam
                         lblcs_resultados77.Text = Q

@@ -320,9 +320,7 @@ Partial Class frmEscoamentoPermanente
                 ' Saves the previous values before the current ones overwrite Auxil1.
                 Auxil2(i) = Auxil1(i)
             Next i
-            ' Each Single is stored in a Short element, so the value is rounded to a whole number.
-            ' For example 2.3 and 2.4 both become 2 and count as unchanged. Values above 32767
-            ' overflow, and non-numeric text makes CSng throw, with no handler in this method.
+            ' Non-numeric text makes CSng throw, with no handler in this method.
             Auxil1(1) = CSng(txtcs_variável1.Text)
             Auxil1(2) = CSng(txtcs_variável2.Text)
             Auxil1(3) = CSng(txtcs_variável3.Text)

@@ -65,9 +65,9 @@ Partial Friend Class frmEscoamentoPermanente
     ''' </summary>
     Dim W As Byte                   'Marcador da equação universal usada
     'Vazão
-    Dim Auxil1(5) As Short          'Vetor com auxiliares do coeficiente de Maning
+    Dim Auxil1(5) As Single         'Vetor com auxiliares do coeficiente de Maning
     'Altura Piezométrica
-    Dim Auxil2(5) As Short          'Vetor com auxiliares do coeficiente de Maning
+    Dim Auxil2(5) As Single         'Vetor com auxiliares do coeficiente de Maning
     'Relatório
     Dim controleEscPermanente As Integer
 
