@@ -159,7 +159,7 @@ Module Ressalto_hidraulico
             Case "Triangular"
                 Q = Var_ressalto1
                 Z = Var_ressalto2
-                Prof_critica_ressalto = (2 * Q ^ 2 / 9.81) ^ 0.2
+                Prof_critica_ressalto = (2 * Q ^ 2 / (9.81 * Z ^ 2)) ^ 0.2
         End Select
     End Function
 

@@ -99,9 +99,9 @@ Partial Friend Class frmRessaltoHidraulico
                     xlSheet.Cells(7, 1) = lblRessalto3.Text
                     xlSheet.Range(xlSheet.Cells(7, 1), xlSheet.Cells(7, 6)).Merge() 'Uni'ão de Células
                     xlSheet.Cells(7, 7) = txtRessalto3.Text
-                    xlSheet.Cells(8, 1) = lblRessalto3.Text
+                    xlSheet.Cells(8, 1) = lblRessalto4.Text
                     xlSheet.Range(xlSheet.Cells(8, 1), xlSheet.Cells(8, 6)).Merge() 'Uni'ão de Células
-                    xlSheet.Cells(8, 7) = txtRessalto3.Text
+                    xlSheet.Cells(8, 7) = txtRessalto4.Text
                     xlSheet.Range(xlSheet.Cells(9, 1), xlSheet.Cells(9, 7)).Merge() 'Uni'ão de Células
                     xlSheet.Cells(11, 1) = lblResultado1_ressalto.Text
                     xlSheet.Range(xlSheet.Cells(11, 1), xlSheet.Cells(11, 6)).Merge() 'Uni'ão de Células
@@ -139,9 +139,9 @@ Partial Friend Class frmRessaltoHidraulico
                     xlSheet.Cells(7, 1) = lblRessalto3.Text
                     xlSheet.Range(xlSheet.Cells(7, 1), xlSheet.Cells(7, 6)).Merge() 'Uni'ão de Células
                     xlSheet.Cells(7, 7) = txtRessalto3.Text
-                    xlSheet.Cells(8, 1) = lblRessalto3.Text
+                    xlSheet.Cells(8, 1) = lblRessalto4.Text
                     xlSheet.Range(xlSheet.Cells(8, 1), xlSheet.Cells(8, 6)).Merge() 'Uni'ão de Células
-                    xlSheet.Cells(8, 7) = txtRessalto3.Text
+                    xlSheet.Cells(8, 7) = txtRessalto4.Text
                     xlSheet.Range(xlSheet.Cells(9, 1), xlSheet.Cells(9, 7)).Merge() 'Uni'ão de Células
                     xlSheet.Cells(11, 1) = lblResultado1_ressalto.Text
                     xlSheet.Range(xlSheet.Cells(11, 1), xlSheet.Cells(11, 6)).Merge() 'Uni'ão de Células
