@@ -39,7 +39,7 @@ Partial Friend Class frmBueiros
 					Select Case (opcao_condição)
 					Case 1
 						If IsNothing(txtCoef_entrada.Text) Or IsNothing(txtCoef_saida.Text) Or IsNothing(txtbueiro1.Text) Or IsNothing(txtbueiro2.Text) Or IsNothing(txtbueiro3.Text) Or IsNothing(txtbueiro4.Text) Or IsNothing(txtbueiro5.Text) Or IsNothing(txtbueiro6.Text) Or IsNothing(txtbueiro7.Text) Then GoTo SemDados   'verifica se todas as variáveil estão preenchidas
-						If (txtCoef_entrada.Text = " " Or txtCoef_saida.Text = " " Or txtbueiro1.Text = " " Or txtbueiro2.Text = " " Or txtbueiro3.Text = " " Or txtbueiro4.Text = " " Or txtbueiro5.Text = " " Or txtbueiro6.Text = " " Or txtbueiro7.Text = " ") Then GoTo SemDados
+						If (Trim(txtCoef_entrada.Text) = "" Or Trim(txtCoef_saida.Text) = "" Or Trim(txtbueiro1.Text) = "" Or Trim(txtbueiro2.Text) = "" Or Trim(txtbueiro3.Text) = "" Or Trim(txtbueiro4.Text) = "" Or Trim(txtbueiro5.Text) = "" Or Trim(txtbueiro6.Text) = "" Or Trim(txtbueiro7.Text) = "") Then GoTo SemDados
 						' A non-numeric entry makes CSng throw an InvalidCastException here.
 						' Nothing in this method catches it, so that case never reaches SemDados.
 						tr1 = CSng(txtCoef_entrada.Text)
@@ -73,7 +73,7 @@ Partial Friend Class frmBueiros
 
 					Case 2
 						If IsNothing(txtbueiro1.Text) Or IsNothing(txtbueiro2.Text) Or IsNothing(txtbueiro3.Text) Or IsNothing(txtbueiro4.Text) Or IsNothing(txtbueiro5.Text) Or IsNothing(txtbueiro6.Text) Then GoTo SemDados
-						If (txtbueiro1.Text = " " Or txtbueiro2.Text = " " Or txtbueiro3.Text = " " Or txtbueiro4.Text = " " Or txtbueiro5.Text = " " Or txtbueiro6.Text = " ") Then GoTo SemDados
+						If (Trim(txtbueiro1.Text) = "" Or Trim(txtbueiro2.Text) = "" Or Trim(txtbueiro3.Text) = "" Or Trim(txtbueiro4.Text) = "" Or Trim(txtbueiro5.Text) = "" Or Trim(txtbueiro6.Text) = "") Then GoTo SemDados
 
 						pms1 = CSng(txtbueiro1.Text)
 						pms2 = CSng(txtbueiro2.Text)
@@ -99,9 +99,9 @@ Partial Friend Class frmBueiros
 					Case 1
 						If IsNothing(txtCoef_entrada.Text) Or IsNothing(txtCoef_saida.Text) Or IsNothing(txtbueiro1.Text) Or IsNothing(txtbueiro2.Text) Or IsNothing(txtbueiro3.Text) Or IsNothing(txtbueiro4.Text) Or IsNothing(txtbueiro5.Text) Or IsNothing(txtbueiro6.Text) Or IsNothing(txtbueiro7.Text) Or IsNothing(txtbueiro8.Text) Then GoTo SemDados   'verifica se todas as variáveil estão preenchidas
 						' In VB, comparing a string with Nothing is also true for "". So here an
-						' empty coefficient box counts as missing, while the dimension boxes only
-						' match a single space.
-						If (txtCoef_entrada.Text = Nothing Or txtCoef_saida.Text = Nothing Or txtbueiro1.Text = " " Or txtbueiro2.Text = " " Or txtbueiro3.Text = " " Or txtbueiro4.Text = " " Or txtbueiro5.Text = " " Or txtbueiro6.Text = " " Or txtbueiro7.Text = " " Or txtbueiro8.Text = " ") Then GoTo SemDados
+						' empty coefficient box counts as missing, and so does a dimension box that
+						' is empty or holds only spaces.
+						If (txtCoef_entrada.Text = Nothing Or txtCoef_saida.Text = Nothing Or Trim(txtbueiro1.Text) = "" Or Trim(txtbueiro2.Text) = "" Or Trim(txtbueiro3.Text) = "" Or Trim(txtbueiro4.Text) = "" Or Trim(txtbueiro5.Text) = "" Or Trim(txtbueiro6.Text) = "" Or Trim(txtbueiro7.Text) = "" Or Trim(txtbueiro8.Text) = "") Then GoTo SemDados
 						tr1 = CSng(txtCoef_entrada.Text)
 						tr2 = CSng(txtCoef_saida.Text)
 						pms1 = CSng(txtbueiro1.Text)
@@ -132,7 +132,7 @@ Partial Friend Class frmBueiros
 					Case 2
 
 						If IsNothing(txtbueiro1.Text) Or IsNothing(txtbueiro2.Text) Or IsNothing(txtbueiro3.Text) Or IsNothing(txtbueiro4.Text) Or IsNothing(txtbueiro5.Text) Or IsNothing(txtbueiro6.Text) Or IsNothing(txtbueiro7.Text) Then GoTo SemDados
-						If (txtbueiro1.Text = " " Or txtbueiro2.Text = " " Or txtbueiro3.Text = " " Or txtbueiro4.Text = " " Or txtbueiro5.Text = " " Or txtbueiro6.Text = " " Or txtbueiro7.Text = " ") Then GoTo SemDados
+						If (Trim(txtbueiro1.Text) = "" Or Trim(txtbueiro2.Text) = "" Or Trim(txtbueiro3.Text) = "" Or Trim(txtbueiro4.Text) = "" Or Trim(txtbueiro5.Text) = "" Or Trim(txtbueiro6.Text) = "" Or Trim(txtbueiro7.Text) = "") Then GoTo SemDados
 						pms1 = CSng(txtbueiro1.Text)
 						pms2 = CSng(txtbueiro2.Text)
 						dm1 = CSng(txtbueiro3.Text)

@@ -1699,7 +1699,7 @@ ProfundidadeCriticaDupla:
                                             Math.Round(PerdaDeCargaConduto, 4), _
                                             Math.Round(Profundidade_montante_calc, 4), _
                                             Math.Round(Profundidade_montante, 4), _
-                                            Math.Round(Diametro, 4), _
+                                            Math.Round(Profundidade, 4), _
                                             Math.Round(Comprimento, 4), _
                                             Math.Round(ProfundidadeJusante, 4), _
                                             0, _
@@ -2018,7 +2018,7 @@ ProfundidadeCriticaDupla:
                                                 Math.Round(Velocidade, 4), _
                                                 Math.Round(ProfundidadeJusante, 4), _
                                                 Math.Round(Comprimento, 4), _
-                                                Math.Round(Diametro, 4), _
+                                                Math.Round(Profundidade, 4), _
                                                 Math.Round(Comprimento, 4), _
                                                 0)
 
@@ -2106,7 +2106,7 @@ ProfundidadeCriticaDupla:
                                             Math.Round(PerdaDeCargaConduto, 4), _
                                             Math.Round(Profundidade_montante_calc, 4), _
                                             Math.Round(Profundidade_montante, 4), _
-                                            Math.Round(Diametro, 4), _
+                                            Math.Round(Profundidade, 4), _
                                             Math.Round(Comprimento, 4), _
                                             Math.Round(ProfundidadeJusante, 4), _
                                             0, _
@@ -2402,7 +2402,7 @@ ProfundidadeCriticaDupla:
                                                 Math.Round(Velocidade, 4), _
                                                 Math.Round(ProfundidadeJusante, 4), _
                                                 Math.Round(Comprimento, 4), _
-                                                Math.Round(Diametro, 4), _
+                                                Math.Round(Profundidade, 4), _
                                                 Math.Round(Comprimento, 4), _
                                                 0)
 
@@ -2487,7 +2487,7 @@ ProfundidadeCriticaDupla:
                                             Math.Round(PerdaDeCargaConduto, 4), _
                                             Math.Round(Profundidade_montante_calc, 4), _
                                             Math.Round(Profundidade_montante, 4), _
-                                            Math.Round(Diametro, 4), _
+                                            Math.Round(Profundidade, 4), _
                                             Math.Round(Comprimento, 4), _
                                             Math.Round(ProfundidadeJusante, 4), _
                                             0, _
@@ -2767,7 +2767,7 @@ ProfundidadeCriticaDupla:
                                                 Math.Round(Velocidade, 4), _
                                                 Math.Round(ProfundidadeJusante, 4), _
                                                 Math.Round(Comprimento, 4), _
-                                                Math.Round(Diametro, 4), _
+                                                Math.Round(Profundidade, 4), _
                                                 Math.Round(Comprimento, 4), _
                                                 0)
 
