@@ -8,9 +8,8 @@ Partial Public Class frmCanaisTrechosDistintos
 
     ''' <summary>
     ''' Fills the three report grids from the values already shown on the form's labels and text
-    ''' boxes. GridRelatorioDados gets the input data and the per-section results,
-    ''' GridRelatorioTrechos gets one row per section, and GridRelatorioResult gets the final
-    ''' results. Nothing is computed here. Every value is copied as text from a control, so the
+    ''' boxes. GridRelatorioDados gets the input data, GridRelatorioTrechos gets one row per
+    ''' section and then the per-section results, and GridRelatorioResult gets the final results. Nothing is computed here. Every value is copied as text from a control, so the
     ''' report only reflects what the form's labels hold when this runs.
     ''' </summary>
     Sub relatorioTrechosDistintos()
@@ -116,12 +115,8 @@ Partial Public Class frmCanaisTrechosDistintos
             GridRelatorioTrechos.Rows.Add()
         Next
 
-        ' Marks the first row of the final-results block. It stays 0 if no Case below matches.
-        Dim inc As Integer
-
-
         ' Case k handles k + 1 sections, so Cases 0 to 19 cover 1 to 20 sections. A count below 1
-        ' or above 20 matches no Case: no section data is written and inc keeps its default of 0.
+        ' or above 20 matches no Case: no section data is written.
         Select Case numeroTrechos - 1
             ' One section. GridRelatorioTrechos has 7 rows and section 1 goes in row 1.
             Case 0
@@ -143,42 +138,40 @@ Partial Public Class frmCanaisTrechosDistintos
                 For colunas = 0 To 4
                     ' Row numeroTrechos + 1 is a blank spacer spanning columns 0 to 4. Each of the
                     ' five cells gets its own HMergedCell, and only column 0 receives text.
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For one section the spacer is row 2, this title is row 3 and the column headers
                 ' are row 4.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
                 ' The per-section header row uses columns 1 to 3 for section count, total energy
                 ' and head loss. Column 0 stays empty in this row and in the result rows below it.
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
                 ' Section i goes in row numeroTrechos + 3 + i. For one section, section 1 is row
                 ' 5.
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
 
-                ' inc is always 2 * numeroTrechos + 4. Here that is 2 * 1 + 4 = 6.
-                inc = numeroTrechos + 5
 
             ' Two sections. GridRelatorioTrechos has 9 rows and sections 1 and 2 go in rows 1 and
             ' 2.
@@ -201,42 +194,40 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For two sections the spacer is row 3, this title is row 4 and the column headers
                 ' are row 5. Results fill rows 6 and 7.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
 
-                ' 2 * 2 + 4 = 8.
-                inc = numeroTrechos + 6
 
             ' Three sections. GridRelatorioTrechos has 11 rows and the sections take rows 1 to 3.
             Case 2
@@ -264,45 +255,43 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For three sections the spacer is row 4, this title is row 5 and the headers are
                 ' row 6. Results fill rows 7 to 9.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                ' 2 * 3 + 4 = 10.
-                inc = numeroTrechos + 7
 
             ' Four sections. GridRelatorioTrechos has 13 rows and the sections take rows 1 to 4.
             Case 3
@@ -336,50 +325,48 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For four sections the spacer is row 5, this title is row 6 and the headers are
                 ' row 7. Results fill rows 8 to 11.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
 
-                ' 2 * 4 + 4 = 12.
-                inc = numeroTrechos + 8
 
             ' Five sections. GridRelatorioTrechos has 15 rows and the sections take rows 1 to 5.
             Case 4
@@ -419,53 +406,51 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For five sections the spacer is row 6, this title is row 7 and the headers are
                 ' row 8. Results fill rows 9 to 13.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                ' 2 * 5 + 4 = 14.
-                inc = numeroTrechos + 9
 
             ' Six sections. GridRelatorioTrechos has 17 rows and the sections take rows 1 to 6.
             Case 5
@@ -511,58 +496,56 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For six sections the spacer is row 7, this title is row 8 and the headers are
                 ' row 9. Results fill rows 10 to 15.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
 
-                ' 2 * 6 + 4 = 16.
-                inc = numeroTrechos + 10
 
             ' Seven sections. GridRelatorioTrechos has 19 rows and the sections take rows 1 to 7.
             Case 6
@@ -614,62 +597,60 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For seven sections the spacer is row 8, this title is row 9 and the headers are
                 ' row 10. Results fill rows 11 to 17.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
 
-                ' 2 * 7 + 4 = 18.
-                inc = numeroTrechos + 11
 
             ' Eight sections. GridRelatorioTrechos has 21 rows and the sections take rows 1 to 8.
             Case 7
@@ -727,66 +708,64 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For eight sections the spacer is row 9, this title is row 10 and the headers are
                 ' row 11. Results fill rows 12 to 19.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
 
-                ' 2 * 8 + 4 = 20.
-                inc = numeroTrechos + 12
 
             ' Nine sections. GridRelatorioTrechos has 23 rows and the sections take rows 1 to 9.
             Case 8
@@ -851,70 +830,68 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For nine sections the spacer is row 10, this title is row 11 and the headers are
                 ' row 12. Results fill rows 13 to 21.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
 
-                ' 2 * 9 + 4 = 22.
-                inc = numeroTrechos + 13
 
             ' Ten sections. GridRelatorioTrechos has 25 rows and the sections take rows 1 to 10.
             Case 9
@@ -985,74 +962,72 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For ten sections the spacer is row 11, this title is row 12 and the headers are
                 ' row 13. Results fill rows 14 to 23.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
 
-                ' 2 * 10 + 4 = 24.
-                inc = numeroTrechos + 14
 
             ' Eleven sections. GridRelatorioTrechos has 27 rows and the sections take rows 1 to
             ' 11.
@@ -1129,78 +1104,76 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For eleven sections the spacer is row 12, this title is row 13 and the headers
                 ' are row 14. Results fill rows 15 to 25.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
 
-                ' 2 * 11 + 4 = 26.
-                inc = numeroTrechos + 15
 
             ' Twelve sections. GridRelatorioTrechos has 29 rows and the sections take rows 1 to
             ' 12.
@@ -1283,82 +1256,80 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For twelve sections the spacer is row 13, this title is row 14 and the headers
                 ' are row 15. Results fill rows 16 to 27.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
 
-                ' 2 * 12 + 4 = 28.
-                inc = numeroTrechos + 16
 
             ' Thirteen sections. GridRelatorioTrechos has 31 rows and the sections take rows 1 to
             ' 13.
@@ -1447,86 +1418,84 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For thirteen sections the spacer is row 14, this title is row 15 and the headers
                 ' are row 16. Results fill rows 17 to 29.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
-                GridRelatorioDados(1, numeroTrechos + 16).Value = "Trecho 13"
-                GridRelatorioDados(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
-                GridRelatorioDados(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
+                GridRelatorioTrechos(1, numeroTrechos + 16).Value = "Trecho 13"
+                GridRelatorioTrechos(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
+                GridRelatorioTrechos(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
 
 
-                ' 2 * 13 + 4 = 30.
-                inc = numeroTrechos + 17
 
             ' Fourteen sections. GridRelatorioTrechos has 33 rows and the sections take rows 1 to
             ' 14.
@@ -1621,91 +1590,89 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For fourteen sections the spacer is row 15, this title is row 16 and the headers
                 ' are row 17. Results fill rows 18 to 31.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
-                GridRelatorioDados(1, numeroTrechos + 16).Value = "Trecho 13"
-                GridRelatorioDados(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
-                GridRelatorioDados(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
-
-
-                GridRelatorioDados(1, numeroTrechos + 17).Value = "Trecho 14"
-                GridRelatorioDados(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
-                GridRelatorioDados(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
+                GridRelatorioTrechos(1, numeroTrechos + 16).Value = "Trecho 13"
+                GridRelatorioTrechos(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
+                GridRelatorioTrechos(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
 
 
-                ' 2 * 14 + 4 = 32.
-                inc = numeroTrechos + 18
+                GridRelatorioTrechos(1, numeroTrechos + 17).Value = "Trecho 14"
+                GridRelatorioTrechos(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
+                GridRelatorioTrechos(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
+
+
 
             ' Fifteen sections. GridRelatorioTrechos has 35 rows and the sections take rows 1 to
             ' 15.
@@ -1806,95 +1773,93 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For fifteen sections the spacer is row 16, this title is row 17 and the headers
                 ' are row 18. Results fill rows 19 to 33.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
-                GridRelatorioDados(1, numeroTrechos + 16).Value = "Trecho 13"
-                GridRelatorioDados(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
-                GridRelatorioDados(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
-
-
-                GridRelatorioDados(1, numeroTrechos + 17).Value = "Trecho 14"
-                GridRelatorioDados(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
-                GridRelatorioDados(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
-
-                GridRelatorioDados(1, numeroTrechos + 18).Value = "Trecho 15"
-                GridRelatorioDados(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
-                GridRelatorioDados(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
+                GridRelatorioTrechos(1, numeroTrechos + 16).Value = "Trecho 13"
+                GridRelatorioTrechos(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
+                GridRelatorioTrechos(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
 
 
-                ' 2 * 15 + 4 = 34.
-                inc = numeroTrechos + 19
+                GridRelatorioTrechos(1, numeroTrechos + 17).Value = "Trecho 14"
+                GridRelatorioTrechos(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
+                GridRelatorioTrechos(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
+
+                GridRelatorioTrechos(1, numeroTrechos + 18).Value = "Trecho 15"
+                GridRelatorioTrechos(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
+                GridRelatorioTrechos(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
+
+
 
             ' Sixteen sections. GridRelatorioTrechos has 37 rows and the sections take rows 1 to
             ' 16.
@@ -2002,100 +1967,98 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For sixteen sections the spacer is row 17, this title is row 18 and the headers
                 ' are row 19. Results fill rows 20 to 35.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
-                GridRelatorioDados(1, numeroTrechos + 16).Value = "Trecho 13"
-                GridRelatorioDados(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
-                GridRelatorioDados(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
-
-
-                GridRelatorioDados(1, numeroTrechos + 17).Value = "Trecho 14"
-                GridRelatorioDados(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
-                GridRelatorioDados(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
-
-                GridRelatorioDados(1, numeroTrechos + 18).Value = "Trecho 15"
-                GridRelatorioDados(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
-                GridRelatorioDados(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
+                GridRelatorioTrechos(1, numeroTrechos + 16).Value = "Trecho 13"
+                GridRelatorioTrechos(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
+                GridRelatorioTrechos(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 19).Value = "Trecho 16"
-                GridRelatorioDados(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
-                GridRelatorioDados(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
+                GridRelatorioTrechos(1, numeroTrechos + 17).Value = "Trecho 14"
+                GridRelatorioTrechos(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
+                GridRelatorioTrechos(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
+
+                GridRelatorioTrechos(1, numeroTrechos + 18).Value = "Trecho 15"
+                GridRelatorioTrechos(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
+                GridRelatorioTrechos(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
 
 
-                ' 2 * 16 + 4 = 36.
-                inc = numeroTrechos + 20
+                GridRelatorioTrechos(1, numeroTrechos + 19).Value = "Trecho 16"
+                GridRelatorioTrechos(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
+                GridRelatorioTrechos(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
+
+
 
             ' Seventeen sections. GridRelatorioTrechos has 39 rows and the sections take rows 1 to
             ' 17.
@@ -2210,104 +2173,102 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For seventeen sections the spacer is row 18, this title is row 19 and the
                 ' headers are row 20. Results fill rows 21 to 37.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
-                GridRelatorioDados(1, numeroTrechos + 16).Value = "Trecho 13"
-                GridRelatorioDados(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
-                GridRelatorioDados(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
-
-
-                GridRelatorioDados(1, numeroTrechos + 17).Value = "Trecho 14"
-                GridRelatorioDados(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
-                GridRelatorioDados(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
-
-                GridRelatorioDados(1, numeroTrechos + 18).Value = "Trecho 15"
-                GridRelatorioDados(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
-                GridRelatorioDados(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
+                GridRelatorioTrechos(1, numeroTrechos + 16).Value = "Trecho 13"
+                GridRelatorioTrechos(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
+                GridRelatorioTrechos(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 19).Value = "Trecho 16"
-                GridRelatorioDados(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
-                GridRelatorioDados(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
+                GridRelatorioTrechos(1, numeroTrechos + 17).Value = "Trecho 14"
+                GridRelatorioTrechos(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
+                GridRelatorioTrechos(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
+
+                GridRelatorioTrechos(1, numeroTrechos + 18).Value = "Trecho 15"
+                GridRelatorioTrechos(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
+                GridRelatorioTrechos(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 20).Value = "Trecho 17"
-                GridRelatorioDados(2, numeroTrechos + 20).Value = lblResultadoEnergiaTotal17.Text
-                GridRelatorioDados(3, numeroTrechos + 20).Value = lblResultadoPerdaCarga17.Text
+                GridRelatorioTrechos(1, numeroTrechos + 19).Value = "Trecho 16"
+                GridRelatorioTrechos(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
+                GridRelatorioTrechos(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
 
-                ' 2 * 17 + 4 = 38.
-                inc = numeroTrechos + 21
+
+                GridRelatorioTrechos(1, numeroTrechos + 20).Value = "Trecho 17"
+                GridRelatorioTrechos(2, numeroTrechos + 20).Value = lblResultadoEnergiaTotal17.Text
+                GridRelatorioTrechos(3, numeroTrechos + 20).Value = lblResultadoPerdaCarga17.Text
+
 
             ' Eighteen sections. GridRelatorioTrechos has 41 rows and the sections take rows 1 to
             ' 18.
@@ -2427,109 +2388,107 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For eighteen sections the spacer is row 19, this title is row 20 and the headers
                 ' are row 21. Results fill rows 22 to 39.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
-                GridRelatorioDados(1, numeroTrechos + 16).Value = "Trecho 13"
-                GridRelatorioDados(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
-                GridRelatorioDados(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
-
-
-                GridRelatorioDados(1, numeroTrechos + 17).Value = "Trecho 14"
-                GridRelatorioDados(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
-                GridRelatorioDados(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
-
-                GridRelatorioDados(1, numeroTrechos + 18).Value = "Trecho 15"
-                GridRelatorioDados(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
-                GridRelatorioDados(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
+                GridRelatorioTrechos(1, numeroTrechos + 16).Value = "Trecho 13"
+                GridRelatorioTrechos(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
+                GridRelatorioTrechos(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 19).Value = "Trecho 16"
-                GridRelatorioDados(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
-                GridRelatorioDados(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
+                GridRelatorioTrechos(1, numeroTrechos + 17).Value = "Trecho 14"
+                GridRelatorioTrechos(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
+                GridRelatorioTrechos(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
+
+                GridRelatorioTrechos(1, numeroTrechos + 18).Value = "Trecho 15"
+                GridRelatorioTrechos(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
+                GridRelatorioTrechos(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 20).Value = "Trecho 17"
-                GridRelatorioDados(2, numeroTrechos + 20).Value = lblResultadoEnergiaTotal17.Text
-                GridRelatorioDados(3, numeroTrechos + 20).Value = lblResultadoPerdaCarga17.Text
+                GridRelatorioTrechos(1, numeroTrechos + 19).Value = "Trecho 16"
+                GridRelatorioTrechos(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
+                GridRelatorioTrechos(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 21).Value = "Trecho 18"
-                GridRelatorioDados(2, numeroTrechos + 21).Value = lblResultadoEnergiaTotal18.Text
-                GridRelatorioDados(3, numeroTrechos + 21).Value = lblResultadoPerdaCarga18.Text
+                GridRelatorioTrechos(1, numeroTrechos + 20).Value = "Trecho 17"
+                GridRelatorioTrechos(2, numeroTrechos + 20).Value = lblResultadoEnergiaTotal17.Text
+                GridRelatorioTrechos(3, numeroTrechos + 20).Value = lblResultadoPerdaCarga17.Text
 
-                ' 2 * 18 + 4 = 40.
-                inc = numeroTrechos + 22
+
+                GridRelatorioTrechos(1, numeroTrechos + 21).Value = "Trecho 18"
+                GridRelatorioTrechos(2, numeroTrechos + 21).Value = lblResultadoEnergiaTotal18.Text
+                GridRelatorioTrechos(3, numeroTrechos + 21).Value = lblResultadoPerdaCarga18.Text
+
 
             ' Nineteen sections. GridRelatorioTrechos has 43 rows and the sections take rows 1 to
             ' 19.
@@ -2654,113 +2613,111 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For nineteen sections the spacer is row 20, this title is row 21 and the headers
                 ' are row 22. Results fill rows 23 to 41.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
-                GridRelatorioDados(1, numeroTrechos + 16).Value = "Trecho 13"
-                GridRelatorioDados(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
-                GridRelatorioDados(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
-
-
-                GridRelatorioDados(1, numeroTrechos + 17).Value = "Trecho 14"
-                GridRelatorioDados(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
-                GridRelatorioDados(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
-
-                GridRelatorioDados(1, numeroTrechos + 18).Value = "Trecho 15"
-                GridRelatorioDados(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
-                GridRelatorioDados(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
+                GridRelatorioTrechos(1, numeroTrechos + 16).Value = "Trecho 13"
+                GridRelatorioTrechos(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
+                GridRelatorioTrechos(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 19).Value = "Trecho 16"
-                GridRelatorioDados(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
-                GridRelatorioDados(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
+                GridRelatorioTrechos(1, numeroTrechos + 17).Value = "Trecho 14"
+                GridRelatorioTrechos(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
+                GridRelatorioTrechos(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
+
+                GridRelatorioTrechos(1, numeroTrechos + 18).Value = "Trecho 15"
+                GridRelatorioTrechos(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
+                GridRelatorioTrechos(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 20).Value = "Trecho 17"
-                GridRelatorioDados(2, numeroTrechos + 20).Value = lblResultadoEnergiaTotal17.Text
-                GridRelatorioDados(3, numeroTrechos + 20).Value = lblResultadoPerdaCarga17.Text
+                GridRelatorioTrechos(1, numeroTrechos + 19).Value = "Trecho 16"
+                GridRelatorioTrechos(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
+                GridRelatorioTrechos(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 21).Value = "Trecho 18"
-                GridRelatorioDados(2, numeroTrechos + 21).Value = lblResultadoEnergiaTotal18.Text
-                GridRelatorioDados(3, numeroTrechos + 21).Value = lblResultadoPerdaCarga18.Text
+                GridRelatorioTrechos(1, numeroTrechos + 20).Value = "Trecho 17"
+                GridRelatorioTrechos(2, numeroTrechos + 20).Value = lblResultadoEnergiaTotal17.Text
+                GridRelatorioTrechos(3, numeroTrechos + 20).Value = lblResultadoPerdaCarga17.Text
 
-                GridRelatorioDados(1, numeroTrechos + 22).Value = "Trecho 19"
-                GridRelatorioDados(2, numeroTrechos + 22).Value = lblResultadoEnergiaTotal19.Text
-                GridRelatorioDados(3, numeroTrechos + 22).Value = lblResultadoPerdaCarga19.Text
 
-                ' 2 * 19 + 4 = 42.
-                inc = numeroTrechos + 23
+                GridRelatorioTrechos(1, numeroTrechos + 21).Value = "Trecho 18"
+                GridRelatorioTrechos(2, numeroTrechos + 21).Value = lblResultadoEnergiaTotal18.Text
+                GridRelatorioTrechos(3, numeroTrechos + 21).Value = lblResultadoPerdaCarga18.Text
+
+                GridRelatorioTrechos(1, numeroTrechos + 22).Value = "Trecho 19"
+                GridRelatorioTrechos(2, numeroTrechos + 22).Value = lblResultadoEnergiaTotal19.Text
+                GridRelatorioTrechos(3, numeroTrechos + 22).Value = lblResultadoPerdaCarga19.Text
+
 
             ' Twenty sections, the largest count any Case handles. GridRelatorioTrechos has 45
             ' rows and the sections take rows 1 to 20.
@@ -2891,117 +2848,115 @@ Partial Public Class frmCanaisTrechosDistintos
                 'inserir os dados da tabela de resultados por trecho aqui
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 1).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 1).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
-                GridRelatorioDados(0, numeroTrechos + 1).Value = "   "
+                GridRelatorioTrechos(0, numeroTrechos + 1).Value = "   "
 
                 For colunas = 0 To 4
-                    GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
-                    mergedCell = GridRelatorioDados.Rows(numeroTrechos + 2).Cells(colunas)
+                    GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas) = New HMergedCell
+                    mergedCell = GridRelatorioTrechos.Rows(numeroTrechos + 2).Cells(colunas)
                     mergedCell.LeftColumn = 0
                     mergedCell.RightColumn = 4
                 Next
 
                 ' For twenty sections the spacer is row 21, this title is row 22 and the headers
                 ' are row 23. Results fill rows 24 to 43.
-                GridRelatorioDados(0, numeroTrechos + 2).Value = "Resultados por Trecho"
+                GridRelatorioTrechos(0, numeroTrechos + 2).Value = "Resultados por Trecho"
 
-                GridRelatorioDados(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
-                GridRelatorioDados(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
-                GridRelatorioDados(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
+                GridRelatorioTrechos(1, numeroTrechos + 3).Value = lblNumeroTrechosTabela2.Text
+                GridRelatorioTrechos(2, numeroTrechos + 3).Value = lblEnergiaTotalTabela.Text
+                GridRelatorioTrechos(3, numeroTrechos + 3).Value = lblPerdaCargaTabela.Text
 
                 'inserir os dados da tabela de resultados por trecho aqui
 
-                GridRelatorioDados(1, numeroTrechos + 4).Value = "Trecho 01"
-                GridRelatorioDados(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
-                GridRelatorioDados(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
+                GridRelatorioTrechos(1, numeroTrechos + 4).Value = "Trecho 01"
+                GridRelatorioTrechos(2, numeroTrechos + 4).Value = lblResultadoEnergiaTotal01.Text
+                GridRelatorioTrechos(3, numeroTrechos + 4).Value = lblResultadoPerdaCarga01.Text
 
-                GridRelatorioDados(1, numeroTrechos + 5).Value = "Trecho 02"
-                GridRelatorioDados(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
-                GridRelatorioDados(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
+                GridRelatorioTrechos(1, numeroTrechos + 5).Value = "Trecho 02"
+                GridRelatorioTrechos(2, numeroTrechos + 5).Value = lblResultadoEnergiaTotal02.Text
+                GridRelatorioTrechos(3, numeroTrechos + 5).Value = lblResultadoPerdaCarga02.Text
 
-                GridRelatorioDados(1, numeroTrechos + 6).Value = "Trecho 03"
-                GridRelatorioDados(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
-                GridRelatorioDados(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
+                GridRelatorioTrechos(1, numeroTrechos + 6).Value = "Trecho 03"
+                GridRelatorioTrechos(2, numeroTrechos + 6).Value = lblResultadoEnergiaTotal03.Text
+                GridRelatorioTrechos(3, numeroTrechos + 6).Value = lblResultadoPerdaCarga03.Text
 
-                GridRelatorioDados(1, numeroTrechos + 7).Value = "Trecho 04"
-                GridRelatorioDados(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
-                GridRelatorioDados(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
+                GridRelatorioTrechos(1, numeroTrechos + 7).Value = "Trecho 04"
+                GridRelatorioTrechos(2, numeroTrechos + 7).Value = lblResultadoEnergiaTotal04.Text
+                GridRelatorioTrechos(3, numeroTrechos + 7).Value = lblResultadoPerdaCarga04.Text
 
-                GridRelatorioDados(1, numeroTrechos + 8).Value = "Trecho 05"
-                GridRelatorioDados(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
-                GridRelatorioDados(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
+                GridRelatorioTrechos(1, numeroTrechos + 8).Value = "Trecho 05"
+                GridRelatorioTrechos(2, numeroTrechos + 8).Value = lblResultadoEnergiaTotal05.Text
+                GridRelatorioTrechos(3, numeroTrechos + 8).Value = lblResultadoPerdaCarga05.Text
 
-                GridRelatorioDados(1, numeroTrechos + 9).Value = "Trecho 06"
-                GridRelatorioDados(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
-                GridRelatorioDados(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
+                GridRelatorioTrechos(1, numeroTrechos + 9).Value = "Trecho 06"
+                GridRelatorioTrechos(2, numeroTrechos + 9).Value = lblResultadoEnergiaTotal06.Text
+                GridRelatorioTrechos(3, numeroTrechos + 9).Value = lblResultadoPerdaCarga06.Text
 
-                GridRelatorioDados(1, numeroTrechos + 10).Value = "Trecho 07"
-                GridRelatorioDados(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
-                GridRelatorioDados(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
+                GridRelatorioTrechos(1, numeroTrechos + 10).Value = "Trecho 07"
+                GridRelatorioTrechos(2, numeroTrechos + 10).Value = lblResultadoEnergiaTotal07.Text
+                GridRelatorioTrechos(3, numeroTrechos + 10).Value = lblResultadoPerdaCarga07.Text
 
-                GridRelatorioDados(1, numeroTrechos + 11).Value = "Trecho 08"
-                GridRelatorioDados(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
-                GridRelatorioDados(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
+                GridRelatorioTrechos(1, numeroTrechos + 11).Value = "Trecho 08"
+                GridRelatorioTrechos(2, numeroTrechos + 11).Value = lblResultadoEnergiaTotal08.Text
+                GridRelatorioTrechos(3, numeroTrechos + 11).Value = lblResultadoPerdaCarga08.Text
 
-                GridRelatorioDados(1, numeroTrechos + 12).Value = "Trecho 09"
-                GridRelatorioDados(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
-                GridRelatorioDados(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
+                GridRelatorioTrechos(1, numeroTrechos + 12).Value = "Trecho 09"
+                GridRelatorioTrechos(2, numeroTrechos + 12).Value = lblResultadoEnergiaTotal09.Text
+                GridRelatorioTrechos(3, numeroTrechos + 12).Value = lblResultadoPerdaCarga09.Text
 
-                GridRelatorioDados(1, numeroTrechos + 13).Value = "Trecho 10"
-                GridRelatorioDados(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
-                GridRelatorioDados(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
+                GridRelatorioTrechos(1, numeroTrechos + 13).Value = "Trecho 10"
+                GridRelatorioTrechos(2, numeroTrechos + 13).Value = lblResultadoEnergiaTotal10.Text
+                GridRelatorioTrechos(3, numeroTrechos + 13).Value = lblResultadoPerdaCarga10.Text
 
-                GridRelatorioDados(1, numeroTrechos + 14).Value = "Trecho 11"
-                GridRelatorioDados(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
-                GridRelatorioDados(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
+                GridRelatorioTrechos(1, numeroTrechos + 14).Value = "Trecho 11"
+                GridRelatorioTrechos(2, numeroTrechos + 14).Value = lblResultadoEnergiaTotal11.Text
+                GridRelatorioTrechos(3, numeroTrechos + 14).Value = lblResultadoPerdaCarga11.Text
 
-                GridRelatorioDados(1, numeroTrechos + 15).Value = "Trecho 12"
-                GridRelatorioDados(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
-                GridRelatorioDados(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
+                GridRelatorioTrechos(1, numeroTrechos + 15).Value = "Trecho 12"
+                GridRelatorioTrechos(2, numeroTrechos + 15).Value = lblResultadoEnergiaTotal12.Text
+                GridRelatorioTrechos(3, numeroTrechos + 15).Value = lblResultadoPerdaCarga12.Text
 
-                GridRelatorioDados(1, numeroTrechos + 16).Value = "Trecho 13"
-                GridRelatorioDados(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
-                GridRelatorioDados(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
-
-
-                GridRelatorioDados(1, numeroTrechos + 17).Value = "Trecho 14"
-                GridRelatorioDados(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
-                GridRelatorioDados(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
-
-                GridRelatorioDados(1, numeroTrechos + 18).Value = "Trecho 15"
-                GridRelatorioDados(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
-                GridRelatorioDados(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
+                GridRelatorioTrechos(1, numeroTrechos + 16).Value = "Trecho 13"
+                GridRelatorioTrechos(2, numeroTrechos + 16).Value = lblResultadoEnergiaTotal13.Text
+                GridRelatorioTrechos(3, numeroTrechos + 16).Value = lblResultadoPerdaCarga13.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 19).Value = "Trecho 16"
-                GridRelatorioDados(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
-                GridRelatorioDados(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
+                GridRelatorioTrechos(1, numeroTrechos + 17).Value = "Trecho 14"
+                GridRelatorioTrechos(2, numeroTrechos + 17).Value = lblResultadoEnergiaTotal14.Text
+                GridRelatorioTrechos(3, numeroTrechos + 17).Value = lblResultadoPerdaCarga14.Text
+
+                GridRelatorioTrechos(1, numeroTrechos + 18).Value = "Trecho 15"
+                GridRelatorioTrechos(2, numeroTrechos + 18).Value = lblResultadoEnergiaTotal15.Text
+                GridRelatorioTrechos(3, numeroTrechos + 18).Value = lblResultadoPerdaCarga15.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 20).Value = "Trecho 17"
-                GridRelatorioDados(2, numeroTrechos + 20).Value = lblResultadoEnergiaTotal17.Text
-                GridRelatorioDados(3, numeroTrechos + 20).Value = lblResultadoPerdaCarga17.Text
+                GridRelatorioTrechos(1, numeroTrechos + 19).Value = "Trecho 16"
+                GridRelatorioTrechos(2, numeroTrechos + 19).Value = lblResultadoEnergiaTotal16.Text
+                GridRelatorioTrechos(3, numeroTrechos + 19).Value = lblResultadoPerdaCarga16.Text
 
 
-                GridRelatorioDados(1, numeroTrechos + 21).Value = "Trecho 18"
-                GridRelatorioDados(2, numeroTrechos + 21).Value = lblResultadoEnergiaTotal18.Text
-                GridRelatorioDados(3, numeroTrechos + 21).Value = lblResultadoPerdaCarga18.Text
+                GridRelatorioTrechos(1, numeroTrechos + 20).Value = "Trecho 17"
+                GridRelatorioTrechos(2, numeroTrechos + 20).Value = lblResultadoEnergiaTotal17.Text
+                GridRelatorioTrechos(3, numeroTrechos + 20).Value = lblResultadoPerdaCarga17.Text
 
-                GridRelatorioDados(1, numeroTrechos + 22).Value = "Trecho 19"
-                GridRelatorioDados(2, numeroTrechos + 22).Value = lblResultadoEnergiaTotal19.Text
-                GridRelatorioDados(3, numeroTrechos + 22).Value = lblResultadoPerdaCarga19.Text
 
-                GridRelatorioDados(1, numeroTrechos + 23).Value = "Trecho 20"
-                GridRelatorioDados(2, numeroTrechos + 23).Value = lblResultadoEnergiaTotal20.Text
-                GridRelatorioDados(3, numeroTrechos + 23).Value = lblResultadoPerdaCarga20.Text
+                GridRelatorioTrechos(1, numeroTrechos + 21).Value = "Trecho 18"
+                GridRelatorioTrechos(2, numeroTrechos + 21).Value = lblResultadoEnergiaTotal18.Text
+                GridRelatorioTrechos(3, numeroTrechos + 21).Value = lblResultadoPerdaCarga18.Text
 
-                ' 2 * 20 + 4 = 44.
-                inc = numeroTrechos + 24
+                GridRelatorioTrechos(1, numeroTrechos + 22).Value = "Trecho 19"
+                GridRelatorioTrechos(2, numeroTrechos + 22).Value = lblResultadoEnergiaTotal19.Text
+                GridRelatorioTrechos(3, numeroTrechos + 22).Value = lblResultadoPerdaCarga19.Text
+
+                GridRelatorioTrechos(1, numeroTrechos + 23).Value = "Trecho 20"
+                GridRelatorioTrechos(2, numeroTrechos + 23).Value = lblResultadoEnergiaTotal20.Text
+                GridRelatorioTrechos(3, numeroTrechos + 23).Value = lblResultadoPerdaCarga20.Text
+
 
 
         End Select
@@ -3011,41 +2966,44 @@ Partial Public Class frmCanaisTrechosDistintos
 
         'inserir os dados de resultados finais aqui
 
+        For linhas = 0 To 6
+            GridRelatorioResult.Rows.Add()
+        Next
+
         For colunas = 0 To 1
-            ' The final-results block starts at row inc, which is 2 * numeroTrechos + 4 for 1 to
-            ' 20 sections and 0 otherwise. Rows inc, inc + 1 and inc + 2 hold a spacer, a title
-            ' and the result values. The spacer and title rows span columns 0 and 1.
-            GridRelatorioResult.Rows(inc).Cells(colunas) = New HMergedCell
-            mergedCell = GridRelatorioResult.Rows(inc).Cells(colunas)
+            ' The final-results block fills its own grid: rows 0 and 1 hold a spacer and a title
+            ' spanning columns 0 and 1, and rows 2 to 6 hold the result captions and values.
+            GridRelatorioResult.Rows(0).Cells(colunas) = New HMergedCell
+            mergedCell = GridRelatorioResult.Rows(0).Cells(colunas)
             mergedCell.LeftColumn = 0
             mergedCell.RightColumn = 1
         Next
 
         ' The blank text keeps the spacer row empty above the title.
-        GridRelatorioResult(0, inc).Value = "    "
+        GridRelatorioResult(0, 0).Value = "    "
 
         For colunas = 0 To 1
-            ' Row inc + 1 is merged across columns 0 and 1 in the same way, and its text goes in
+            ' Row 1 is merged across columns 0 and 1 in the same way, and its text goes in
             ' column 0.
-            GridRelatorioResult.Rows(inc + 1).Cells(colunas) = New HMergedCell
-            mergedCell = GridRelatorioResult.Rows(inc + 1).Cells(colunas)
+            GridRelatorioResult.Rows(1).Cells(colunas) = New HMergedCell
+            mergedCell = GridRelatorioResult.Rows(1).Cells(colunas)
             mergedCell.LeftColumn = 0
             mergedCell.RightColumn = 1
         Next
 
-        GridRelatorioResult(0, inc + 1).Value = "Resultados Finais"
+        GridRelatorioResult(0, 1).Value = "Resultados Finais"
 
-        GridRelatorioResult(0, inc + 2).Value = lblEnergiaTotal.Text
-        GridRelatorioResult(0, inc + 2).Value = lblEnergiaResidualCanal.Text
-        GridRelatorioResult(0, inc + 2).Value = lblProfFinalTrecho.Text
-        GridRelatorioResult(0, inc + 2).Value = lblVelocidadeFinalCanal.Text
-        GridRelatorioResult(0, inc + 2).Value = lblNumeroFroude.Text
+        GridRelatorioResult(0, 2).Value = lblEnergiaTotal.Text
+        GridRelatorioResult(0, 3).Value = lblEnergiaResidualCanal.Text
+        GridRelatorioResult(0, 4).Value = lblProfFinalTrecho.Text
+        GridRelatorioResult(0, 5).Value = lblVelocidadeFinalCanal.Text
+        GridRelatorioResult(0, 6).Value = lblNumeroFroude.Text
 
-        GridRelatorioResult(1, inc + 2).Value = lblEnergiaResidualCanalResp.Text
-        GridRelatorioResult(1, inc + 2).Value = lblEnergiaResidualCanalResp.Text
-        GridRelatorioResult(1, inc + 2).Value = lblProfFinalTrechoResp.Text
-        GridRelatorioResult(1, inc + 2).Value = lblVelocidadeFinalCanalResp.Text
-        GridRelatorioResult(1, inc + 2).Value = lblNumeroFroudeResp.Text
+        GridRelatorioResult(1, 2).Value = lblEnergiaTotalResp.Text
+        GridRelatorioResult(1, 3).Value = lblEnergiaResidualCanalResp.Text
+        GridRelatorioResult(1, 4).Value = lblProfFinalTrechoResp.Text
+        GridRelatorioResult(1, 5).Value = lblVelocidadeFinalCanalResp.Text
+        GridRelatorioResult(1, 6).Value = lblNumeroFroudeResp.Text
 
 
     End Sub

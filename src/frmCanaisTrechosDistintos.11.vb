@@ -157,6 +157,51 @@ Partial Public Class frmCanaisTrechosDistintos
 		exportarExcel()
 	End Sub
 
+    Private Sub exportarExcel()
+
+        Dim decisao As DialogResult = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
+
+        If decisao = DialogResult.Yes Then
+
+            ' The new Excel instance is made visible, and its references are dropped at the end,
+            ' leaving the workbook open for the user to save.
+            Dim objExcel08 As New Microsoft.Office.Interop.Excel.Application
+            objExcel08.Application.Visible = True
+            Dim objTrabalhoExcel As Microsoft.Office.Interop.Excel.Workbook = objExcel08.Workbooks.Add
+            Dim objPlanilha As Microsoft.Office.Interop.Excel.Worksheet = objTrabalhoExcel.Sheets(1)
+
+            objPlanilha.Cells(1, 1) = "     MiviLor - Sistema para Cálculos de Componentes Hidráulicos"
+            objPlanilha.Cells(2, 1) = "    Escoamento em Degraus - Canais com Trechos Distintos"
+            objPlanilha.Range(objPlanilha.Cells(3, 1), objPlanilha.Cells(3, 7)).Merge()
+
+            ' The three report grids follow one another from row 4. In the two-column grids the
+            ' caption is merged across columns A to F and the value goes in column G; the five
+            ' columns of the reach grid go in columns A to E.
+            Dim linha As Integer = 4
+            For Each grade As DataGridView In {GridRelatorioDados, GridRelatorioTrechos, GridRelatorioResult}
+                For i As Integer = 0 To grade.Rows.Count - 1
+                    If grade.Columns.Count = 2 Then
+                        objPlanilha.Cells(linha, 1) = grade(0, i).Value
+                        objPlanilha.Range(objPlanilha.Cells(linha, 1), objPlanilha.Cells(linha, 6)).Merge()
+                        objPlanilha.Cells(linha, 7) = grade(1, i).Value
+                    Else
+                        For j As Integer = 0 To grade.Columns.Count - 1
+                            objPlanilha.Cells(linha, j + 1) = grade(j, i).Value
+                        Next
+                    End If
+                    linha = linha + 1
+                Next
+            Next
+
+            objPlanilha = Nothing
+            objTrabalhoExcel = Nothing
+            objExcel08 = Nothing
+        Else
+            Exit Sub
+        End If
+
+    End Sub
+
 	Private Sub SalvarComo()
 
     End Sub

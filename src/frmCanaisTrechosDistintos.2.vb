@@ -111,4 +111,28 @@ Partial Public Class frmCanaisTrechosDistintos
         End Select
 
     End Sub
+
+    ''' <summary>
+    ''' Clears the reaches entered so far, from the table labels and the entry boxes, so that a new
+    ''' table can be built without carrying them over.
+    ''' </summary>
+    Private Sub cmdLimparTabela_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLimparTabela.Click
+        For trecho As Integer = 1 To 20
+            frameTabela.Controls("lblVazaoTrecho" & Format(trecho, "00")).Text = Nothing
+            frameTabela.Controls("lblLarguraInicialTrecho" & Format(trecho, "00")).Text = Nothing
+            frameTabela.Controls("lblAlturaTrecho" & Format(trecho, "00")).Text = Nothing
+            frameTabela.Controls("lblEnergiaResidualTrecho" & Format(trecho, "00")).Text = Nothing
+            frameTabela.Controls("lblProfFinalTrecho" & Format(trecho, "00")).Text = Nothing
+        Next
+        txtVazaoEntrada.Text = Nothing
+        txtLarguraInicialEntrada.Text = Nothing
+        txtAlturaTrechoEntrada.Text = Nothing
+        txtEnergiaResidualEntrada.Text = Nothing
+        txtProfFinalEntrada.Text = Nothing
+        ' With nothing entered, Montar no longer asks about keeping the data, and there is nothing
+        ' to calculate.
+        cmdLimparTabela.Enabled = False
+        cmdCalcular.Enabled = False
+        txtVazaoEntrada.Focus()
+    End Sub
 End Class

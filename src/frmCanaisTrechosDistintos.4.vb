@@ -137,6 +137,12 @@ Partial Public Class frmCanaisTrechosDistintos
                 LarguraIntermediaria = txtLarguraFinalCanal.Text
                 vazaoEspecificaUltimoTrecho = VazaoIntermediaria / LarguraIntermediaria
 
+            Case 20
+
+                VazaoIntermediaria = xlw.Application.Cells(4, 42).Value
+                LarguraIntermediaria = txtLarguraFinalCanal.Text
+                vazaoEspecificaUltimoTrecho = VazaoIntermediaria / LarguraIntermediaria
+
         End Select
 
     End Sub

@@ -171,11 +171,11 @@ Partial Public Class frmCanaisTrechosDistintos
 
 
             Case 10
-                lblVazaoTrecho11.Text = CDbl(txtVazaoEntrada.Text)
-                lblLarguraInicialTrecho11.Text = CDbl(txtLarguraInicialEntrada.Text)
-                lblAlturaTrecho11.Text = CDbl(txtAlturaTrechoEntrada.Text)
-                lblEnergiaResidualTrecho11.Text = CDbl(txtEnergiaResidualEntrada.Text)
-                lblProfFinalTrecho11.Text = CDbl(txtProfFinalEntrada.Text)
+                lblVazaoTrecho10.Text = CDbl(txtVazaoEntrada.Text)
+                lblLarguraInicialTrecho10.Text = CDbl(txtLarguraInicialEntrada.Text)
+                lblAlturaTrecho10.Text = CDbl(txtAlturaTrechoEntrada.Text)
+                lblEnergiaResidualTrecho10.Text = CDbl(txtEnergiaResidualEntrada.Text)
+                lblProfFinalTrecho10.Text = CDbl(txtProfFinalEntrada.Text)
 
                 ' Reach 10 maps to column 22, which is 2 × 10 + 2.
                 xlw.Application.Cells(4, 22).Value = vazaoPlanilha
@@ -185,11 +185,11 @@ Partial Public Class frmCanaisTrechosDistintos
                 xlw.Application.Cells(8, 22).Value = profFinalTrechoPlanilha
 
             Case 11
-                lblVazaoTrecho01.Text = CDbl(txtVazaoEntrada.Text)
-                lblLarguraInicialTrecho01.Text = CDbl(txtLarguraInicialEntrada.Text)
-                lblAlturaTrecho01.Text = CDbl(txtAlturaTrechoEntrada.Text)
-                lblEnergiaResidualTrecho01.Text = CDbl(txtEnergiaResidualEntrada.Text)
-                lblProfFinalTrecho01.Text = CDbl(txtProfFinalEntrada.Text)
+                lblVazaoTrecho11.Text = CDbl(txtVazaoEntrada.Text)
+                lblLarguraInicialTrecho11.Text = CDbl(txtLarguraInicialEntrada.Text)
+                lblAlturaTrecho11.Text = CDbl(txtAlturaTrechoEntrada.Text)
+                lblEnergiaResidualTrecho11.Text = CDbl(txtEnergiaResidualEntrada.Text)
+                lblProfFinalTrecho11.Text = CDbl(txtProfFinalEntrada.Text)
 
                 ' Reach 11 maps to column 24, which is 2 × 11 + 2.
                 xlw.Application.Cells(4, 24).Value = vazaoPlanilha

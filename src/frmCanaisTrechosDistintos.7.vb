@@ -78,6 +78,12 @@ Partial Public Class frmCanaisTrechosDistintos
         cmdConfirmar.Enabled = True
     End Sub
 
+    Private Sub cmboxTrecho_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles cmboxTrecho.KeyPress
+        ' The reach is picked from the list: every typed key is dropped, since the combo text goes
+        ' to CInt and Select Case.
+        eventArgs.KeyChar = Chr(0)
+    End Sub
+
     ''' <summary>
     ''' Checks the section data: number of sections, final width and initial depth.
     ''' </summary>

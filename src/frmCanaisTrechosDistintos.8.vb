@@ -143,4 +143,17 @@ Partial Public Class frmCanaisTrechosDistintos
         lblNumeroFroudeResp.Text = Math.Round(numeroFroude, 3)
     End Sub
 
+    ''' <summary>
+    ''' Fills the result row of each listed reach from the sheet. Reach n's results sit in its own
+    ''' column, 2n + 2, right below its five inputs (rows 4 to 8): total energy in row 9 and head
+    ''' loss in row 10.
+    ''' </summary>
+    Private Sub ImpressaoResultadosporTrecho()
+        For trecho As Integer = 1 To cmboxTrecho.Items.Count
+            frameResultados2.Controls("lblResultadoTrecho" & Format(trecho, "00")).Text = "Trecho " & Format(trecho, "00")
+            frameResultados2.Controls("lblResultadoEnergiaTotal" & Format(trecho, "00")).Text = Math.Round(CDbl(xlw.Application.Cells(9, 2 * trecho + 2).Value), 3)
+            frameResultados2.Controls("lblResultadoPerdaCarga" & Format(trecho, "00")).Text = Math.Round(CDbl(xlw.Application.Cells(10, 2 * trecho + 2).Value), 3)
+        Next
+    End Sub
+
 End Class

@@ -88,7 +88,7 @@ Partial Public Class frmCanaisTrechosDistintos
     ''' references to its objects are held, so they must be released and the fields cleared when the
     ''' export ends, whether it succeeds or fails.
     ''' </summary>
-    Dim xl As Excel.Application
+    Dim xl As Excel.Application = New Excel.ApplicationClass
     Dim xlw As Excel.Workbook
     Dim xsheet As Excel.Worksheet
     Dim xrange As Excel.Range
@@ -101,10 +101,9 @@ Partial Public Class frmCanaisTrechosDistintos
     ''' </summary>
     Dim a, b, c, d As Double
     ''' <summary>
-    ''' An array declared without bounds is Nothing. Indexing it or reading its Length before an
-    ''' array is assigned throws a NullReferenceException.
+    ''' Receives the three roots at indexes 1 to 3 from resolveEquacaoCanaisDistintos.
     ''' </summary>
-    Dim out() As String
+    Dim out(3) As String
     ''' <summary>
     ''' The single As Double applies to all eight names, not only to the last one. Because they are
     ''' Double, dividing by one that is still 0 gives Infinity or NaN instead of throwing, and that

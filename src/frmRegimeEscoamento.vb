@@ -279,11 +279,10 @@ Public Class frmRegimeEscoamento
                 caminho = guia_Principal & "\" & Arquivo_Camal_Livre02
                 AbaPlanilha2 = "Eres. Nappe (I <10%)"
 
-                ' This clears file attributes such as read-only before opening, because the
-                ' workbook is saved back below.
-                SetAttr(caminho, vbNormal)
-
                 Try
+                    ' This clears file attributes such as read-only before opening, because the
+                    ' workbook is saved back below.
+                    SetAttr(caminho, vbNormal)
                     objPastadeTrabalho = objExcel01.Workbooks.Open(caminho)
                 Catch ex As Exception
                     MessageBox.Show("Arquivo de consulta de dados não encontrado!", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
