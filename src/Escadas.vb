@@ -429,7 +429,7 @@ Module Escadas
             End If
         Next i
 
-        If i = -1 Then
+        If idx = -1 Then
             FindCloserRoot = -1
             Exit Function
         End If

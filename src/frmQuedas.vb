@@ -183,8 +183,8 @@ Friend Class frmQuedas
 
             h4 = txtProf_Montante_degrau.Text
 
-            ' Calculo_degrau runs when at least one of the four values is positive.
-            If vazao_degrau > 0 Or largura_degrau > 0 Or altura_degrau > 0 Or h4 > 0 Then
+            ' Calculo_degrau runs only when all four values are positive.
+            If vazao_degrau > 0 And largura_degrau > 0 And altura_degrau > 0 And h4 > 0 Then
 
                 Calculo_degrau()
 
@@ -225,10 +225,10 @@ Friend Class frmQuedas
 
         ' The box texts are rewritten before being read back, so the values calculated and
         ' reported are the rewritten ones.
-        txtVazao_degrau.Text = Configuração_PV_Degrau(txtVazao_degrau.Text)
-        txtLargura_degrau.Text = Configuração_PV_Degrau(txtLargura_degrau.Text)
-        txtAltura_degrau.Text = Configuração_PV_Degrau(txtAltura_degrau.Text)
-        txtProf_Montante_degrau.Text = Configuração_PV_Degrau(txtProf_Montante_degrau.Text)
+        txtVazao_degrau.Text = Configuração_PV_Escadas(txtVazao_degrau.Text)
+        txtLargura_degrau.Text = Configuração_PV_Escadas(txtLargura_degrau.Text)
+        txtAltura_degrau.Text = Configuração_PV_Escadas(txtAltura_degrau.Text)
+        txtProf_Montante_degrau.Text = Configuração_PV_Escadas(txtProf_Montante_degrau.Text)
 
         ' All results are Single. N is rounded to 3 decimals and the rest to 2 only when they are
         ' displayed.
@@ -262,7 +262,7 @@ Friend Class frmQuedas
 
         Dim A_degrau As Single
 
-        Yc_degrau = Prof_critica_degrau(Q_degrau, L_degrau)
+        Yc_degrau = Prof_critica_Escadas(Q_degrau, L_degrau)
 
         ' Worked example: Yc = 0,50 m gives A = 0,35 m. It is only displayed and never enters the
         ' other results.
