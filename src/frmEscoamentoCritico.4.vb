@@ -155,6 +155,7 @@ Partial Friend Class frmEscoamentoCritico
                 If (XB = 0) Then
                     GoTo 4
                 Else
+                    da = XB
                     An = Área(variável2, da, variável3, "Trapezoidal")
                 End If            'ituar o ponto mais baixo
             End If

@@ -250,7 +250,7 @@ Partial Friend Class frmGVariado
                                 ' incomplete input. With BT = 0 and Calcular still 2, that is the
                                 ' interval message.
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
-                                    Exit Function
+                                    Return True
 
                                 ElseIf Erro = 4 Then
                                     Exit Select
@@ -296,7 +296,7 @@ Partial Friend Class frmGVariado
                                 Cálculo()
 
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
-                                    Exit Function
+                                    Return True
 
                                 ElseIf Erro = 4 Then
                                     Exit Select
@@ -313,7 +313,7 @@ Partial Friend Class frmGVariado
                                 Cálculo()
 
                                 If Erro = 1 Or Erro = 2 Or Erro = 3 Then
-                                    Exit Function
+                                    Return True
 
                                 End If
 
@@ -391,9 +391,9 @@ Incompatibilidade:
 
             Case 0
 
-                ' With Calcular = 2, as set by the button, no incompatibility message is shown
-                ' here. The flow continues through Sucesso into Progresso.
-                If Calcular <> 2 Then
+                ' An invalid interval (Erro = 5) is always reported. Otherwise, with Calcular = 2
+                ' as set by the button, the flow continues through Sucesso into Progresso.
+                If Calcular <> 2 Or Erro = 5 Then
                     SSTabgv.SelectedIndex = 0
                     Operacao = "Dados incompatíveis para a resolução do problema!"
                     Estilo = vbExclamation

@@ -112,10 +112,10 @@ Partial Friend Class frmcn_sr
 
 
 L1:
-        ' BT 1 always shows the warning; BT 2 warns only if the first tab was not already
-        ' selected, so nothing is shown there while that tab is open.
+        ' BT 0 (set by Calcular) or 1 always shows the warning; BT 2 warns only if the first tab
+        ' was not already selected, so nothing is shown there while that tab is open.
         Select Case BT
-            Case 1
+            Case 0, 1
                 SSTabcn_sr.SelectedIndex = 0
                 MessageBox.Show("Entrada incompleta de dados!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' This value makes L4 exit before the progress bar starts. Nothing in this routine
@@ -152,7 +152,7 @@ L2:
 ' Only the ratio checks reach this label. Unlike L1, it falls into L4 without a GoTo.
 L5:
         Select Case BT
-            Case 1
+            Case 0, 1
                 SSTabcn_sr.SelectedIndex = 0
                 MessageBox.Show("O canal funciona a seção plena!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 controleSecoes = 1

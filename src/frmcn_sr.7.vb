@@ -78,7 +78,7 @@ Partial Friend Class frmcn_sr
                 ' Here total depth is the value read from lblsr_resultados77 plus the freeboard.
                 y = largura_berma + borda_livre
                 ' Triangular sections take no bottom width: y comes first, the slope second, and
-                ' the third argument is omitted.
+                ' the third argument is 0.
                 largura_superfície = Esc_Livres.Largura_Superficial((y), talude, 0, "Triangular")
                 perímetro_molhado = Esc_Livres.Perímetro_Molhado((y), talude, 0, "Triangular")
                 área_molhada = Esc_Livres.Área((y), talude, 0, "Triangular")
@@ -263,7 +263,7 @@ Dsr170:
 
                 GridRelatorioDados.Item(0, 6).Value = "Resultados"
             Case 2
-                ' Adding 25 rows gives indices 0 to 25; the highest row used below for K 2 is 23.
+                ' Adding 25 rows gives indices 0 to 25; the highest row used below for K 2 is 24.
                 For i = 0 To 24
                     GridRelatorioDados.Rows.Add()
                 Next
@@ -302,7 +302,7 @@ Dsr170:
         End Select
 
         ' K 1 lists eight results ending at row 14, K 3 and 4 list nine ending at row 15, and K 2
-        ' lists nine ending at row 16.
+        ' lists ten ending at row 17.
         Select Case K
             Case 1
                 GridRelatorioDados.Item(0, 7).Value = lblsr_resultados1.Text
@@ -355,7 +355,8 @@ Dsr170:
                 GridRelatorioDados.Item(0, 13).Value = lblsr_resultados6.Text
                 GridRelatorioDados.Item(0, 14).Value = lblsr_resultados7.Text
                 GridRelatorioDados.Item(0, 15).Value = lblsr_resultados8.Text
-                GridRelatorioDados.Item(0, 16).Value = lblsr_resultadosx1.Text
+                GridRelatorioDados.Item(0, 16).Value = lblsr_resultados9.Text
+                GridRelatorioDados.Item(0, 17).Value = lblsr_resultadosx1.Text
 
                 GridRelatorioDados.Item(1, 8).Value = lblsr_resultados11.Text
                 GridRelatorioDados.Item(1, 9).Value = lblsr_resultados22.Text
@@ -365,7 +366,8 @@ Dsr170:
                 GridRelatorioDados.Item(1, 13).Value = lblsr_resultados66.Text
                 GridRelatorioDados.Item(1, 14).Value = lblsr_resultados77.Text
                 GridRelatorioDados.Item(1, 15).Value = lblsr_resultados88.Text
-                GridRelatorioDados.Item(1, 16).Value = lblsr_resultadosx11.Text
+                GridRelatorioDados.Item(1, 16).Value = lblsr_resultados99.Text
+                GridRelatorioDados.Item(1, 17).Value = lblsr_resultadosx11.Text
 
         End Select
         ' The design quantities block is added only when a total depth is shown; otherwise the
@@ -411,36 +413,36 @@ Dsr170:
 
                 Case 2
                     For i = 0 To 1
-                        GridRelatorioDados.Rows(17).Cells(i) = New HMergedCell
-                        cell = GridRelatorioDados.Rows(17).Cells(i)
-                        cell.LeftColumn = 0
-                        cell.RightColumn = 1
-
-
-                    Next
-                    GridRelatorioDados.item(0, 17).Value = ""
-
-                    For i = 0 To 1
                         GridRelatorioDados.Rows(18).Cells(i) = New HMergedCell
                         cell = GridRelatorioDados.Rows(18).Cells(i)
                         cell.LeftColumn = 0
                         cell.RightColumn = 1
 
+
                     Next
-                    GridRelatorioDados.Item(0, 18).Value = "Quantitativos de Projeto"
+                    GridRelatorioDados.item(0, 18).Value = ""
 
-                    GridRelatorioDados.Item(0, 19).Value = lblsr_BLivre.Text
-                    GridRelatorioDados.Item(0, 20).Value = lblsr_ProfFluxo.Text
-                    GridRelatorioDados.Item(0, 21).Value = lblsr_ASuperficial.Text
-                    GridRelatorioDados.Item(0, 22).Value = lblsr_ARevestimento.Text
-                    GridRelatorioDados.Item(0, 23).Value = lblsr_VCorte.Text
+                    For i = 0 To 1
+                        GridRelatorioDados.Rows(19).Cells(i) = New HMergedCell
+                        cell = GridRelatorioDados.Rows(19).Cells(i)
+                        cell.LeftColumn = 0
+                        cell.RightColumn = 1
+
+                    Next
+                    GridRelatorioDados.Item(0, 19).Value = "Quantitativos de Projeto"
+
+                    GridRelatorioDados.Item(0, 20).Value = lblsr_BLivre.Text
+                    GridRelatorioDados.Item(0, 21).Value = lblsr_ProfFluxo.Text
+                    GridRelatorioDados.Item(0, 22).Value = lblsr_ASuperficial.Text
+                    GridRelatorioDados.Item(0, 23).Value = lblsr_ARevestimento.Text
+                    GridRelatorioDados.Item(0, 24).Value = lblsr_VCorte.Text
 
 
-                    GridRelatorioDados.Item(1, 19).Value = txtsr_bordalivre.Text
-                    GridRelatorioDados.Item(1, 20).Value = lblsr_profF_resultados.Text
-                    GridRelatorioDados.Item(1, 21).Value = lblsr_ASup_resultados.Text
-                    GridRelatorioDados.Item(1, 22).Value = lblsr_ARev_resultados.Text
-                    GridRelatorioDados.Item(1, 23).Value = lblsr_Vcorte_resultados.Text
+                    GridRelatorioDados.Item(1, 20).Value = txtsr_bordalivre.Text
+                    GridRelatorioDados.Item(1, 21).Value = lblsr_profF_resultados.Text
+                    GridRelatorioDados.Item(1, 22).Value = lblsr_ASup_resultados.Text
+                    GridRelatorioDados.Item(1, 23).Value = lblsr_ARev_resultados.Text
+                    GridRelatorioDados.Item(1, 24).Value = lblsr_Vcorte_resultados.Text
 
                 Case 3, 4
                     For i = 0 To 1

@@ -7,6 +7,194 @@ Partial Friend Class frmcn_sr
 	Private Sub cmdExcel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdExcel.Click
 		exportarExcel()
 	End Sub
+
+#Region "Exportação de Dados para Excel"
+
+	''' <summary>
+	''' Asks before starting Excel. A No answer returns at once and leaves no workbook behind. A Yes
+	''' answer opens a new workbook, laid out as the report tab, that is left open for the user.
+	''' </summary>
+	Private Sub exportarExcel()
+
+		Dim msgbtx As DialogResult = MessageBox.Show("Deseja exportar o relatório para uma planilha do Excel?", "Aviso!", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
+
+		If msgbtx = Windows.Forms.DialogResult.Yes Then
+
+			Dim appxls As New Microsoft.Office.Interop.Excel.Application
+			appxls.Application.Visible = True
+
+			Dim wb As Microsoft.Office.Interop.Excel.Workbook 'Pasta de trabalho
+			Dim ws As Microsoft.Office.Interop.Excel.Worksheet 'Folha
+
+			wb = appxls.Workbooks.Add
+			ws = wb.Sheets(1)
+
+			ws.Cells(1, 1) = "     MiviLor - Sistema para Cálculos de Componentes Hidráulicos"
+			ws.Cells(2, 1) = "                                                          Regime Uniforme                                                   "
+			ws.Range(ws.Cells(3, 1), ws.Cells(3, 7)).Merge()
+			ws.Cells(4, 1) = "                                                       Dados de Entrada                                                    "
+			ws.Cells(11, 1) = "                                                             Resultados                                                       "
+
+			' Each input row merges columns 1 to 6 for the label text and puts the value in column
+			' 7. The trapezoidal section has five inputs, the others four; the rows left before the
+			' results title in row 11 are blank separators.
+			Select Case K
+				Case 1, 3, 4
+					ws.Cells(5, 1) = lblsr_variável1.Text
+					ws.Range(ws.Cells(5, 1), ws.Cells(5, 6)).Merge()
+					ws.Cells(5, 7) = txtsr_variável1.Text
+					ws.Cells(6, 1) = lblsr_variável2.Text
+					ws.Range(ws.Cells(6, 1), ws.Cells(6, 6)).Merge()
+					ws.Cells(6, 7) = txtsr_variável2.Text
+					ws.Cells(7, 1) = lblsr_variável3.Text
+					ws.Range(ws.Cells(7, 1), ws.Cells(7, 6)).Merge()
+					ws.Cells(7, 7) = txtsr_variável3.Text
+					ws.Cells(8, 1) = lblsr_variável4.Text
+					ws.Range(ws.Cells(8, 1), ws.Cells(8, 6)).Merge()
+					ws.Cells(8, 7) = txtsr_variável4.Text
+					ws.Range(ws.Cells(9, 1), ws.Cells(9, 7)).Merge()
+					ws.Range(ws.Cells(10, 1), ws.Cells(10, 7)).Merge()
+				Case 2
+					ws.Cells(5, 1) = lblsr_variável1.Text
+					ws.Range(ws.Cells(5, 1), ws.Cells(5, 6)).Merge()
+					ws.Cells(5, 7) = txtsr_variável1.Text
+					ws.Cells(6, 1) = lblsr_variável2.Text
+					ws.Range(ws.Cells(6, 1), ws.Cells(6, 6)).Merge()
+					ws.Cells(6, 7) = txtsr_variável2.Text
+					ws.Cells(7, 1) = lblsr_variável3.Text
+					ws.Range(ws.Cells(7, 1), ws.Cells(7, 6)).Merge()
+					ws.Cells(7, 7) = txtsr_variável3.Text
+					ws.Cells(8, 1) = lblsr_variável4.Text
+					ws.Range(ws.Cells(8, 1), ws.Cells(8, 6)).Merge()
+					ws.Cells(8, 7) = txtsr_variável4.Text
+					ws.Cells(9, 1) = lblsr_variável5.Text
+					ws.Range(ws.Cells(9, 1), ws.Cells(9, 6)).Merge()
+					ws.Cells(9, 7) = txtsr_variável5.Text
+					ws.Range(ws.Cells(10, 1), ws.Cells(10, 7)).Merge()
+			End Select
+
+			' Results start at row 12 with the same label and value split: eight for the rectangular
+			' section, nine for the triangular and circular ones and ten for the trapezoidal one.
+			Select Case K
+				Case 1
+					ws.Cells(12, 1) = lblsr_resultados1.Text
+					ws.Range(ws.Cells(12, 1), ws.Cells(12, 6)).Merge()
+					ws.Cells(12, 7) = lblsr_resultados11.Text
+					ws.Cells(13, 1) = lblsr_resultados2.Text
+					ws.Range(ws.Cells(13, 1), ws.Cells(13, 6)).Merge()
+					ws.Cells(13, 7) = lblsr_resultados22.Text
+					ws.Cells(14, 1) = lblsr_resultados3.Text
+					ws.Range(ws.Cells(14, 1), ws.Cells(14, 6)).Merge()
+					ws.Cells(14, 7) = lblsr_resultados33.Text
+					ws.Cells(15, 1) = lblsr_resultados4.Text
+					ws.Range(ws.Cells(15, 1), ws.Cells(15, 6)).Merge()
+					ws.Cells(15, 7) = lblsr_resultados44.Text
+					ws.Cells(16, 1) = lblsr_resultados5.Text
+					ws.Range(ws.Cells(16, 1), ws.Cells(16, 6)).Merge()
+					ws.Cells(16, 7) = lblsr_resultados55.Text
+					ws.Cells(17, 1) = lblsr_resultados6.Text
+					ws.Range(ws.Cells(17, 1), ws.Cells(17, 6)).Merge()
+					ws.Cells(17, 7) = lblsr_resultados66.Text
+					ws.Cells(18, 1) = lblsr_resultados7.Text
+					ws.Range(ws.Cells(18, 1), ws.Cells(18, 6)).Merge()
+					ws.Cells(18, 7) = lblsr_resultados77.Text
+					ws.Cells(19, 1) = lblsr_resultados8.Text
+					ws.Range(ws.Cells(19, 1), ws.Cells(19, 6)).Merge()
+					ws.Cells(19, 7) = lblsr_resultados88.Text
+				Case 2
+					ws.Cells(12, 1) = lblsr_resultados1.Text
+					ws.Range(ws.Cells(12, 1), ws.Cells(12, 6)).Merge()
+					ws.Cells(12, 7) = lblsr_resultados11.Text
+					ws.Cells(13, 1) = lblsr_resultados2.Text
+					ws.Range(ws.Cells(13, 1), ws.Cells(13, 6)).Merge()
+					ws.Cells(13, 7) = lblsr_resultados22.Text
+					ws.Cells(14, 1) = lblsr_resultados3.Text
+					ws.Range(ws.Cells(14, 1), ws.Cells(14, 6)).Merge()
+					ws.Cells(14, 7) = lblsr_resultados33.Text
+					ws.Cells(15, 1) = lblsr_resultados4.Text
+					ws.Range(ws.Cells(15, 1), ws.Cells(15, 6)).Merge()
+					ws.Cells(15, 7) = lblsr_resultados44.Text
+					ws.Cells(16, 1) = lblsr_resultados5.Text
+					ws.Range(ws.Cells(16, 1), ws.Cells(16, 6)).Merge()
+					ws.Cells(16, 7) = lblsr_resultados55.Text
+					ws.Cells(17, 1) = lblsr_resultados6.Text
+					ws.Range(ws.Cells(17, 1), ws.Cells(17, 6)).Merge()
+					ws.Cells(17, 7) = lblsr_resultados66.Text
+					ws.Cells(18, 1) = lblsr_resultados7.Text
+					ws.Range(ws.Cells(18, 1), ws.Cells(18, 6)).Merge()
+					ws.Cells(18, 7) = lblsr_resultados77.Text
+					ws.Cells(19, 1) = lblsr_resultados8.Text
+					ws.Range(ws.Cells(19, 1), ws.Cells(19, 6)).Merge()
+					ws.Cells(19, 7) = lblsr_resultados88.Text
+					ws.Cells(20, 1) = lblsr_resultados9.Text
+					ws.Range(ws.Cells(20, 1), ws.Cells(20, 6)).Merge()
+					ws.Cells(20, 7) = lblsr_resultados99.Text
+					ws.Cells(21, 1) = lblsr_resultadosx1.Text
+					ws.Range(ws.Cells(21, 1), ws.Cells(21, 6)).Merge()
+					ws.Cells(21, 7) = lblsr_resultadosx11.Text
+				Case 3, 4
+					ws.Cells(12, 1) = lblsr_resultados1.Text
+					ws.Range(ws.Cells(12, 1), ws.Cells(12, 6)).Merge()
+					ws.Cells(12, 7) = lblsr_resultados11.Text
+					ws.Cells(13, 1) = lblsr_resultados2.Text
+					ws.Range(ws.Cells(13, 1), ws.Cells(13, 6)).Merge()
+					ws.Cells(13, 7) = lblsr_resultados22.Text
+					ws.Cells(14, 1) = lblsr_resultados3.Text
+					ws.Range(ws.Cells(14, 1), ws.Cells(14, 6)).Merge()
+					ws.Cells(14, 7) = lblsr_resultados33.Text
+					ws.Cells(15, 1) = lblsr_resultados4.Text
+					ws.Range(ws.Cells(15, 1), ws.Cells(15, 6)).Merge()
+					ws.Cells(15, 7) = lblsr_resultados44.Text
+					ws.Cells(16, 1) = lblsr_resultados5.Text
+					ws.Range(ws.Cells(16, 1), ws.Cells(16, 6)).Merge()
+					ws.Cells(16, 7) = lblsr_resultados55.Text
+					ws.Cells(17, 1) = lblsr_resultados6.Text
+					ws.Range(ws.Cells(17, 1), ws.Cells(17, 6)).Merge()
+					ws.Cells(17, 7) = lblsr_resultados66.Text
+					ws.Cells(18, 1) = lblsr_resultados7.Text
+					ws.Range(ws.Cells(18, 1), ws.Cells(18, 6)).Merge()
+					ws.Cells(18, 7) = lblsr_resultados77.Text
+					ws.Cells(19, 1) = lblsr_resultados8.Text
+					ws.Range(ws.Cells(19, 1), ws.Cells(19, 6)).Merge()
+					ws.Cells(19, 7) = lblsr_resultados88.Text
+					ws.Cells(20, 1) = lblsr_resultados9.Text
+					ws.Range(ws.Cells(20, 1), ws.Cells(20, 6)).Merge()
+					ws.Cells(20, 7) = lblsr_resultados99.Text
+			End Select
+
+			' The design quantities follow only when they were calculated, as in the report tab.
+			If lblsr_profF_resultados.Text <> "" Then
+				ws.Range(ws.Cells(22, 1), ws.Cells(22, 7)).Merge()
+				ws.Cells(23, 1) = "                                                    Quantitativos de Projeto                                                "
+				ws.Cells(24, 1) = lblsr_BLivre.Text
+				ws.Range(ws.Cells(24, 1), ws.Cells(24, 6)).Merge()
+				ws.Cells(24, 7) = txtsr_bordalivre.Text
+				ws.Cells(25, 1) = lblsr_ProfFluxo.Text
+				ws.Range(ws.Cells(25, 1), ws.Cells(25, 6)).Merge()
+				ws.Cells(25, 7) = lblsr_profF_resultados.Text
+				ws.Cells(26, 1) = lblsr_ASuperficial.Text
+				ws.Range(ws.Cells(26, 1), ws.Cells(26, 6)).Merge()
+				ws.Cells(26, 7) = lblsr_ASup_resultados.Text
+				ws.Cells(27, 1) = lblsr_ARevestimento.Text
+				ws.Range(ws.Cells(27, 1), ws.Cells(27, 6)).Merge()
+				ws.Cells(27, 7) = lblsr_ARev_resultados.Text
+				ws.Cells(28, 1) = lblsr_VCorte.Text
+				ws.Range(ws.Cells(28, 1), ws.Cells(28, 6)).Merge()
+				ws.Cells(28, 7) = lblsr_Vcorte_resultados.Text
+			End If
+
+			' Clearing these references only drops the managed handles. The visible Excel instance
+			' stays open with the report.
+			ws = Nothing
+			wb = Nothing
+			appxls = Nothing
+		Else
+			Exit Sub
+		End If
+
+		Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
+	End Sub
+#End Region
 	
 	Private Sub txtsr_bordalivre_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtsr_bordalivre.KeyPress
 		'Aceita apenas números e a vírgula
