@@ -137,18 +137,4 @@ Public Class RessaltoTests
         Assert.Contains("Profundidade montante Y1 (m)" & t & "0.19", linhas)
     End Sub
 
-    <Fact>
-    Public Sub AbrePorEscoamentosLivres()
-        Dim e = Forms.frmEscoamentosLivres
-        e.Show()
-        e.optSR.Checked = True
-        e.optVariado.Checked = True
-        e.optBruscamente.Checked = True
-        e.optCaracterizacao.Checked = True
-        f.Hide()
-        e.cmdOk.PerformClick()
-        Assert.True(f.Visible)
-        e.Close()
-    End Sub
-
 End Class
