@@ -89,7 +89,7 @@ Module Redes
             Rt = Configuração_PV(frmRedesRamificadas.GridTrechos(5, Numno).Value)
             vt = Configuração_PV(frmRedesRamificadas.GridVazoes(4, Numno).Value)
             T = Configuração_PV(frmRedesRamificadas.tempag.Text)
-            A = (DT / 1000) ^ 2 / 4
+            A = 3.141592654 * (DT / 1000) ^ 2 / 4
             Dim v, RE, f As Double
             v = vt / 1000 / A
             ' These are Doubles, so a zero in tempag makes RE infinite instead of throwing. The
@@ -172,7 +172,7 @@ Module Redes
 
                     QM = CInt((V1 + VAj) / 2)
                     QMFmt = CStr(Format(QM, "###0.00"))
-                    frmRedesRamificadas.GridVazoes(3, q).Value = QMFmt
+                    frmRedesRamificadas.GridVazoes(4, q).Value = QMFmt
                     Dim QP, qj As Double
                     qj = frmRedesRamificadas.GridVazoes(2, q).Value
                     QP = qj + VAj
@@ -185,7 +185,7 @@ Module Redes
                 If rjust1 = rq Then
                     Dim Qmrt, Qma2, Qmat As Double
                     Qmrt = CDec(frmRedesRamificadas.GridVazoes(1, q).Value)
-                    If frmRedesRamificadas.GridVazoes(3, R).Value <> "" Then
+                    If CStr(frmRedesRamificadas.GridVazoes(3, R).Value) <> "" Then
                         qjali = frmRedesRamificadas.GridVazoes(3, R).Value
                     End If
                     Qma2 = qjali + Qmrt
@@ -275,9 +275,9 @@ Module Redes
         'E aqui paraproceder um teste simples.
         Dim EscPres As String
         Dim EscprCot As Double
-        EscPres = CStr(frmRedesRamificadas.GridPressao(3, 1).Value)
+        EscPres = CStr(frmRedesRamificadas.GridPressao(3, 0).Value)
 
-        ' Row 1 must have received a start head in the step above. Otherwise a message is shown
+        ' Row 0 must have received a start head in the step above. Otherwise a message is shown
         ' and the form closes.
         If EscPres = "" Then
             MsgBox("Entre com valores apropriados para as cotas.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
@@ -286,11 +286,11 @@ Module Redes
         Else
             Dim PSmar, Hfa, Xlast, Pexit As Double
 
-            PSmar = frmRedesRamificadas.GridPressao(3, 1).Value
-            Hfa = frmRedesRamificadas.GridPressao(7, 1).Value
+            PSmar = frmRedesRamificadas.GridPressao(3, 0).Value
+            Hfa = frmRedesRamificadas.GridPressao(7, 0).Value
             Xlast = CDec(PSmar - Hfa)
             Xlast = CStr(Format(Xlast, "###0.00"))
-            frmRedesRamificadas.GridPressao(4, 1).Value = Xlast
+            frmRedesRamificadas.GridPressao(4, 0).Value = Xlast
 
             ' One pass in row order. Each section takes its start head from the end head of the
             ' section that ends at its start node, then subtracts its own loss. This works only
@@ -353,12 +353,12 @@ Module Redes
             If 0 <= Qjmm And Qjmm < 0.2 Then
                 d = 20
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                ' A positive value already in column 4 is kept. Only an empty or non-positive
-                ' value is replaced by the table diameter.
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                ' A positive diameter already in GridTrechos column 4 is kept. Only an empty or
+                ' non-positive value is replaced by the table diameter.
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -366,10 +366,10 @@ Module Redes
             If 0.2 <= Qjmm And Qjmm < 0.3 Then
                 d = 25
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -377,10 +377,10 @@ Module Redes
             If 0.3 <= Qjmm And Qjmm < 1.3 Then
                 d = 50
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -388,10 +388,10 @@ Module Redes
             If 1.3 <= Qjmm And Qjmm < 2 Then
                 d = 60
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -399,10 +399,10 @@ Module Redes
             If 2 <= Qjmm And Qjmm < 3.6 Then
                 d = 80
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -410,10 +410,10 @@ Module Redes
             If 3.6 <= Qjmm And Qjmm < 5.9 Then
                 d = 100
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -421,10 +421,10 @@ Module Redes
             If 5.9 <= Qjmm And Qjmm < 14.6 Then
                 d = 150
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -432,10 +432,10 @@ Module Redes
             If 14.6 <= Qjmm And Qjmm < 28.3 Then
                 d = 200
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -443,10 +443,10 @@ Module Redes
             If 28.3 <= Qjmm And Qjmm < 47.9 Then
                 d = 250
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -454,10 +454,10 @@ Module Redes
             If 47.9 <= Qjmm And Qjmm < 74.2 Then
                 d = 300
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -465,10 +465,10 @@ Module Redes
             If 74.2 <= Qjmm And Qjmm < 108.2 Then
                 d = 350
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -476,10 +476,10 @@ Module Redes
             If 108.2 <= Qjmm And Qjmm < 150.8 Then
                 d = 400
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -487,10 +487,10 @@ Module Redes
             If 150.8 <= Qjmm And Qjmm < 202.8 Then
                 d = 450
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -498,10 +498,10 @@ Module Redes
             If 202.8 <= Qjmm And Qjmm < 265.1 Then
                 d = 500
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -509,10 +509,10 @@ Module Redes
             If 265.1 <= Qjmm And Qjmm < 424.1 Then
                 d = 600
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -520,10 +520,10 @@ Module Redes
             If 424.1 <= Qjmm And Qjmm < 635 Then
                 d = 700
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -531,10 +531,10 @@ Module Redes
             If 635 <= Qjmm And Qjmm < 904.8 Then
                 d = 800
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -542,10 +542,10 @@ Module Redes
             If 904.8 <= Qjmm And Qjmm < 1240.5 Then
                 d = 900
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -553,10 +553,10 @@ Module Redes
             If 1240.5 <= Qjmm And Qjmm < 1649.3 Then
                 d = 1000
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -564,10 +564,10 @@ Module Redes
             If 1649.3 <= Qjmm And Qjmm < 2714.3 Then
                 d = 1200
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -575,10 +575,10 @@ Module Redes
             If 2714.3 <= Qjmm And Qjmm < 4156.3 Then
                 d = 1400
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -586,10 +586,10 @@ Module Redes
             If 4156.3 <= Qjmm And Qjmm < 5036.4 Then
                 d = 1500
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -597,10 +597,10 @@ Module Redes
             If 5036.4 <= Qjmm And Qjmm < 6031.9 Then
                 d = 1600
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -608,10 +608,10 @@ Module Redes
             If 6031.9 <= Qjmm And Qjmm < 8397.5 Then
                 d = 1800
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -619,10 +619,10 @@ Module Redes
             If 8397.5 <= Qjmm And Qjmm < 11309.7 Then
                 d = 2000
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -630,10 +630,10 @@ Module Redes
             If Qjmm > 11309.7 Then
                 d = 2000
                 frmRedesRamificadas.GridDRecomendado(1, m).Value = d
-                If frmRedesRamificadas.GridVazoes(4, m).Value > 0 Then
+                If frmRedesRamificadas.GridTrechos(4, m).Value > 0 Then
                     GoTo sairfora
                 Else
-                    frmRedesRamificadas.GridVazoes(4, m).Value = d
+                    frmRedesRamificadas.GridTrechos(4, m).Value = d
                 End If
             Else
             End If
@@ -644,8 +644,8 @@ sairfora:
     Public Sub ClassUmax()
         Dim Dg As Integer
         Dim Umax As Double
-        For j = 1 To numt
-            Dg = frmRedesRamificadas.GridVazoes(4, j).Value
+        For j = 0 To numt - 1
+            Dg = frmRedesRamificadas.GridTrechos(4, j).Value
             ' The limit grows with diameter. Example: 100 mm gives 0.6 + 0.15 = 0.75 m/s.
             Umax = 0.6 + (1.5 * (Dg / 1000))
             Dim v As Double
@@ -663,8 +663,8 @@ sairfora:
         Dim QL, Dg As Double
         numt = CInt(frmRedesRamificadas.Textrecho.Text)
         frmRedesRamificadas.SSTab1.SelectedIndex = 1
-        For H = 1 To numt
-            Dg = frmRedesRamificadas.GridVazoes(4, H).Value
+        For H = 0 To numt - 1
+            Dg = frmRedesRamificadas.GridTrechos(4, H).Value
             QL = frmRedesRamificadas.GridVazoes(1, H).Value
             Dim vel As Double
             ' v = 4Q/(πD²), with Q in m³/s and D in m. Example: 5 L/s in a 100 mm pipe gives 0.64

@@ -104,10 +104,9 @@ Partial Friend Class frmRedesRamificadas
         Return 0
     End Function
     ''' <summary>
-    ''' Activated runs every time the form regains focus, not only on first display, so these steps
-    ''' repeat then.
+    ''' One-time setup, run when the form loads.
     ''' </summary>
-    Private Sub frmRedes_Ramificadas_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+    Private Sub frmRedes_Ramificadas_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Load
         Dim i As Object
         For i = 1 To 100 Step 1
             tempa.Items.Add(i)
@@ -117,7 +116,7 @@ Partial Friend Class frmRedesRamificadas
         Comnumtrecho.Enabled = False
     End Sub
 
-    Public Sub mnua_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Public Sub mnua_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Comab.Click
         Call Abrir()
     End Sub
     Private Sub mnucan_Click()
@@ -132,7 +131,7 @@ Partial Friend Class frmRedesRamificadas
         End Select
     End Sub
 
-    Public Sub mnuduvidas_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Public Sub mnuduvidas_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles comajuda.Click
     End Sub
 
     Public Sub mnuimp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
@@ -194,17 +193,17 @@ Partial Friend Class frmRedesRamificadas
         Close()
     End Sub
 
-    Private Sub No1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub No1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles No1.SelectedIndexChanged
         ' The label shows the segment being defined as No2 - No1. The same text is built when
         ' either combo changes.
         Label15.Text = No2.Text & " - " & No1.Text
     End Sub
 
-    Private Sub No2_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub No2_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles No2.SelectedIndexChanged
         Label15.Text = No2.Text & " - " & No1.Text
     End Sub
 
-    Private Sub No2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub No2_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles No2.KeyPress
 
         ' Enter (13) creates the segment. Focus then moves to Trecho after any key, not only
         ' Enter.
@@ -230,7 +229,7 @@ Partial Friend Class frmRedesRamificadas
         Comnumno.Enabled = True
     End Sub
 
-    Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
         Dim KeyAscii As Short = CShort(Asc(eventArgs.KeyChar))
         ' Enter applies the node count, the same as clicking Comnumno.
         If KeyAscii = 13 Then
@@ -254,7 +253,7 @@ Partial Friend Class frmRedesRamificadas
     ''' Non-numeric input, including an empty box, clears the field and returns focus to it. Cancel
     ''' is passed back unchanged, so focus is not held by the event itself.
     ''' </summary>
-    Private Sub Text1_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+    Private Sub Text1_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Text1.Validating
         Dim Cancel As Boolean = eventArgs.Cancel
         Select Case IsNumeric(Text1.Text)
             Case False
@@ -274,7 +273,7 @@ Partial Friend Class frmRedesRamificadas
     ''' <summary>
     ''' Same numeric rule as Text1_Validating.
     ''' </summary>
-    Private Sub Textc_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+    Private Sub Textc_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Textc.Validating
         Dim Cancel As Boolean = eventArgs.Cancel
         Select Case IsNumeric(Textc.Text)
             Case False
@@ -292,7 +291,7 @@ Partial Friend Class frmRedesRamificadas
     ''' <summary>
     ''' Same numeric rule as Text1_Validating.
     ''' </summary>
-    Private Sub Textcomtre_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+    Private Sub Textcomtre_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Textcomtre.Validating
         Dim Cancel As Boolean = eventArgs.Cancel
         Select Case IsNumeric(Textcomtre.Text)
             Case False
@@ -311,7 +310,7 @@ Partial Friend Class frmRedesRamificadas
     ''' <summary>
     ''' Same numeric rule as Text1_Validating.
     ''' </summary>
-    Private Sub Textcon_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+    Private Sub Textcon_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Textcon.Validating
         Dim Cancel As Boolean = eventArgs.Cancel
         Select Case IsNumeric(Textcon.Text)
             Case False
@@ -330,7 +329,7 @@ Partial Friend Class frmRedesRamificadas
     ''' <summary>
     ''' Same numeric rule as Text1_Validating.
     ''' </summary>
-    Private Sub Textdia_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+    Private Sub Textdia_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles textdia.Validating
         Dim Cancel As Boolean = eventArgs.Cancel
         Select Case IsNumeric(textdia.Text)
             Case False
@@ -349,7 +348,7 @@ Partial Friend Class frmRedesRamificadas
     ''' <summary>
     ''' Same numeric rule as Text1_Validating.
     ''' </summary>
-    Private Sub Texte_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+    Private Sub Texte_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Texte.Validating
         Dim Cancel As Boolean = eventArgs.Cancel
         Select Case IsNumeric(Texte.Text)
             Case False
@@ -367,7 +366,7 @@ Partial Friend Class frmRedesRamificadas
     ''' <summary>
     ''' Same numeric rule as Text1_Validating.
     ''' </summary>
-    Private Sub Textqm_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+    Private Sub Textqm_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Textqm.Validating
         Dim Cancel As Boolean = eventArgs.Cancel
         Select Case IsNumeric(Textqm.Text)
             Case False
@@ -382,7 +381,7 @@ Partial Friend Class frmRedesRamificadas
 
     End Sub
 
-    Private Sub Textrecho_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Textrecho_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Textrecho.KeyPress
         Dim KeyAscii As Short = CShort(Asc(eventArgs.KeyChar))
         ' Enter applies the segment count, the same as clicking Comnumtrecho.
         If KeyAscii = 13 Then
@@ -397,7 +396,7 @@ Partial Friend Class frmRedesRamificadas
     ''' <summary>
     ''' Same numeric rule as Text1_Validating, applied to the segment count.
     ''' </summary>
-    Private Sub Textrecho_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs)
+    Private Sub Textrecho_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Textrecho.Validating
         Dim Cancel As Boolean = eventArgs.Cancel
         Select Case IsNumeric(Textrecho.Text)
             Case False

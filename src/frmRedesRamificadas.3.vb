@@ -149,7 +149,7 @@ Partial Friend Class frmRedesRamificadas
         End If
     End Sub
 
-    Private Sub Comcriatrecho_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Comcriatrecho_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comcriatrecho.Click
         Dim row1, col2 As Short
         Dim rownumb = Nothing, i As Short
         Dim noentra, norec As Object
@@ -245,7 +245,7 @@ Partial Friend Class frmRedesRamificadas
 
     End Sub
 
-    Private Sub Trecho_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Trecho_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Trecho.SelectedIndexChanged
         Dim numtre As Integer
 
         numtre = Trecho.SelectedIndex
@@ -256,7 +256,7 @@ Partial Friend Class frmRedesRamificadas
 
     End Sub
 
-    Private Sub tempa_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tempa_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tempa.SelectedIndexChanged
         Dim temperatur As Single
         Dim coinvisco As Single
 
@@ -268,7 +268,7 @@ Partial Friend Class frmRedesRamificadas
 
     End Sub
 
-    Private Sub Comcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Comcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comcon.Click
 
         Dim norec As String
 
@@ -292,9 +292,16 @@ Partial Friend Class frmRedesRamificadas
             Exit Sub
         End If
 
+        ' The consumption is the end flow (GridVazoes column 3) of the section that ends at the node.
+        For i As Integer = 0 To GridTrechos.Rows.Count - 1
+            If GridTrechos(2, i).Value = No3.Text Then
+                GridVazoes(3, i).Value = Textcon.Text
+            End If
+        Next i
+
     End Sub
 
-    Private Sub Command1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Command1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
         Dim col3, row2 As Short, j As Object
         Dim coef_rug As Double
         Dim ano_nono, cota As Object

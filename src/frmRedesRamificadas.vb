@@ -9,7 +9,7 @@ Partial Friend Class frmRedesRamificadas
 	Public WithEvents Trecho As System.Windows.Forms.ComboBox
 	Public WithEvents SSTab1 As System.Windows.Forms.TabControl
 	
-	Private Sub Comcal_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Comcal_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Comcal.Click
 		Dim i, k As Object
 		Dim j As Object
 		Dim a As Object
@@ -44,7 +44,7 @@ Partial Friend Class frmRedesRamificadas
 
 		C1 = vbNullString
 
-		B = vbNullString
+		B = 0
 
 		' nrecho stays text. With Option Strict Off, "nrecho - 1" converts it at run time, and
 		' non-numeric text throws.
@@ -88,7 +88,7 @@ Partial Friend Class frmRedesRamificadas
 			Exit Sub
 		End If
 
-		For a = 0 To GridTrechos.Rows.Count
+		For a = 0 To GridTrechos.Rows.Count - 1
 			If GridTrechos.Item(3, a).Value = "" Then
 				MsgBox("Entre com o comprimento dos trechos.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
 				Exit Sub
@@ -120,19 +120,19 @@ Partial Friend Class frmRedesRamificadas
 			For l1 = 0 To nrecho - 1
 				v18 = GridTrechos.Item(2, l1).Value 'NÓ FINAL
 				If v29 = v18 Then Exit For
-				If l1 = CShort(nrecho) And (v29 <> v18) Then
+				If l1 = nrecho - 1 And (v29 <> v18) Then
 					C1 = v29 ' automáticamente, o nó inicial deverá ser menor ou igual ao main
 					GoTo 51
 				End If
 			Next l1
 		Next l
 
-51: For j1 = 1 To nrecho
+51: For j1 = 0 To nrecho - 1
 			v17 = GridTrechos.Item(1, j1).Value 'NÓ INICIAL
-			For j2 = 1 To nrecho
+			For j2 = 0 To nrecho - 1
 				v3 = GridTrechos.Item(2, j2).Value 'NÓ FINAL
 				If v17 = v3 Then GoTo 75
-				If j2 = CShort(nrecho) And (v17 <> v3) Then
+				If j2 = nrecho - 1 And (v17 <> v3) Then
 					B2 = v17
 					Exit For
 				End If
@@ -147,7 +147,7 @@ Partial Friend Class frmRedesRamificadas
 
 		' AbortRetryIgnore (2) plus OkCancel (1) gives style 3, the Yes/No/Cancel buttons, with
 		' Critical (16) on top for a total of 19. Cancel jumps to label 50 and ends without the
-		' notice. Yes and No both fall through to it.
+		' notice. Yes and No both fall through to it and to the calculation.
 		Msg = MsgBox("É estritamente aconselhável salvar os dados de entrada antes de rodar o programa!", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "Aviso de entrada de dados!")
 		o1b = Msg
 		If o1b = vbYes Then
@@ -159,6 +159,16 @@ Partial Friend Class frmRedesRamificadas
 		End If
 
 		MessageBox.Show("O salvamento de dados de entrada está em desenvolvimento. Desculpe pelo transtorno.", "MiviLor", MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+		Call CalQji()
+		Call Confere()
+		Call Caldia()
+		If Option1.Checked = True Then Call Calhf1()
+		If Option2.Checked = True Then Call Calhf2()
+		Call CalUmax()
+		Call ClassUmax()
+		Call Pressao()
+		Call ClassPres()
 
 50:
 	End Sub
@@ -228,9 +238,9 @@ Partial Friend Class frmRedesRamificadas
 			MsgBox("Selecione um trecho para entrada de vazão em marcha específica.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
 		End If
 		
-		' The combo text is used directly as the grid row index. With nothing selected, the text
-		' is set to 1 and the value is still written.
-		GridVazaoMarcha.Item(1, CInt(Combotre.Text)).Value = Textqm.Text
+		' Section n is in grid row n - 1. With nothing selected, the text is set to 1 and the
+		' value is still written.
+		GridVazaoMarcha.Item(1, CInt(Combotre.Text) - 1).Value = Textqm.Text
 		
 	End Sub
 	
@@ -275,7 +285,7 @@ Partial Friend Class frmRedesRamificadas
 		' Column 0 must hold a segment id for every row before one flow value can be spread across
 		' them.
 		For n1 = 0 To nrecho - 1
-			If GridVazaoMarcha.Item(0, n1).Value = "" Then
+			If CStr(GridVazaoMarcha.Item(0, n1).Value) = "" Then
 				MsgBox("Crie os trechos primeiramente.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
 				Trecho.Focus()
 				Exit Sub
@@ -283,7 +293,7 @@ Partial Friend Class frmRedesRamificadas
 		Next n1
 
 
-		For n8 = 1 To nrecho
+		For n8 = 0 To nrecho - 1
 			GridVazaoMarcha.Item(1, n8).Value = Textqm.Text
 		Next n8
 	End Sub
@@ -307,9 +317,9 @@ Partial Friend Class frmRedesRamificadas
 		Dim k As Object
 		Dim cod As String
 		
-		' The styles add up to 3 + 32 = 35, Yes/No/Cancel with a question icon. No and Cancel
-		' return before the open dialog. Yes requires both counts to be filled before SalvarComo
-		' runs.
+		' The styles add up to 3 + 32 = 35, Yes/No/Cancel with a question icon. Cancel returns
+		' before the open dialog and No opens without saving. Yes requires both counts to be
+		' filled before SalvarComo runs.
 		cod = MsgBox("Deseja salvar este arquivo?", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Confirmação de substituição de dados!")
 		Select Case cod
 			Case vbYes
@@ -323,7 +333,6 @@ Partial Friend Class frmRedesRamificadas
 				End If
 				Me.SalvarComo()
 			Case vbNo
-				Return 0
 			Case vbCancel
 				Return 0
 			Case Else

@@ -16,7 +16,9 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             Return Y / TwipsPerPixel
         End Function
 
+        ''' <summary>As in Visual Basic 6, a numeric string is formatted as the number it holds.</summary>
         Public Function Format(ByVal Expression As Object, Optional ByVal Style As String = "") As String
+            If TypeOf Expression Is String AndAlso IsNumeric(Expression) Then Expression = CDbl(Expression)
             Return Strings.Format(Expression, Style)
         End Function
 
