@@ -42,12 +42,4 @@ Module Quedas
         Return 1.66 * D ^ 0.27 * H
     End Function
 
-    Function Compr_ressalto_degrau(ByVal Var_Quedas1, ByVal Var_Quedas2) As Single
-        Dim y1 As Single = CSng(Var_Quedas1)
-        Dim y2 As Single = CSng(Var_Quedas2)
-
-        'Comprimento do ressalto, como em Ressalto_hidraulico.Comprimento_do_ressalto
-        Return 6.9 * (y2 - y1)
-    End Function
-
 End Module

@@ -9,8 +9,9 @@ Partial Public Class frmCanaisTrechosDistintos
     ''' <summary>
     ''' Fills the three report grids from the values already shown on the form's labels and text
     ''' boxes. GridRelatorioDados gets the input data, GridRelatorioTrechos gets one row per
-    ''' section and then the per-section results, and GridRelatorioResult gets the final results. Nothing is computed here. Every value is copied as text from a control, so the
-    ''' report only reflects what the form's labels hold when this runs.
+    ''' section and then the per-section results, and GridRelatorioResult gets the final results.
+    ''' Nothing is computed here. Every value is copied as text from a control, so the report only
+    ''' reflects what the form's labels hold when this runs.
     ''' </summary>
     Sub relatorioTrechosDistintos()
 

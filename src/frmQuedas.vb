@@ -257,7 +257,7 @@ Friend Class frmQuedas
         Yq_degrau = Prof_conjugada_queda(N_degrau, H_degrau)
 
         ' This needs Y2_degrau and Yq_degrau from the steps above.
-        Lr_degrau = Compr_ressalto_degrau(Y2_degrau, Yq_degrau)
+        Lr_degrau = Comprimento_do_ressalto(Y2_degrau, Yq_degrau)
 
 
         Dim A_degrau As Single
