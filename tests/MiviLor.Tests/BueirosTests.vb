@@ -168,16 +168,10 @@ Public Class BueirosTests
         Assert.Equal({"BSCC 2 x 1.5", "Conduto Forçado", "0.01", "1.01", "0.3333"}, Respostas(f).Take(5))
         Confirmar(f)
         f.cmdRelatorio1_bueiro.PerformClick()
-        Dim saida As New IO.StringWriter, antes = Console.Out
-        Console.SetOut(saida)
-        Try
-            Responder(Sub() f.cmdExcel.PerformClick(), DialogResult.Yes)
-        Finally
-            Console.SetOut(antes)
-        End Try
+        Dim saida = Exportar(f.cmdExcel)
         Dim tab6 = New String(ControlChars.Tab, 6)
-        Assert.Contains("Altura do bueiro (m)" & tab6 & "1.5", saida.ToString())
-        Assert.Contains("Perda de carga (m)" & tab6 & "0.01", saida.ToString())
+        Assert.Contains("Altura do bueiro (m)" & tab6 & "1.5", saida)
+        Assert.Contains("Perda de carga (m)" & tab6 & "0.01", saida)
     End Sub
 
     <Fact>

@@ -29,14 +29,7 @@ Public Class EnrocamentoCurvasTests
         Assert.Equal(2, f.SSTabCanaisEnrocamento.SelectedIndex)
         Assert.Equal({"10", "0.3", "0.544", "0.6"}, {f.GridRelatorioDados(1, 1).Value, f.GridRelatorioDados(1, 9).Value,
                                                       f.GridRelatorioDados(1, 21).Value, f.GridRelatorioDados(1, 24).Value})
-        Dim saida As New IO.StringWriter, antes = Console.Out
-        Console.SetOut(saida)
-        Try
-            Responder(Sub() f.cmdExportarExcel.PerformClick(), DialogResult.Yes)
-        Finally
-            Console.SetOut(antes)
-        End Try
-        Assert.Matches("Profundidade Normal - y \(m\)\t+0.544\n", saida.ToString())
+        Assert.Matches("Profundidade Normal - y \(m\)\t+0.544\n", Exportar(f.cmdExportarExcel))
         f.Close()
     End Sub
 

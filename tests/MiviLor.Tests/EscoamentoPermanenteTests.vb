@@ -153,17 +153,8 @@ Public Class EscoamentoPermanenteTests
         Calcular(f, f.optcs_vpcu, "0.01", "0.1", "100")
         IrAosResultados(f)
         f.cmdcs_relatório.PerformClick()
-        Dim saida As New IO.StringWriter, antes = Console.Out
-        Console.SetOut(saida)
-        Try
-            Responder(Sub() f.Button1.PerformClick(), DialogResult.No)
-            Assert.Equal("", saida.ToString())
-            Dim vistas = Responder(Sub() f.Button1.PerformClick(), DialogResult.Yes)
-            Assert.Equal({"Aviso!: Deseja exportar o relatório para uma planilha do Excel?"}, vistas)
-        Finally
-            Console.SetOut(antes)
-        End Try
-        Dim linhas = saida.ToString().Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        Assert.Equal("", Exportar(f.Button1, DialogResult.No))
+        Dim linhas = Exportar(f.Button1).Split({vbCrLf, vbLf}, StringSplitOptions.None)
         Assert.Contains("Coeficiente C" & New String(vbTab, 6) & "100", linhas)
         Assert.Contains("Velocidade (m/s)" & New String(vbTab, 6) & "1.273239", linhas)
         Assert.Contains("Perda de Carga Unitária (m/m)" & New String(vbTab, 6) & "0.03140086", linhas)

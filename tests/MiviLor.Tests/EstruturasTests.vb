@@ -11,19 +11,6 @@ Public Class EstruturasTests
         Assert.True(ok.Enabled)
     End Sub
 
-    ''' <summary>What a visible Excel prints after the export is answered Yes.</summary>
-    Private Shared Function Exportar(ByVal botao As Button) As String
-        Dim antes = Console.Out
-        Dim saida As New IO.StringWriter
-        Console.SetOut(saida)
-        Try
-            Assert.Equal({"Aviso!: Deseja exportar o relatório para uma planilha do Excel?"}, Responder(Sub() botao.PerformClick(), DialogResult.Yes))
-        Finally
-            Console.SetOut(antes)
-        End Try
-        Return saida.ToString()
-    End Function
-
     ' ---------------------------------------------------------------- Bacias de dissipação
 
     <Fact>

@@ -38,6 +38,21 @@ Public Module Mensagens
         Return vistas
     End Function
 
+    ''' <summary>
+    ''' Presses an export button, checks the program's question, answers it and returns what the
+    ''' visible Excel stand-in printed (nothing when the answer is No).
+    ''' </summary>
+    Public Function Exportar(ByVal botao As Button, Optional ByVal resposta As DialogResult = DialogResult.Yes) As String
+        Dim saida As New IO.StringWriter, antes = Console.Out
+        Console.SetOut(saida)
+        Try
+            Assert.Equal({"Aviso!: Deseja exportar o relatório para uma planilha do Excel?"}, Responder(Sub() botao.PerformClick(), resposta))
+        Finally
+            Console.SetOut(antes)
+        End Try
+        Return saida.ToString()
+    End Function
+
     ''' <summary>Lets timers tick for a short, bounded time.</summary>
     Public Sub Bombear(Optional ByVal ms As Integer = 100)
         Dim fim = DateTime.Now.AddMilliseconds(ms)

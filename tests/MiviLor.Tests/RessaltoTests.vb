@@ -123,14 +123,7 @@ Public Class RessaltoTests
         Bombear(3000)
         f.cmdOk.PerformClick()
         f.cmdRelatorio1_ressalto.PerformClick()
-        Dim saida As New IO.StringWriter, antes = Console.Out
-        Console.SetOut(saida)
-        Try
-            Assert.Equal({"Aviso!: Deseja exportar o relatório para uma planilha do Excel?"}, Responder(Sub() f.cmdExcel.PerformClick(), DialogResult.Yes))
-        Finally
-            Console.SetOut(antes)
-        End Try
-        Dim linhas = saida.ToString().Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        Dim linhas = Exportar(f.cmdExcel).Split({vbCrLf, vbLf}, StringSplitOptions.None)
         Dim t = New String(CChar(vbTab), 6)
         Assert.Contains("Inclinação lateral (h/v) " & t & "1", linhas)
         Assert.Contains("Profundidade jusante Y2" & t & "1.2", linhas)

@@ -27,15 +27,8 @@ Public Class SecoesRegularesTests
     End Function
 
     ''' <summary>Answers Yes to the export question and returns the lines the visible Excel prints.</summary>
-    Private Shared Function Exportar(ByVal botao As Button) As String()
-        Dim saida As New IO.StringWriter, antes = Console.Out
-        Console.SetOut(saida)
-        Try
-            Assert.Equal({"Aviso!: Deseja exportar o relatório para uma planilha do Excel?"}, Responder(Sub() botao.PerformClick(), DialogResult.Yes))
-        Finally
-            Console.SetOut(antes)
-        End Try
-        Return saida.ToString().Split({vbLf}, StringSplitOptions.None).Select(Function(l) l.Trim()).ToArray()
+    Private Shared Function LinhasExportadas(ByVal botao As Button) As String()
+        Return Exportar(botao).Split({vbLf}, StringSplitOptions.None).Select(Function(l) l.Trim()).ToArray()
     End Function
 
     <Fact>
@@ -108,7 +101,7 @@ Public Class SecoesRegularesTests
         Bombear(2300)
         f.cmdOk.PerformClick()
         f.cmdsr_Relatório1.PerformClick()
-        Dim linhas = Exportar(f.cmdExcel)
+        Dim linhas = LinhasExportadas(f.cmdExcel)
         Assert.Contains("Regime Uniforme", linhas)
         Assert.Contains("Largura (m)" & StrDup(6, vbTab) & "2", linhas)
         ' A = 2, Rh = 0.5: Q = 2·0.5^⅔·√0.001/0.013 = 3.0648.
@@ -132,7 +125,7 @@ Public Class SecoesRegularesTests
         Bombear(2300)
         f.cmdOk.PerformClick()
         f.cmdcr_relatório.PerformClick()
-        Assert.Contains("Profundidade do fluxo  (m)" & StrDup(6, vbTab) & "0.5029", Exportar(f.cmdExcel))
+        Assert.Contains("Profundidade do fluxo  (m)" & StrDup(6, vbTab) & "0.5029", LinhasExportadas(f.cmdExcel))
     End Sub
 
     <Fact>
@@ -167,7 +160,7 @@ Public Class SecoesRegularesTests
         Assert.Equal("Intervalo de Cálculo - ∆Y (m)|0.1", Linha(f.GridRelatorioDados, 6))
         Assert.Equal(5, f.GridRelatorioPontos.Rows.Count)
         f.SSTabgv.SelectedIndex = 3
-        Dim linhas = Exportar(f.cmdExcel)
+        Dim linhas = LinhasExportadas(f.cmdExcel)
         Assert.Contains("Regime Gradualmente Variado", linhas)
         Assert.Contains("1592.496" & vbTab & vbTab & "1.2" & vbTab & vbTab & "0.833" & vbTab & vbTab & "0.243", linhas)
         f.Close()
