@@ -36,131 +36,31 @@ Partial Friend Class frmcn_sr
 			ws.Cells(11, 1) = "                                                             Resultados                                                       "
 
 			' Each input row merges columns 1 to 6 for the label text and puts the value in column
-			' 7. The trapezoidal section has five inputs, the others four; the rows left before the
-			' results title in row 11 are blank separators.
-			Select Case K
-				Case 1, 3, 4
-					ws.Cells(5, 1) = lblsr_variável1.Text
-					ws.Range(ws.Cells(5, 1), ws.Cells(5, 6)).Merge()
-					ws.Cells(5, 7) = txtsr_variável1.Text
-					ws.Cells(6, 1) = lblsr_variável2.Text
-					ws.Range(ws.Cells(6, 1), ws.Cells(6, 6)).Merge()
-					ws.Cells(6, 7) = txtsr_variável2.Text
-					ws.Cells(7, 1) = lblsr_variável3.Text
-					ws.Range(ws.Cells(7, 1), ws.Cells(7, 6)).Merge()
-					ws.Cells(7, 7) = txtsr_variável3.Text
-					ws.Cells(8, 1) = lblsr_variável4.Text
-					ws.Range(ws.Cells(8, 1), ws.Cells(8, 6)).Merge()
-					ws.Cells(8, 7) = txtsr_variável4.Text
-					ws.Range(ws.Cells(9, 1), ws.Cells(9, 7)).Merge()
-					ws.Range(ws.Cells(10, 1), ws.Cells(10, 7)).Merge()
-				Case 2
-					ws.Cells(5, 1) = lblsr_variável1.Text
-					ws.Range(ws.Cells(5, 1), ws.Cells(5, 6)).Merge()
-					ws.Cells(5, 7) = txtsr_variável1.Text
-					ws.Cells(6, 1) = lblsr_variável2.Text
-					ws.Range(ws.Cells(6, 1), ws.Cells(6, 6)).Merge()
-					ws.Cells(6, 7) = txtsr_variável2.Text
-					ws.Cells(7, 1) = lblsr_variável3.Text
-					ws.Range(ws.Cells(7, 1), ws.Cells(7, 6)).Merge()
-					ws.Cells(7, 7) = txtsr_variável3.Text
-					ws.Cells(8, 1) = lblsr_variável4.Text
-					ws.Range(ws.Cells(8, 1), ws.Cells(8, 6)).Merge()
-					ws.Cells(8, 7) = txtsr_variável4.Text
-					ws.Cells(9, 1) = lblsr_variável5.Text
-					ws.Range(ws.Cells(9, 1), ws.Cells(9, 6)).Merge()
-					ws.Cells(9, 7) = txtsr_variável5.Text
-					ws.Range(ws.Cells(10, 1), ws.Cells(10, 7)).Merge()
-			End Select
+			' 7. The trapezoidal section (K = 2) has five inputs, the others four; the rows left before
+			' the results title in row 11 are blank separators. Results start at row 12 the same way:
+			' eight for the rectangular section, nine for the triangular and circular ones and ten for
+			' the trapezoidal one.
+			If K >= 1 And K <= 4 Then
+				Dim linha As Integer
+				Dim rotulos() As Control = {lblsr_variável1, lblsr_variável2, lblsr_variável3, lblsr_variável4, lblsr_variável5}
+				Dim valores() As Control = {txtsr_variável1, txtsr_variável2, txtsr_variável3, txtsr_variável4, txtsr_variável5}
+				For linha = 5 To If(K = 2, 9, 8)
+					ws.Cells(linha, 1) = rotulos(linha - 5).Text
+					ws.Range(ws.Cells(linha, 1), ws.Cells(linha, 6)).Merge()
+					ws.Cells(linha, 7) = valores(linha - 5).Text
+				Next
+				For linha = linha To 10
+					ws.Range(ws.Cells(linha, 1), ws.Cells(linha, 7)).Merge()
+				Next
 
-			' Results start at row 12 with the same label and value split: eight for the rectangular
-			' section, nine for the triangular and circular ones and ten for the trapezoidal one.
-			Select Case K
-				Case 1
-					ws.Cells(12, 1) = lblsr_resultados1.Text
-					ws.Range(ws.Cells(12, 1), ws.Cells(12, 6)).Merge()
-					ws.Cells(12, 7) = lblsr_resultados11.Text
-					ws.Cells(13, 1) = lblsr_resultados2.Text
-					ws.Range(ws.Cells(13, 1), ws.Cells(13, 6)).Merge()
-					ws.Cells(13, 7) = lblsr_resultados22.Text
-					ws.Cells(14, 1) = lblsr_resultados3.Text
-					ws.Range(ws.Cells(14, 1), ws.Cells(14, 6)).Merge()
-					ws.Cells(14, 7) = lblsr_resultados33.Text
-					ws.Cells(15, 1) = lblsr_resultados4.Text
-					ws.Range(ws.Cells(15, 1), ws.Cells(15, 6)).Merge()
-					ws.Cells(15, 7) = lblsr_resultados44.Text
-					ws.Cells(16, 1) = lblsr_resultados5.Text
-					ws.Range(ws.Cells(16, 1), ws.Cells(16, 6)).Merge()
-					ws.Cells(16, 7) = lblsr_resultados55.Text
-					ws.Cells(17, 1) = lblsr_resultados6.Text
-					ws.Range(ws.Cells(17, 1), ws.Cells(17, 6)).Merge()
-					ws.Cells(17, 7) = lblsr_resultados66.Text
-					ws.Cells(18, 1) = lblsr_resultados7.Text
-					ws.Range(ws.Cells(18, 1), ws.Cells(18, 6)).Merge()
-					ws.Cells(18, 7) = lblsr_resultados77.Text
-					ws.Cells(19, 1) = lblsr_resultados8.Text
-					ws.Range(ws.Cells(19, 1), ws.Cells(19, 6)).Merge()
-					ws.Cells(19, 7) = lblsr_resultados88.Text
-				Case 2
-					ws.Cells(12, 1) = lblsr_resultados1.Text
-					ws.Range(ws.Cells(12, 1), ws.Cells(12, 6)).Merge()
-					ws.Cells(12, 7) = lblsr_resultados11.Text
-					ws.Cells(13, 1) = lblsr_resultados2.Text
-					ws.Range(ws.Cells(13, 1), ws.Cells(13, 6)).Merge()
-					ws.Cells(13, 7) = lblsr_resultados22.Text
-					ws.Cells(14, 1) = lblsr_resultados3.Text
-					ws.Range(ws.Cells(14, 1), ws.Cells(14, 6)).Merge()
-					ws.Cells(14, 7) = lblsr_resultados33.Text
-					ws.Cells(15, 1) = lblsr_resultados4.Text
-					ws.Range(ws.Cells(15, 1), ws.Cells(15, 6)).Merge()
-					ws.Cells(15, 7) = lblsr_resultados44.Text
-					ws.Cells(16, 1) = lblsr_resultados5.Text
-					ws.Range(ws.Cells(16, 1), ws.Cells(16, 6)).Merge()
-					ws.Cells(16, 7) = lblsr_resultados55.Text
-					ws.Cells(17, 1) = lblsr_resultados6.Text
-					ws.Range(ws.Cells(17, 1), ws.Cells(17, 6)).Merge()
-					ws.Cells(17, 7) = lblsr_resultados66.Text
-					ws.Cells(18, 1) = lblsr_resultados7.Text
-					ws.Range(ws.Cells(18, 1), ws.Cells(18, 6)).Merge()
-					ws.Cells(18, 7) = lblsr_resultados77.Text
-					ws.Cells(19, 1) = lblsr_resultados8.Text
-					ws.Range(ws.Cells(19, 1), ws.Cells(19, 6)).Merge()
-					ws.Cells(19, 7) = lblsr_resultados88.Text
-					ws.Cells(20, 1) = lblsr_resultados9.Text
-					ws.Range(ws.Cells(20, 1), ws.Cells(20, 6)).Merge()
-					ws.Cells(20, 7) = lblsr_resultados99.Text
-					ws.Cells(21, 1) = lblsr_resultadosx1.Text
-					ws.Range(ws.Cells(21, 1), ws.Cells(21, 6)).Merge()
-					ws.Cells(21, 7) = lblsr_resultadosx11.Text
-				Case 3, 4
-					ws.Cells(12, 1) = lblsr_resultados1.Text
-					ws.Range(ws.Cells(12, 1), ws.Cells(12, 6)).Merge()
-					ws.Cells(12, 7) = lblsr_resultados11.Text
-					ws.Cells(13, 1) = lblsr_resultados2.Text
-					ws.Range(ws.Cells(13, 1), ws.Cells(13, 6)).Merge()
-					ws.Cells(13, 7) = lblsr_resultados22.Text
-					ws.Cells(14, 1) = lblsr_resultados3.Text
-					ws.Range(ws.Cells(14, 1), ws.Cells(14, 6)).Merge()
-					ws.Cells(14, 7) = lblsr_resultados33.Text
-					ws.Cells(15, 1) = lblsr_resultados4.Text
-					ws.Range(ws.Cells(15, 1), ws.Cells(15, 6)).Merge()
-					ws.Cells(15, 7) = lblsr_resultados44.Text
-					ws.Cells(16, 1) = lblsr_resultados5.Text
-					ws.Range(ws.Cells(16, 1), ws.Cells(16, 6)).Merge()
-					ws.Cells(16, 7) = lblsr_resultados55.Text
-					ws.Cells(17, 1) = lblsr_resultados6.Text
-					ws.Range(ws.Cells(17, 1), ws.Cells(17, 6)).Merge()
-					ws.Cells(17, 7) = lblsr_resultados66.Text
-					ws.Cells(18, 1) = lblsr_resultados7.Text
-					ws.Range(ws.Cells(18, 1), ws.Cells(18, 6)).Merge()
-					ws.Cells(18, 7) = lblsr_resultados77.Text
-					ws.Cells(19, 1) = lblsr_resultados8.Text
-					ws.Range(ws.Cells(19, 1), ws.Cells(19, 6)).Merge()
-					ws.Cells(19, 7) = lblsr_resultados88.Text
-					ws.Cells(20, 1) = lblsr_resultados9.Text
-					ws.Range(ws.Cells(20, 1), ws.Cells(20, 6)).Merge()
-					ws.Cells(20, 7) = lblsr_resultados99.Text
-			End Select
+				rotulos = {lblsr_resultados1, lblsr_resultados2, lblsr_resultados3, lblsr_resultados4, lblsr_resultados5, lblsr_resultados6, lblsr_resultados7, lblsr_resultados8, lblsr_resultados9, lblsr_resultadosx1}
+				valores = {lblsr_resultados11, lblsr_resultados22, lblsr_resultados33, lblsr_resultados44, lblsr_resultados55, lblsr_resultados66, lblsr_resultados77, lblsr_resultados88, lblsr_resultados99, lblsr_resultadosx11}
+				For linha = 12 To 11 + {8, 10, 9, 9}(K - 1)
+					ws.Cells(linha, 1) = rotulos(linha - 12).Text
+					ws.Range(ws.Cells(linha, 1), ws.Cells(linha, 6)).Merge()
+					ws.Cells(linha, 7) = valores(linha - 12).Text
+				Next
+			End If
 
 			' The design quantities follow only when they were calculated, as in the report tab.
 			If lblsr_profF_resultados.Text <> "" Then
