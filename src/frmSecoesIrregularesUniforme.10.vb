@@ -136,18 +136,22 @@ Partial Public Class frmSecoesIrregularesUniforme
 
     End Sub
 
-    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    ''' <summary>
+    ''' The lateral-limit buttons: each runs its shift macro on the workbook and then the correction
+    ''' macro of that side, reads the banks back and redraws the results.
+    ''' </summary>
+    Private Sub DeslocaLimite(ByVal macro As String, ByVal correcao As String)
         consultaPlanilha()
         Try
             ' A failing macro only shows a message, and the steps after it still run. The
             ' correction macro and the cell reads then work on a sheet that was not shifted.
-            xl.Run("subumesq")
+            xl.Run(macro)
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
         Try
             ' Left-side shifts are followed by LEcorr, and right-side shifts use LDcorr.
-            xl.Run("LEcorr")
+            xl.Run(correcao)
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
@@ -175,88 +179,20 @@ Partial Public Class frmSecoesIrregularesUniforme
         ResultadosTab()
     End Sub
 
+    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        DeslocaLimite("subumesq", "LEcorr")
+    End Sub
+
     Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        consultaPlanilha()
-        Try
-            xl.Run("somaumesq")
-        Catch ex As System.Exception
-            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
-        Try
-            xl.Run("LEcorr")
-        Catch ex As System.Exception
-            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
-        ladoesq = xlw.Application.Cells(4, 11).Value
-        ladodir = xlw.Application.Cells(5, 11).Value
-        If (optVazao.Checked) Then
-            vazao = xlw.Application.Cells(3, 13).Value
-        End If
-        Label21.Text = ladoesq
-        Label22.Text = ladodir
-
-        xlw.Save()
-        xlw.Close()
-        carregaGrafico2()
-        Relatório()
-        ResultadosTab()
-
+        DeslocaLimite("somaumesq", "LEcorr")
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        consultaPlanilha()
-        Try
-            xl.Run("somaumdir")
-        Catch ex As System.Exception
-            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
-        Try
-            xl.Run("LDcorr")
-        Catch ex As System.Exception
-            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
-        ladoesq = xlw.Application.Cells(4, 11).Value
-        ladodir = xlw.Application.Cells(5, 11).Value
-        If (optVazao.Checked) Then
-            vazao = xlw.Application.Cells(3, 13).Value
-        End If
-        Label21.Text = ladoesq
-        Label22.Text = ladodir
-
-        xlw.Save()
-        xlw.Close()
-
-        carregaGrafico2()
-        Relatório()
-        ResultadosTab()
+        DeslocaLimite("somaumdir", "LDcorr")
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        consultaPlanilha()
-        Try
-            xl.Run("subumdir")
-        Catch ex As System.Exception
-            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
-        Try
-            xl.Run("LDcorr")
-        Catch ex As System.Exception
-            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        End Try
-        ladoesq = xlw.Application.Cells(4, 11).Value
-        ladodir = xlw.Application.Cells(5, 11).Value
-        If (optVazao.Checked) Then
-            vazao = xlw.Application.Cells(3, 13).Value
-        End If
-        Label21.Text = ladoesq
-        Label22.Text = ladodir
-
-        xlw.Save()
-        xlw.Close()
-        carregaGrafico2()
-        Relatório()
-        ResultadosTab()
-
+        DeslocaLimite("subumdir", "LDcorr")
     End Sub
 
     Private Sub GroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox5.Enter
