@@ -114,8 +114,6 @@ Module Redes
         Dim qjali As Double
         frmRedesRamificadas.SSTab1.SelectedIndex = 2
         numt = CInt(frmRedesRamificadas.Textrecho.Text)
-        ' Column 3 must hold only the user's end flows before this runs. It is read as input here
-        ' and then added to below, so a second run adds the branch flows again.
         For j As Integer = 0 To numt - 1
             Dim QM, lt, Qjm, qjournt, Qjl, qjourntFmt, QjmFmt As Double
             QM = Configuração_PV(frmRedesRamificadas.GridVazaoMarcha(1, j).Value)
@@ -125,10 +123,12 @@ Module Redes
             qjournt = (lt * QM)
             qjourntFmt = CStr(Format(qjournt, "###0.00"))
             frmRedesRamificadas.GridVazoes(2, j).Value = qjourntFmt
-            ' A blank end flow counts as zero.
+            ' The user's end flow is read from the Tag of column 3, where Comcon keeps it, because
+            ' the value is added to below and a second run would add the branch flows again. A
+            ' blank end flow counts as zero.
             qjali = 0
-            If frmRedesRamificadas.GridVazoes(3, j).Value <> "" Then
-                qjali = frmRedesRamificadas.GridVazoes(3, j).Value
+            If CStr(frmRedesRamificadas.GridVazoes(3, j).Tag) <> "" Then
+                qjali = frmRedesRamificadas.GridVazoes(3, j).Tag
             End If
 
             ' Start flow equals the flow taken along the section plus the end flow. Example: 1.00

@@ -293,9 +293,11 @@ Partial Friend Class frmRedesRamificadas
         End If
 
         ' The consumption is the end flow (GridVazoes column 3) of the section that ends at the node.
+        ' The cell's Tag keeps it for CalQji, which overwrites the value.
         For i As Integer = 0 To GridTrechos.Rows.Count - 1
             If GridTrechos(2, i).Value = No3.Text Then
                 GridVazoes(3, i).Value = Textcon.Text
+                GridVazoes(3, i).Tag = Textcon.Text
             End If
         Next i
 

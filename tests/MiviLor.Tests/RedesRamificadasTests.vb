@@ -55,6 +55,39 @@ Public Class RedesRamificadasTests
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Universal formula (0.1 mm, 20 °C). Nodes 1..5 at 100, 80, 75, 78, 70 m; sections 1-2, 2-3,
+    ''' 2-4, 4-5 of 400, 300, 350, 250 m with diameters 200, none, 150, 100 mm; q = 0.004, 0.006,
+    ''' 0.005, 0.008 l/m.s per section; 3 l/s taken at node 3 and 4 l/s at node 5.
+    ''' </summary>
+    Private Sub RedeComRamais()
+        Contar("5", "4")
+        Responder(Sub()
+                      f.Nos.SelectedIndex = 0
+                      For Each c In {"100", "80", "75", "78", "70"}
+                          f.txtcotano.Text = c : f.Comentradados.PerformClick()
+                      Next
+                      f.Option2.Checked = True : f.tempa.SelectedIndex = 19 : f.Texte.Text = "0.1"
+                      For t = 0 To 3
+                          f.Trecho.SelectedIndex = t
+                          If t = 2 Then f.No2.SelectedIndex = 1
+                          f.Comcriatrecho.PerformClick()
+                      Next
+                      For t = 0 To 3
+                          f.Combodados.SelectedIndex = t : f.Textcomtre.Text = {"400", "300", "350", "250"}(t)
+                          f.textdia.Text = {"200", "", "150", "100"}(t)
+                          f.Command1.PerformClick()
+                      Next
+                      f.SSTab1.SelectedIndex = 2
+                      For t = 0 To 3
+                          f.Combotre.SelectedIndex = t : f.Textqm.Text = {"0.004", "0.006", "0.005", "0.008"}(t)
+                          f.Commandesp.PerformClick()
+                      Next
+                      f.No3.SelectedIndex = 2 : f.Textcon.Text = "3" : f.Comcon.PerformClick()
+                      f.No3.SelectedIndex = 4 : f.Textcon.Text = "4" : f.Comcon.PerformClick()
+                  End Sub)
+    End Sub
+
     Private Function Calcular(Optional ByVal resposta As DialogResult = DialogResult.Yes) As List(Of String)
         f.SSTab1.SelectedIndex = 2
         Return Responder(Sub() f.Comcal.PerformClick(), resposta)
@@ -238,6 +271,22 @@ Public Class RedesRamificadasTests
     Public Sub Fechar()
         Responder(Sub() f.Command6.PerformClick())
         Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CalcularDeNovoComOutraVazaoEmMarcha()
+        RedeComRamais()
+        Calcular()
+        Assert.Equal(New Double() {14.15, 4.8, 7.75, 6}, Coluna(f.GridVazoes, 1))
+        f.SSTab1.SelectedIndex = 2 : f.Combotre.SelectedIndex = 0 : f.Textqm.Text = "0.01" : f.Commandesp.PerformClick()
+        Assert.Equal(2, Calcular().Count)
+        Assert.Equal(New Double() {16.55, 4.8, 7.75, 6}, Coluna(f.GridVazoes, 1))
+        Assert.Equal(New Double() {4, 1.8, 1.75, 2}, Coluna(f.GridVazoes, 2))
+        Assert.Equal(New Double() {12.55, 3, 6, 4}, Coluna(f.GridVazoes, 3))
+        Assert.Equal(New Double() {14.55, 3.9, 6.88, 5}, Coluna(f.GridVazoes, 4))
+        Assert.Equal(New Double() {0.48, 0.97, 0.43, 1.28}, Coluna(f.GridPressao, 7))
+        Assert.Equal(New Double() {99.52, 98.55, 99.09, 97.81}, Coluna(f.GridPressao, 4))
+        Assert.Equal(New Double() {19.52, 23.55, 21.09, 27.81}, Coluna(f.GridPressao, 6))
     End Sub
 
 End Class
