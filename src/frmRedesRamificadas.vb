@@ -168,7 +168,7 @@ Partial Friend Class frmRedesRamificadas
 		Call CalUmax()
 		Call ClassUmax()
 		Call Pressao()
-		Call ClassPres()
+		If Not IsDisposed Then Call ClassPres()
 
 50:
 	End Sub

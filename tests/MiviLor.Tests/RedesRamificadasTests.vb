@@ -208,6 +208,32 @@ Public Class RedesRamificadasTests
     End Sub
 
     <Fact>
+    Public Sub CalcularComNoAcimaDaOrigem()
+        Contar("3", "2")
+        Responder(Sub()
+                      f.Nos.SelectedIndex = 0
+                      For Each c In {"100", "90", "105"}
+                          f.txtcotano.Text = c : f.Comentradados.PerformClick()
+                      Next
+                      f.Option1.Checked = True : f.Textc.Text = "100"
+                      For t = 0 To 1
+                          f.Trecho.SelectedIndex = t : f.Comcriatrecho.PerformClick()
+                          f.Combodados.SelectedIndex = t : f.Textcomtre.Text = {"300", "200"}(t)
+                          f.textdia.Text = {"100", "75"}(t) : f.Command1.PerformClick()
+                      Next
+                      f.SSTab1.SelectedIndex = 2
+                      f.Textqm.Text = "0.005" : f.Commandgeral.PerformClick()
+                  End Sub)
+        Dim vistas = Calcular()
+        ' As the window closes, Mono validates every box; the empty ones answer after the message.
+        Assert.Equal(Incorreta & "Entre com valores apropriados para as cotas.", vistas(2))
+        Assert.All(vistas.Skip(3), Sub(v) Assert.Equal(Incorreta & "Entre com valores numéricos.", v))
+        Assert.True(f.IsDisposed)
+        Assert.Same(f, Forms.m_frmRedesRamificadas)
+        Assert.Empty(Application.OpenForms.OfType(Of frmRedesRamificadas)())
+    End Sub
+
+    <Fact>
     Public Sub AbrirArquivoRed()
         Dim nome = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "MiviLorRedes")).FullName, "rede")
         IO.File.WriteAllText(nome & ".Red", "4" & vbCrLf & "3" & vbCrLf & "True" & vbCrLf & "False" & vbCrLf)
