@@ -24,14 +24,14 @@ Public Class RedesRamificadasTests
     End Function
 
     ''' <summary>
-    ''' Nodes 1..5 at 100, 95, 90, 85, 80 m; sections 1-2, 2-3, 3-4, 2-5 of 100 m with diameters
-    ''' 100, 100, none, 50 mm; q = 0.01 l/m.s everywhere and 2 l/s taken at node 4.
+    ''' Enters the node heads, the formula (Universal: 0.1 mm at 20 °C; else Hazen-Williams C 100) and
+    ''' section t from node t+1 to t+2, or from node 2 where t is ramal, with its length and diameter.
     ''' </summary>
-    Private Sub Rede(ByVal universal As Boolean)
-        Contar("5", "4")
+    Private Sub Montar(ByVal cotas As String(), ByVal universal As Boolean, ByVal ramal As Integer, ByVal comprimentos As String(), ByVal diametros As String())
+        Contar(CStr(cotas.Length), CStr(comprimentos.Length))
         Responder(Sub()
                       f.Nos.SelectedIndex = 0
-                      For Each c In {"100", "95", "90", "85", "80"}
+                      For Each c In cotas
                           f.txtcotano.Text = c : f.Comentradados.PerformClick()
                       Next
                       If universal Then
@@ -39,46 +39,37 @@ Public Class RedesRamificadasTests
                       Else
                           f.Option1.Checked = True : f.Textc.Text = "100"
                       End If
-                      For t = 0 To 3
+                      For t = 0 To comprimentos.Length - 1
                           f.Trecho.SelectedIndex = t
-                          If t = 3 Then f.No2.SelectedIndex = 1
+                          If t = ramal Then f.No2.SelectedIndex = 1
                           f.Comcriatrecho.PerformClick()
-                      Next
-                      For t = 0 To 3
-                          f.Combodados.SelectedIndex = t : f.Textcomtre.Text = "100"
-                          f.textdia.Text = {"100", "100", "", "50"}(t)
-                          f.Command1.PerformClick()
+                          f.Combodados.SelectedIndex = t : f.Textcomtre.Text = comprimentos(t)
+                          f.textdia.Text = diametros(t) : f.Command1.PerformClick()
                       Next
                       f.SSTab1.SelectedIndex = 2
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Nodes 1..5 at 100, 95, 90, 85, 80 m; sections 1-2, 2-3, 3-4, 2-5 of 100 m with diameters
+    ''' 100, 100, none, 50 mm; q = 0.01 l/m.s everywhere and 2 l/s taken at node 4.
+    ''' </summary>
+    Private Sub Rede(ByVal universal As Boolean)
+        Montar({"100", "95", "90", "85", "80"}, universal, 3, {"100", "100", "100", "100"}, {"100", "100", "", "50"})
+        Responder(Sub()
                       f.Textqm.Text = "0.01" : f.Commandgeral.PerformClick()
                       f.No3.SelectedIndex = 3 : f.Textcon.Text = "2" : f.Comcon.PerformClick()
                   End Sub)
     End Sub
 
     ''' <summary>
-    ''' Universal formula (0.1 mm, 20 °C). Nodes 1..5 at 100, 80, 75, 78, 70 m; sections 1-2, 2-3,
-    ''' 2-4, 4-5 of 400, 300, 350, 250 m with diameters 200, none, 150, 100 mm; q = 0.004, 0.006,
-    ''' 0.005, 0.008 l/m.s per section; 3 l/s taken at node 3 and 4 l/s at node 5.
+    ''' Universal formula. Nodes 1..5 at 100, 80, 75, 78, 70 m; sections 1-2, 2-3, 2-4, 4-5 of 400,
+    ''' 300, 350, 250 m with diameters 200, none, 150, 100 mm; q = 0.004, 0.006, 0.005, 0.008 l/m.s
+    ''' per section; 3 l/s taken at node 3 and 4 l/s at node 5.
     ''' </summary>
     Private Sub RedeComRamais()
-        Contar("5", "4")
+        Montar({"100", "80", "75", "78", "70"}, True, 2, {"400", "300", "350", "250"}, {"200", "", "150", "100"})
         Responder(Sub()
-                      f.Nos.SelectedIndex = 0
-                      For Each c In {"100", "80", "75", "78", "70"}
-                          f.txtcotano.Text = c : f.Comentradados.PerformClick()
-                      Next
-                      f.Option2.Checked = True : f.tempa.SelectedIndex = 19 : f.Texte.Text = "0.1"
-                      For t = 0 To 3
-                          f.Trecho.SelectedIndex = t
-                          If t = 2 Then f.No2.SelectedIndex = 1
-                          f.Comcriatrecho.PerformClick()
-                      Next
-                      For t = 0 To 3
-                          f.Combodados.SelectedIndex = t : f.Textcomtre.Text = {"400", "300", "350", "250"}(t)
-                          f.textdia.Text = {"200", "", "150", "100"}(t)
-                          f.Command1.PerformClick()
-                      Next
-                      f.SSTab1.SelectedIndex = 2
                       For t = 0 To 3
                           f.Combotre.SelectedIndex = t : f.Textqm.Text = {"0.004", "0.006", "0.005", "0.008"}(t)
                           f.Commandesp.PerformClick()
@@ -242,19 +233,8 @@ Public Class RedesRamificadasTests
 
     <Fact>
     Public Sub CalcularComNoAcimaDaOrigem()
-        Contar("3", "2")
+        Montar({"100", "90", "105"}, False, -1, {"300", "200"}, {"100", "75"})
         Responder(Sub()
-                      f.Nos.SelectedIndex = 0
-                      For Each c In {"100", "90", "105"}
-                          f.txtcotano.Text = c : f.Comentradados.PerformClick()
-                      Next
-                      f.Option1.Checked = True : f.Textc.Text = "100"
-                      For t = 0 To 1
-                          f.Trecho.SelectedIndex = t : f.Comcriatrecho.PerformClick()
-                          f.Combodados.SelectedIndex = t : f.Textcomtre.Text = {"300", "200"}(t)
-                          f.textdia.Text = {"100", "75"}(t) : f.Command1.PerformClick()
-                      Next
-                      f.SSTab1.SelectedIndex = 2
                       f.Textqm.Text = "0.005" : f.Commandgeral.PerformClick()
                   End Sub)
         Dim vistas = Calcular()
