@@ -128,9 +128,9 @@ Module Bueiros
                                 Vel = Q / (0.8 * d * B)
                                 Velocidade_bueiro = Vel
                             Case "Supercrítico"
-                                B = Var_bueiros2
+                                d = Var_bueiros3
                                 Dim Vel As Single
-                                Vel = 2.56 * B ^ 0.5
+                                Vel = 2.56 * d ^ 0.5
                                 Velocidade_bueiro = Vel
                         End Select
                     Case Else : ' Outro modos não é definidos
