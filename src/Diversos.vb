@@ -194,7 +194,7 @@ Tenta:
         'UPGRADE_WARNING: Couldn't resolve default property of object P.DrawWidth. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
         P.DrawWidth = 4
         'UPGRADE_WARNING: Couldn't resolve default property of object P.CurrentY. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-        P.Line(x1, P.CurrentY - x2, CSng(Y)) ' Passa traço sublinhado
+        P.Line(x1, P.CurrentY, x2, CSng(Y)) ' Passa traço sublinhado
         'UPGRADE_WARNING: Couldn't resolve default property of object P.DrawWidth. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
         P.DrawWidth = 1
     End Sub
@@ -208,7 +208,7 @@ Tenta:
         py1 = MTop + (CSng(CseY) * (P.ScaleHeight - MTop) / TotLin) : py2 = MTop + (CSng(CidY) * (P.ScaleHeight - MTop) / TotLin)
         'UPGRADE_WARNING: Couldn't resolve default property of object P.DrawWidth. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
         P.DrawWidth = 4
-        P.Line(px1, py1 - px2, py2, Ps)
+        P.Line(px1, py1, px2, py2, P.ForeColor, True)
         'UPGRADE_WARNING: Couldn't resolve default property of object P.DrawWidth. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
         P.DrawWidth = 1
     End Sub
@@ -253,9 +253,13 @@ Tenta:
                         TestaCampoNumerico = 0
                     Else
                         If InStr(Campo, ".") Then
-                            Campo = ""
+                            Beep()
+                            TestaCampoNumerico = 0
+                            Exit Function
                         ElseIf InStr(Campo, ",") Then
-                            Campo = ""
+                            Beep()
+                            TestaCampoNumerico = 0
+                            Exit Function
                         End If
                         ' Either separator is returned as a period, because Val only reads "." as
                         ' the decimal point. A comma in the field would cut the value at it when
