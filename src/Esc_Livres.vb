@@ -300,8 +300,10 @@ Module Esc_Livres
     Public Function Largura_Superficial(ByVal Variável1 As Object, ByVal variável2 As Object, ByRef Variável3 As Single, ByRef Variável4 As String) As Single
         Dim Scircular As Double
         Dim Trapezoidal, Triangular, Circular As Single
-        ' "Retangular" has no case here and returns 0.
+        ' For "Retangular" the width is the channel base, Variável1.
         Select Case Variável4
+            Case "Retangular"
+                Largura_Superficial = Variável1
             Case "Trapezoidal"
                 Trapezoidal = Variável1 + (2 * Variável3 * variável2)
                 Largura_Superficial = Trapezoidal
