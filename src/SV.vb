@@ -23,12 +23,12 @@ Module SV
     Public Sub IniciarPrograma()
         DiretorioAtual = CurDir()
         ' URL must already hold a folder path from GetURL. Without a drive colon, InStr returns 0
-        ' and Left gets a length of -1, which throws.
+        ' and the drive is left empty.
         DiretorioDLL = URL
         ' The drive is the text before the first colon. For example, "D:\Sim" gives InStr = 2, so
         ' Left(…, 1) = "D".
-        UnidadeAtual = Microsoft.VisualBasic.Left(DiretorioAtual, InStr(1, DiretorioAtual, ":", CompareMethod.Text) - 1) 'Retorna á unidade do arquivo em execução
-        UnidadeDLL = Microsoft.VisualBasic.Left(DiretorioDLL, InStr(1, DiretorioDLL, ":", CompareMethod.Text) - 1) 'Retorna à unidade da DLL
+        UnidadeAtual = Microsoft.VisualBasic.Left(DiretorioAtual, Math.Max(0, InStr(1, DiretorioAtual, ":", CompareMethod.Text) - 1)) 'Retorna á unidade do arquivo em execução
+        UnidadeDLL = Microsoft.VisualBasic.Left(DiretorioDLL, Math.Max(0, InStr(1, DiretorioDLL, ":", CompareMethod.Text) - 1)) 'Retorna à unidade da DLL
     End Sub
     ''' <summary>
     ''' Pass True before calling StVenant and False afterwards. The native library then runs from
