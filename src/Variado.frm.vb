@@ -52,7 +52,7 @@ Partial Friend Class frmGVariado
 
                 ' A failed CSng above also lands in Trata_Erro through the handler set at the
                 ' start.
-                If Q <= 0 Or Rug <= 0 Or B <= 0 Or Ca <= 0 Or w <= 0 Then GoTo Trata_Erro
+                If Q <= 0 Or Rug <= 0 Or B <= 0 Or Ca <= 0 Then GoTo Trata_Erro
 
                 If Calcular <> 1 Then
                     txtgv_intervalo.Text = Configuração_PV(Me.txtgv_intervalo.Text)
@@ -576,9 +576,9 @@ TRI:
                 ' A mismatch still above 0.01 after eight passes is treated as the section running
                 ' full.
                 If menor > 0.01 Then GoTo coernecesrio
+                teta = save_y
 PP:
 
-                teta = save_y
                 ' Depth from the central angle is y = (Diam/2)(1 − cos(θ/2)); θ·π/360 is half the
                 ' angle in radians. Example: θ = 180 gives y = Diam/2, and θ = 360 gives y = Diam.
                 qc = (1 - Math.Cos(teta * 3.141592654 / 360)) * (0.5 * Diam) 'Cálculo da altura d'água a partir do ângulo
@@ -757,10 +757,12 @@ Continuar02:
 coef000:
         Select Case BT
             Case 0
+                Erro = 1
                 SSTabgv.SelectedIndex = 0
                 MsgBox("Os métodos numéricos adotados não resultaram em saídas que traduzam a realidade dos dados apresentados. As entradas fornecidas não correspondem a valores reais observados na prática!", 64, "Aviso!")
                 Exit Sub
             Case 1
+                Erro = 3
                 If SSTabgv.SelectedIndex <> 0 Then
                     SSTabgv.SelectedIndex = 0
                     MsgBox("Os métodos numéricos adotados não resultaram em saídas que traduzam a realidade dos dados apresentados. As entradas fornecidas não correspondem a valores reais observados na prática!", 64, "Aviso!")

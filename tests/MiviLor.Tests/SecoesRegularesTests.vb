@@ -170,9 +170,9 @@ Public Class SecoesRegularesTests
     Public Sub VariadoComErroNaoDesenhaNemRelata()
         Dim f = Variado()
         f.optgv_retangular.Checked = True
-        Digitar({f.txtgv_variável1, f.txtgv_variável2, f.txtgv_variável3, f.txtgv_variável4, f.txtgv_variável5, f.txtgv_intervalo}, "1", "0.013", "0", "1", "1.2", "0.1")
+        Digitar({f.txtgv_variável1, f.txtgv_variável2, f.txtgv_variável3, f.txtgv_variável4, f.txtgv_variável5, f.txtgv_intervalo}, "1", "0.013", "0.001", "0", "1.2", "0.1")
         Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdgv_calcular.PerformClick()))
-        f.txtgv_variável3.Text = "0.001"
+        f.txtgv_variável4.Text = "1"
         f.txtgv_intervalo.Text = "0"
         Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdgv_calcular.PerformClick()))
         Assert.Equal(0, f.GridRelatorioDados.Rows.Count)
