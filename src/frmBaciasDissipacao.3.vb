@@ -282,6 +282,14 @@ Partial Friend Class frmBaciasDissipacao
         txtVazao_Bacias.Text = Configuração_PV(Me.txtVazao_Bacias.Text)
         txtLargura_bacias.Text = Configuração_PV(Me.txtLargura_bacias.Text)
         txtY1_bacias.Text = Configuração_PV(Me.txtY1_bacias.Text)
+        ' A lone separator, which the key filter lets through, is no number for CSng.
+        If Not IsNumeric(txtVazao_Bacias.Text) Or Not IsNumeric(txtLargura_bacias.Text) Or Not IsNumeric(txtY1_bacias.Text) Then
+            SSTabBacias.SelectedIndex = 0
+            System.Windows.Forms.MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            txtVazao_Bacias.Focus()
+            controle = 1
+            Exit Sub
+        End If
         'Passa para variável
         vazao_digitada = CSng(txtVazao_Bacias.Text)
         Largura_digitada = CSng(txtLargura_bacias.Text)
@@ -366,7 +374,7 @@ Partial Friend Class frmBaciasDissipacao
         '--------------------------------------------------------Trecho de determinação de tipo de bacia----------------------------------------------
         If Froude >= 1.2 And Froude <= 2.5 Then 'Bacia USBR Tipo I
             Tipo_bacia = "USBR Tipo I"
-            Y2 = 2 * Y1
+            Y2 = Prof_conjugada_bacias(Froude, Y1)
             L = 4 * Y2
             z = Delta_H(Y1, Y2)
             ' Velocity at the downstream depth across the full width. Example: flow 10, width 5

@@ -17,23 +17,24 @@ Public Class EstruturasTests
     Public Sub BaciaTipoIDoMenuAoExcel()
         Forms.frmPrincipal.BaciasDeDissipaçãoToolStripMenuItem.PerformClick()
         Dim f = Forms.frmBaciasDissipacao
-        ' v1 = 2/(1·0.5) = 4, Fr = 4/√(9.81·0.5) = 1.81 → Tipo I: D2 = 2·D1 = 1, L = 4·D2 = 4,
-        ' ΔH = 0.5³/(4·0.5·1) = 0.06, v3 = 2/(1·1) = 2, borda livre 0.1·(4 + 1) = 0.5, parede 1.5.
+        ' v1 = 2/(1·0.5) = 4, Fr = 4/√(9.81·0.5) = 1.81 → Tipo I: D2 = D1/2·(√(1 + 8Fr²) − 1) = 1.051,
+        ' L = 4·D2 = 4.21, ΔH = 0.551³/(4·0.5·1.051) = 0.08, v3 = 2/1.051 = 1.9, borda livre
+        ' 0.1·(4 + 1.051) = 0.51, parede 1.56.
         f.txtVazao_Bacias.Text = "2" : f.txtLargura_bacias.Text = "1" : f.txtY1_bacias.Text = "0.5"
         Assert.Empty(Responder(Sub() f.cmdCalcular_bacias.PerformClick()))
         EsperarOk(f.cmdOk)
         f.cmdOk.PerformClick()
         Assert.Equal(1, f.SSTabBacias.SelectedIndex)
-        Assert.Equal({"USBR Tipo I", "1.81", "4", "1", "4", "0.5", "1.5", "0.06", "2"},
+        Assert.Equal({"USBR Tipo I", "1.81", "4", "1.05", "4.21", "0.51", "1.56", "0.08", "1.9"},
                      {f.lblResp_Tipo_bacias.Text, f.lblResp_Froude_bacias.Text, f.lblVelocidadeEntradaResp.Text, f.lblResp_Y2_bacias.Text,
                       f.lblResp_lL_bacias.Text, f.lblBordaLivreResp.Text, f.lblAlturaParedeResp.Text, f.lblResp_Energia_bacias.Text, f.lblRespVelocidade_saida_bacias.Text})
         Assert.StartsWith("Referência: USBR - United States", Responder(Sub() f.cmdBLHelp.PerformClick()).Single())
         f.cmdVisualizar_bacias.PerformClick()
         Assert.True(f.imgTipoI.Visible)
-        Assert.Equal("4", f.lblRespw3_bacias.Text)
+        Assert.Equal("4.21", f.lblRespw3_bacias.Text)
         f.cmdRelatorio2_bacias.PerformClick()
         Assert.Equal("USBR Tipo I", f.GridRelatorioDados(1, 6).Value)
-        Assert.Contains("Energia dissipada (m)" & StrDup(6, vbTab) & "0.06", Exportar(f.cmdExcel))
+        Assert.Contains("Energia dissipada (m)" & StrDup(6, vbTab) & "0.08", Exportar(f.cmdExcel))
         f.Close()
     End Sub
 
