@@ -230,7 +230,7 @@ Partial Friend Class frmBaciasDissipacao
             olWks.Range(olWks.Cells(11, 1), olWks.Cells(11, 6)).Merge()
             olWks.Cells(12, 1) = "Velocidade de entrada (m/s)"
             olWks.Cells(12, 7) = lblVelocidadeEntradaResp.Text
-            olWks.Range(olWks.Cells(13, 1), olWks.Cells(13, 6)).Merge()
+            olWks.Range(olWks.Cells(12, 1), olWks.Cells(12, 6)).Merge()
             olWks.Cells(14, 1) = "Profundidade jusante D2 (m)"
             olWks.Cells(14, 7) = lblResp_Y2_bacias.Text
             olWks.Range(olWks.Cells(14, 1), olWks.Cells(14, 6)).Merge()
