@@ -136,7 +136,15 @@ Partial Public Class frmBaciasEmEnrocamento
             Dim nivelAgua As Double
             Dim velocidadeMontante As Double
             ' Option Strict is Off, so the text is converted implicitly. Text that is not a number
-            ' raises an InvalidCastException here instead of showing the warning below.
+            ' is rejected first with the warning below.
+            If Not IsNumeric(txtLarguraMontante.Text) Or Not IsNumeric(txtProfMontante.Text) Or Not IsNumeric(txtDiamentroMedioEnrocamento.Text) Or _
+                    Not IsNumeric(txtNivelAguaJusante.Text) Or Not IsNumeric(txtVelocidadeMontante.Text) Then
+                MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                SSTabBaciasEnrocamento.SelectedIndex = 0
+                txtLarguraMontante.Focus()
+                existeErro = True
+                Exit Sub
+            End If
             larguraMontante = txtLarguraMontante.Text
             profMontante = txtProfMontante.Text
             diametroMedio = txtDiamentroMedioEnrocamento.Text
@@ -263,6 +271,7 @@ Partial Public Class frmBaciasEmEnrocamento
 
             'Define a planilha
             xsheet = xlw.Sheets(aux4)
+            xsheet.Activate()
 
 
             'Joga os dados do programa para as células no arquivo do Excel

@@ -225,6 +225,12 @@ Partial Public Class frmCanaisEmEnrocamento
             Me.txtVazaoProjeto.Focus()
             ' rotinaErro sets existeErro but never clears it; Load resets it.
             existeErro = True
+        ElseIf Not IsNumeric(Me.txtVazaoProjeto.Text) Or Not IsNumeric(Me.txtBaseMenor.Text) Or Not IsNumeric(Me.txtInclinacaoLateral.Text) Or _
+                Not IsNumeric(Me.txtDeclividade.Text) Or Not IsNumeric(Me.txtCu.Text) Then
+            MessageBox.Show("Dados incompatíveis para a resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.SSTabCanaisEnrocamento.SelectedIndex = 0
+            Me.txtVazaoProjeto.Focus()
+            existeErro = True
         Else
             dVazaoProjeto = Me.txtVazaoProjeto.Text
             dBaseMenor = Me.txtBaseMenor.Text

@@ -141,6 +141,10 @@ Partial Public Class frmCanaisEmEnrocamento
             MessageBox.Show("Digite o D0 e o D100 adotado!", "Aviso!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
             Exit Sub
         End If
+        If Not IsNumeric(txtd0Adotado.Text) Or Not IsNumeric(txtd100Adotado.Text) Then
+            MessageBox.Show("D0 ou D100 incorretoa, Digite outros valores!", "Aviso!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
+            Exit Sub
+        End If
 
         d0Adotado = txtd0Adotado.Text
         d100Adotado = txtd100Adotado.Text
@@ -174,6 +178,8 @@ Partial Public Class frmCanaisEmEnrocamento
 
         If (txtd50Adotado.Text = vbNullString) Then
             MessageBox.Show("Digite o D50 adotado!", "Aviso!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
+        ElseIf Not IsNumeric(txtd50Adotado.Text) Then
+            MessageBox.Show("D50 incorreto, Digite outro D50!", "Aviso!", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
         Else
             d50Adotado = txtd50Adotado.Text
 

@@ -301,8 +301,8 @@ Partial Public Class frmCurvas
                         controleErro = 1
                         Exit Sub
                     End If
-                    If txtVelocidade.Text = Nothing Or txtLarguraCanal.Text = Nothing Or txtRaioEixo.Text = Nothing _
-                       Or txtNumeroFroude.Text = Nothing Or txtYnormal.Text = Nothing Then
+                    If Not IsNumeric(txtVelocidade.Text) Or Not IsNumeric(txtLarguraCanal.Text) Or Not IsNumeric(txtRaioEixo.Text) _
+                       Or Not IsNumeric(txtNumeroFroude.Text) Or Not IsNumeric(txtYnormal.Text) Then
                         MessageBox.Show("Dados incompatíveis para resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         controleErro = 1
                         Exit Sub
@@ -317,9 +317,9 @@ Partial Public Class frmCurvas
                         controleErro = 1
                         Exit Sub
                     End If
-                    If txtVelocidade.Text = Nothing Or txtLarguraCanal.Text = Nothing _
-                        Or txtRaioEixo.Text = Nothing Or txtNumeroFroude.Text = Nothing Or txtInclinacao.Text = Nothing _
-                        Or txtYnormal.Text = Nothing Then
+                    If Not IsNumeric(txtVelocidade.Text) Or Not IsNumeric(txtLarguraCanal.Text) _
+                        Or Not IsNumeric(txtRaioEixo.Text) Or Not IsNumeric(txtNumeroFroude.Text) Or Not IsNumeric(txtInclinacao.Text) _
+                        Or Not IsNumeric(txtYnormal.Text) Or Not IsNumeric(txtBaseMenor.Text) Then
                         MessageBox.Show("Dados incompatíveis para resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         controleErro = 1
                         Exit Sub

@@ -271,6 +271,11 @@ Namespace Microsoft.Office.Interop.Excel
             Return New Point(column, CInt(a1.Substring(i)))
         End Function
 
+        Public Sub Activate()
+            Parent.ActiveSheet = Me
+            Application.ActiveWorkbook = Parent
+        End Sub
+
         Public Sub Protect(Optional ByVal Password As Object = Nothing)
             Me.password = If(Password Is Nothing, "", CStr(Password))
         End Sub
