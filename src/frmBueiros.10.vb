@@ -504,16 +504,16 @@ Partial Friend Class frmBueiros
                                     planilha.Range(planilha.Cells(18, 1), planilha.Cells(18, 6)).Merge()
                                     planilha.Cells(18, 7) = lblResposta5_bueiro.Text
 
-                                    planilha.Cells(20, 1) = lblResultado6_bueiro.Text
+                                    planilha.Cells(19, 1) = lblResultado6_bueiro.Text
+                                    planilha.Range(planilha.Cells(19, 1), planilha.Cells(19, 6)).Merge()
+                                    planilha.Cells(19, 7) = lblResposta6_bueiro.Text
+
+                                    planilha.Cells(20, 1) = lblResultado7_bueiro.Text
                                     planilha.Range(planilha.Cells(20, 1), planilha.Cells(20, 6)).Merge()
-                                    planilha.Cells(20, 7) = lblResposta6_bueiro.Text
+                                    planilha.Cells(20, 7) = lblResposta7_bueiro.Text
 
-                                    planilha.Cells(21, 1) = lblResultado7_bueiro.Text
-                                    planilha.Range(planilha.Cells(21, 1), planilha.Cells(21, 6)).Merge()
-                                    planilha.Cells(21, 7) = lblResposta7_bueiro.Text
-
+                                    planilha.Range(planilha.Cells(21, 1), planilha.Cells(21, 7)).Merge()
                                     planilha.Range(planilha.Cells(22, 1), planilha.Cells(22, 7)).Merge()
-                                    planilha.Range(planilha.Cells(23, 1), planilha.Cells(23, 7)).Merge()
                             End Select
 
                     End Select
