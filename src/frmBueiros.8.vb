@@ -40,8 +40,8 @@ Partial Friend Class frmBueiros
 				lblResposta4_bueiro.Text = resp4
 				lblResposta5_bueiro.Text = resp5
 				lblResposta6_bueiro.Text = resp6
-				' Nothing in this class sets these two back to visible, so they stay hidden for
-				' later results shown on this form.
+				' Apresentacao4, called before this for every result, shows these two again for
+				' a later "Canal" result.
 				lblResultado7_bueiro.Visible = False
 				lblResposta7_bueiro.Visible = False
 
