@@ -84,6 +84,8 @@ Partial Public Class frmCanaisEmEnrocamento
             ' This reset runs for every key except a second comma, rejected characters included.
             ' Any edit therefore clears earlier results and disables cmdOk.
             Me.ProgressBar1.Value = 0
+            Me.lblD50Resp.Text = Nothing
+            Me.lblEenroc2Resp.Text = Nothing
             Me.cmdOk.Enabled = False
             Me.txtd50Adotado.Text = Nothing
             Me.txtd0Adotado.Text = Nothing
@@ -114,6 +116,8 @@ Partial Public Class frmCanaisEmEnrocamento
                 eventArgs.KeyChar = Chr(0)
             End If
             Me.ProgressBar1.Value = 0
+            Me.lblD50Resp.Text = Nothing
+            Me.lblEenroc2Resp.Text = Nothing
             Me.cmdOk.Enabled = False
             Me.txtd50Adotado.Text = Nothing
             Me.txtd0Adotado.Text = Nothing
@@ -141,6 +145,8 @@ Partial Public Class frmCanaisEmEnrocamento
                 eventArgs.KeyChar = Chr(0)
             End If
             Me.ProgressBar1.Value = 0
+            Me.lblD50Resp.Text = Nothing
+            Me.lblEenroc2Resp.Text = Nothing
             Me.cmdOk.Enabled = False
             Me.txtd50Adotado.Text = Nothing
             Me.txtd0Adotado.Text = Nothing
@@ -168,6 +174,8 @@ Partial Public Class frmCanaisEmEnrocamento
                 eventArgs.KeyChar = Chr(0)
             End If
             Me.ProgressBar1.Value = 0
+            Me.lblD50Resp.Text = Nothing
+            Me.lblEenroc2Resp.Text = Nothing
             Me.cmdOk.Enabled = False
             Me.txtd50Adotado.Text = Nothing
             Me.txtd0Adotado.Text = Nothing
@@ -195,6 +203,8 @@ Partial Public Class frmCanaisEmEnrocamento
                 eventArgs.KeyChar = Chr(0)
             End If
             Me.ProgressBar1.Value = 0
+            Me.lblD50Resp.Text = Nothing
+            Me.lblEenroc2Resp.Text = Nothing
             Me.cmdOk.Enabled = False
             Me.txtd50Adotado.Text = Nothing
             Me.txtd0Adotado.Text = Nothing

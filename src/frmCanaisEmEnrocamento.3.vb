@@ -24,6 +24,7 @@ Partial Public Class frmCanaisEmEnrocamento
         lblProfNormalResp.Text = Nothing
         lblVelocidadeEscoamentoResp.Text = Nothing
         lblEenrocamentoResp.Text = Nothing
+        lblEenroc2Resp.Text = Nothing
         frameDmaxDmin.Enabled = False
     End Sub
 
