@@ -261,7 +261,9 @@ Partial Public Class frmCanaisEmEnrocamento
             lblProfNormalResp.Text = Nothing
             lblBaseInferiorResp.Text = Nothing
             lblBaseSuperiorResp.Text = Nothing
+            lblVelocidadeEscoamentoResp.Text = Nothing
             lblEenrocamentoResp.Text = Nothing
+            lblEenroc2Resp.Text = Nothing
         End If
     End Sub
 #End Region
