@@ -83,7 +83,7 @@ Partial Class frmCanaisEmEnrocamentoReferencias
         Me.Label5.AutoSize = True
         Me.Label5.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.ForeColor = System.Drawing.Color.Black
-        Me.Label5.Location = New System.Drawing.Point(6, 138)
+        Me.Label5.Location = New System.Drawing.Point(6, 62)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(55, 19)
         Me.Label5.TabIndex = 4
