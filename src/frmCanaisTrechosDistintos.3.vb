@@ -392,7 +392,7 @@ Partial Public Class frmCanaisTrechosDistintos
         ProgressBar1.Style = ProgressBarStyle.Continuous
 
         ' Any runtime error below, including a missing workbook, jumps to MensagemCalculo and ends
-        ' the click with no message, leaving the workbook open.
+        ' the click with a message, leaving the workbook open.
         On Error GoTo MensagemCalculo
 
         energiaTotal = xlw.Application.Cells(18, 4).Value
@@ -451,12 +451,13 @@ Partial Public Class frmCanaisTrechosDistintos
         relatorioTrechosDistintos()
 
         ' After closing, xlw is Nothing, so another calculation needs a new Montar first.
-        ' Otherwise the first cell read fails and the error handler exits silently.
+        ' Otherwise the first cell read fails and the error handler shows a message.
         xlw.Save()
         xlw.Close()
         xlw = Nothing
         Exit Sub
 MensagemCalculo:
+        MessageBox.Show("Não foi possível realizar o cálculo. Monte a tabela e verifique os dados. " & Err.Description, "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Exit Sub
     End Sub
 
