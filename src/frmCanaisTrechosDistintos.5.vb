@@ -10,6 +10,7 @@ Partial Public Class frmCanaisTrechosDistintos
     Private Sub ConstrucaoTabela01()
         ' The box text is used as the reach count with no range check in this method. Only the
         ' values 1 to 20 reach a Case below.
+        If Not IsNumeric(txtNumeroTrechos.Text) Then Exit Sub
         numeroTrechos = txtNumeroTrechos.Text
 
         ' There is no Case Else, so a count outside 1 to 20 changes no label and the rows from the
