@@ -92,9 +92,9 @@ Partial Public Class frmCanaisTrechosDistintos
         Dim numeroDeTrechos, larguraNoFinalDoCanal, profundidadeInicialNoCanal As Double
         ' An empty box reads as 0 so CDbl is not handed an empty string; CDbl follows the current
         ' culture, e.g. "2,5" gives 2.5 where the comma is the decimal separator.
-        If txtNumeroTrechos.Text = "" Then numeroDeTrechos = 0 Else numeroDeTrechos = CDbl(txtNumeroTrechos.Text)
-        If txtLarguraFinalCanal.Text = "" Then larguraNoFinalDoCanal = 0 Else larguraNoFinalDoCanal = CDbl(txtLarguraFinalCanal.Text)
-        If txtProfInicialCanal.Text = "" Then profundidadeInicialNoCanal = 0 Else profundidadeInicialNoCanal = CDbl(txtProfInicialCanal.Text)
+        If txtNumeroTrechos.Text = "" Or txtNumeroTrechos.Text = "," Then numeroDeTrechos = 0 Else numeroDeTrechos = CDbl(txtNumeroTrechos.Text)
+        If txtLarguraFinalCanal.Text = "" Or txtLarguraFinalCanal.Text = "," Then larguraNoFinalDoCanal = 0 Else larguraNoFinalDoCanal = CDbl(txtLarguraFinalCanal.Text)
+        If txtProfInicialCanal.Text = "" Or txtProfInicialCanal.Text = "," Then profundidadeInicialNoCanal = 0 Else profundidadeInicialNoCanal = CDbl(txtProfInicialCanal.Text)
 
         ' The Then branch is empty on purpose: any empty box falls through to the incomplete-data
         ' message, while full boxes go on to the zero test.
@@ -127,11 +127,11 @@ Partial Public Class frmCanaisTrechosDistintos
         'errr 02
 
         Dim vazaoDeProjeto, larguraNoInicioDoCanal, alturaDoCanal, energiaResidualNoInicioDoCanal, profundidadeFinalNoCanal As Double
-        If txtVazaoEntrada.Text = "" Then vazaoDeProjeto = 0 Else vazaoDeProjeto = CDbl(txtVazaoEntrada.Text)
-        If txtLarguraInicialEntrada.Text = "" Then larguraNoInicioDoCanal = 0 Else larguraNoInicioDoCanal = CDbl(txtLarguraInicialEntrada.Text)
-        If txtAlturaTrechoEntrada.Text = "" Then alturaDoCanal = 0 Else alturaDoCanal = CDbl(txtAlturaTrechoEntrada.Text)
-        If txtEnergiaResidualEntrada.Text = "" Then energiaResidualNoInicioDoCanal = 0 Else energiaResidualNoInicioDoCanal = CDbl(txtEnergiaResidualEntrada.Text)
-        If txtProfFinalEntrada.Text = "" Then profundidadeFinalNoCanal = 0 Else profundidadeFinalNoCanal = CDbl(txtProfFinalEntrada.Text)
+        If txtVazaoEntrada.Text = "" Or txtVazaoEntrada.Text = "," Then vazaoDeProjeto = 0 Else vazaoDeProjeto = CDbl(txtVazaoEntrada.Text)
+        If txtLarguraInicialEntrada.Text = "" Or txtLarguraInicialEntrada.Text = "," Then larguraNoInicioDoCanal = 0 Else larguraNoInicioDoCanal = CDbl(txtLarguraInicialEntrada.Text)
+        If txtAlturaTrechoEntrada.Text = "" Or txtAlturaTrechoEntrada.Text = "," Then alturaDoCanal = 0 Else alturaDoCanal = CDbl(txtAlturaTrechoEntrada.Text)
+        If txtEnergiaResidualEntrada.Text = "" Or txtEnergiaResidualEntrada.Text = "," Then energiaResidualNoInicioDoCanal = 0 Else energiaResidualNoInicioDoCanal = CDbl(txtEnergiaResidualEntrada.Text)
+        If txtProfFinalEntrada.Text = "" Or txtProfFinalEntrada.Text = "," Then profundidadeFinalNoCanal = 0 Else profundidadeFinalNoCanal = CDbl(txtProfFinalEntrada.Text)
 
 
         If txtVazaoEntrada.Text = vbNullString Or txtLarguraInicialEntrada.Text = vbNullString Or txtAlturaTrechoEntrada.Text = vbNullString Or txtEnergiaResidualEntrada.Text = vbNullString Or txtProfFinalEntrada.Text = vbNullString Then
