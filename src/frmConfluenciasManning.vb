@@ -141,6 +141,10 @@ Public Class frmConfluenciasManning
         ' Runs after either table, so this line alone decides whether the usual option is
         ' selectable.
         optsr_TM_2.Enabled = (lblsr_TM_22.Text <> " - ")
+        If Not optsr_TM_2.Enabled AndAlso optsr_TM_2.Checked Then
+            optsr_TM_2.Checked = False
+            cmdInserir.Enabled = False
+        End If
         optsr_TM_3.Enabled = True
     End Sub
 
