@@ -19,18 +19,23 @@ Partial Public Class frmCurvas
 
         If resposta = System.Windows.Forms.DialogResult.Yes Then
 
+            ' CDbl follows the current culture's decimal separator. Empty or non-numeric text is
+            ' reported and the export stops before Excel is opened. The parsed value overwrites the
+            ' field numeroFroude, so the branches below follow the text box and not any earlier
+            ' calculation.
+            Try
+                numeroFroude = CDbl(txtNumeroFroude.Text)
+            Catch ex As InvalidCastException
+                MessageBox.Show("Dados incompatíveis para resolução do problema!", "Aviso!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End Try
+
             Dim objExcel As New Microsoft.Office.Interop.Excel.ApplicationClass
             ' Made visible before any writing, so the user sees the sheet fill in.
             objExcel.Visible = True
             Dim objWB As Microsoft.Office.Interop.Excel.Workbook = objExcel.Workbooks.Add
             ' Sheets is 1-based, so index 1 is the first sheet of the new workbook.
             Dim objWS As Microsoft.Office.Interop.Excel.Worksheet = objWB.Sheets(1)
-
-            ' CDbl follows the current culture's decimal separator and throws on empty or
-            ' non-numeric text. By then Excel is already open and visible with an empty workbook,
-            ' which stays open. The parsed value overwrites the field numeroFroude, so the
-            ' branches below follow the text box and not any earlier calculation.
-            numeroFroude = CDbl(txtNumeroFroude.Text)
 
             ' Leading spaces push the title toward the centre. The cell is not merged, so its text
             ' spills to the right.
