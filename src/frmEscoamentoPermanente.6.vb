@@ -101,7 +101,7 @@ Partial Friend Class frmEscoamentoPermanente
                 'Grava os resultados na planilha
                 oSheet.Cells(10, 1) = lblcs_resultados1.Text
                 oSheet.Range(oSheet.Cells(10, 1), oSheet.Cells(10, 5)).Merge() 'Mescla células
-                oSheet.Cells(10, 7) = lblcs_resultados11.Text
+                oSheet.Cells(10, 6) = lblcs_resultados11.Text
                 oSheet.Range(oSheet.Cells(10, 6), oSheet.Cells(10, 7)).Merge() 'Mescla células
 
                 oSheet.Cells(11, 1) = lblcs_resultados2.Text
@@ -165,7 +165,7 @@ Partial Friend Class frmEscoamentoPermanente
 
             ' The head loss block starts on the row right after the last result row, so it must
             ' move whenever the number of result rows changes.
-            If lblcs_Hf3.Text <> "" Or IsNothing(lblcs_Hf3.Text) = False Then
+            If lblcs_Hf3.Text <> "" AndAlso IsNothing(lblcs_Hf3.Text) = False Then
                 If optcs_FUniversal.Checked = False Then
                     ' Rows 16 and 17 follow the results that end at row 15.
                     oSheet.Cells(16, 1) = lblcs_Hf1.Text
