@@ -18,7 +18,7 @@ Public Class frmEscoamentosLivres
 
     ''' <summary>
     ''' These are independent Ifs. A disabled box keeps its checked option, so options in separate
-    ''' boxes can be checked together and one click may open more than one window.
+    ''' boxes can be checked together; each If also tests the options that lead to its own.
     ''' </summary>
     Private Sub cmdOk_Click(sender As Object, e As EventArgs) Handles cmdOk.Click
         If optMaxEf.Checked = True Then
@@ -26,21 +26,21 @@ Public Class frmEscoamentosLivres
         End If
         ' Gradualmente alone is not enough, because it stays checked after the user moves away
         ' from Variado.
-        If optGradualmente.Checked = True And optVariado.Checked = True Then
+        If optGradualmente.Checked = True And optVariado.Checked = True And optSR.Checked = True Then
             frmGVariado.Show()
         End If
-        If optUniforme.Checked = True Then
+        If optUniforme.Checked = True And optSR.Checked = True Then
             frmcn_sr.Show()
         End If
-        If optCritico.Checked = True Then
+        If optCritico.Checked = True And optSR.Checked = True Then
             frmEscoamentoCritico.Show()
         End If
-        If optCanaisEnro.Checked = True Then
+        If optCanaisEnro.Checked = True And optSR.Checked = True Then
             frmCanaisEmEnrocamento.Show()
         End If
         ' Needs the whole chain Variado, Bruscamente, Caracterizacao. optCaracterizacao disables
         ' frameSRV, but Bruscamente stays checked there.
-        If optCaracterizacao.Checked = True And optBruscamente.Checked = True And optVariado.Checked = True Then
+        If optCaracterizacao.Checked = True And optBruscamente.Checked = True And optVariado.Checked = True And optSR.Checked = True Then
             frmRessaltoHidraulico.Show()
         End If
         If optirruniforme.Checked = True Then
@@ -69,17 +69,17 @@ Public Class frmEscoamentosLivres
     End Sub
 
     ''' <summary>
-    ''' Ok stays off until a flow type in frameSR is picked.
+    ''' Ok stays off unless a flow type in frameSR is picked.
     ''' </summary>
     Private Sub optSR_CheckedChanged(sender As Object, e As EventArgs) Handles optSR.CheckedChanged
         frameEL.Enabled = True
         frameSR.Enabled = True
         frameSI.Enabled = False
-        frameSRV.Enabled = False
+        frameSRV.Enabled = optVariado.Checked
         frameSIV.Enabled = False
-        frameRH.Enabled = False
+        frameRH.Enabled = optVariado.Checked And optBruscamente.Checked
         frameFinal.Enabled = True
-        cmdOk.Enabled = False
+        cmdOk.Enabled = optUniforme.Checked Or optCritico.Checked Or optCanaisEnro.Checked Or (optVariado.Checked And (optGradualmente.Checked Or (optBruscamente.Checked And optCaracterizacao.Checked)))
     End Sub
 
     Private Sub optUniforme_CheckedChanged(sender As Object, e As EventArgs) Handles optUniforme.CheckedChanged
@@ -105,7 +105,7 @@ Public Class frmEscoamentosLivres
     End Sub
 
     ''' <summary>
-    ''' Ok waits for Gradualmente or Bruscamente in frameSRV.
+    ''' Ok waits for Gradualmente or Bruscamente in frameSRV, unless the choice already checked there is complete.
     ''' </summary>
     Private Sub optVariado_CheckedChanged(sender As Object, e As EventArgs) Handles optVariado.CheckedChanged
         frameEL.Enabled = True
@@ -113,9 +113,9 @@ Public Class frmEscoamentosLivres
         frameSI.Enabled = False
         frameSRV.Enabled = True
         frameSIV.Enabled = False
-        frameRH.Enabled = False
+        frameRH.Enabled = optBruscamente.Checked
         frameFinal.Enabled = True
-        cmdOk.Enabled = False
+        cmdOk.Enabled = optGradualmente.Checked Or (optBruscamente.Checked And optCaracterizacao.Checked)
     End Sub
 
     Private Sub optCanaisEnro_CheckedChanged(sender As Object, e As EventArgs) Handles optCanaisEnro.CheckedChanged
@@ -141,7 +141,7 @@ Public Class frmEscoamentosLivres
     End Sub
 
     ''' <summary>
-    ''' Ok waits for an option in frameRH.
+    ''' Ok waits for an option in frameRH, unless Caracterizacao is already checked there.
     ''' </summary>
     Private Sub optBruscamente_CheckedChanged(sender As Object, e As EventArgs) Handles optBruscamente.CheckedChanged
         frameEL.Enabled = True
@@ -151,7 +151,7 @@ Public Class frmEscoamentosLivres
         frameSIV.Enabled = False
         frameRH.Enabled = True
         frameFinal.Enabled = True
-        cmdOk.Enabled = False
+        cmdOk.Enabled = optCaracterizacao.Checked
     End Sub
 
     Private Sub optCaracterizacao_CheckedChanged(sender As Object, e As EventArgs) Handles optCaracterizacao.CheckedChanged
