@@ -36,8 +36,8 @@ Public Class frmEstruturasHidraulicas
         framED.Enabled = True
         frameFinal.Enabled = True
         ' Ok waits for a stepped-flow sub-option. A sub-option still checked from earlier fires no
-        ' CheckedChanged when clicked again, so the user must pick a different one.
-        cmdOk.Enabled = False
+        ' CheckedChanged when clicked again, so Ok follows whichever one is already checked.
+        cmdOk.Enabled = optNF.Checked Or optSF.Checked Or optRE.Checked Or optCTD.Checked Or optQS.Checked
     End Sub
 
     Private Sub optNF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optNF.CheckedChanged
