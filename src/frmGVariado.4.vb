@@ -47,14 +47,14 @@ Partial Friend Class frmGVariado
             ' through label 1.
             If Abs(Yn - Yc) < 0.001 Then GoTo 1
             Tipo = "M"
-            If Yi > Yn Then Tipo = Tipo & "1"
-            If ((Yi > Yc) And (Yi < Yn)) Then Tipo = Tipo & "2"
+            If Yi >= Yn Then Tipo = Tipo & "1"
+            If ((Yi >= Yc) And (Yi < Yn)) Then Tipo = Tipo & "2"
             If Yi < Yc Then Tipo = Tipo & "3"
         ElseIf Yn < Yc Then
             If Abs(Yn - Yc) < 0.001 Then GoTo 1
             Tipo = "S"
-            If Yi > Yc Then Tipo = Tipo & "1"
-            If ((Yi > Yn) And (Yi < Yc)) Then Tipo = Tipo & "2"
+            If Yi >= Yc Then Tipo = Tipo & "1"
+            If ((Yi >= Yn) And (Yi < Yc)) Then Tipo = Tipo & "2"
             If Yi < Yn Then Tipo = Tipo & "3"
         ElseIf Yn = Yc Then
 1:          Tipo = "C"
@@ -209,6 +209,13 @@ Partial Friend Class frmGVariado
                     Freude(1) = Esc_Livres.Froude(Vi, Ds)
                     GoTo 4
                 Case 2, 3
+                    If K = 4 Then
+                        Cosseno = 1 - (2 * (Sei / Diâmetro))
+                        BInicial = 2 * (System.Math.Atan(-Cosseno / System.Math.Sqrt(-Cosseno * Cosseno + 1)) + 2 * System.Math.Atan(1))
+                        BInicial = (BInicial * 180) / 3.141592654#
+                    End If
+                    Ai = Esc_Livres.Área(BInicial, B, Bs, Forma)
+                    Vi = Esc_Livres.Velocidade(Variável1, Ai)
                     Vv(1) = Vi
                     Largura = Esc_Livres.Largura_Superficial(BInicial, B, Bs, Forma)
                     Ds = Esc_Livres.Profundidade_Hidráulica(Ai, Largura)
