@@ -33,7 +33,7 @@ Partial Friend Class frmGVariado
         Dim Nomes() As Single
         Dim R1 As Object = Nothing
         Dim BB As String = Nothing
-        Dim V1, V2, Froud, K1 As Single
+        Dim V1, V2, Froud, K1, T1 As Single
         Dim Teta1, Teta2, Aux As Double
         Dim Vazão, Rugosidade As Single
         Dim Msg, Estilo, Título As Object
@@ -392,17 +392,18 @@ Partial Friend Class frmGVariado
                 Velocidades(1) = V1
                 ' The offset here is K - 2, so the cases are trapezoidal, triangular and circular.
                 ' A rectangular section keeps imed as the width read above.
+                T1 = imed
                 Select Case K - 2
                     Case 0
-                        imed = Largura_Superficial(LarguraFundo, Y, Talude, "Trapezoidal")
+                        T1 = Largura_Superficial(LarguraFundo, Y, Talude, "Trapezoidal")
                     Case 1
-                        imed = Largura_Superficial(Y, Talude, Nothing, "Triangular")
+                        T1 = Largura_Superficial(Y, Talude, Nothing, "Triangular")
                     Case 2
-                        imed = Largura_Superficial(Teta1, g, Nothing, "Circular")
+                        T1 = Largura_Superficial(Teta1, g, Nothing, "Circular")
                 End Select
                 ' Froud first holds the hydraulic depth A/T, and the Froude number is then formed
                 ' from it.
-                Froud = Profundidade_Hidráulica(A1, imed)
+                Froud = Profundidade_Hidráulica(A1, T1)
                 Froudes(1) = Froude(V1, Froud)
                 If flag = 1 Then Exit Do
             End If
@@ -453,6 +454,7 @@ Partial Friend Class frmGVariado
                 ' Froude numbers in reverse order.
                 For g1 = 1 To Ki - 1 Step 1
                     If (Cont <> 2) Then
+                        Dist(g1) = h(Cont - 1) - h(Cont - 2)
 
                     Else
                         Dist(g1) = h(Cont - 1)
