@@ -16,7 +16,7 @@ Partial Class frmGVariado
         Dim i As Short
         Dim ei As Short
         Dim ea As Single
-        Dim Neg_One As Single
+        Dim Neg_One As Double
         Dim Raiz As Double
 
         i = 1
@@ -256,8 +256,8 @@ erro_:
                 rH_1 = Esc_Livres.Raio_Hidráulico(d, e)
                 Qm1 = Esc_Livres.Velocidade(a, d)
                 m1 = Esc_Livres.Energia_Específica(y1, Qm1)
-                f = Esc_Livres.Área(t, y1, EY1, "Trapezoidal")
-                u = Esc_Livres.Perímetro_Molhado(t, y1, EY1, "Trapezoidal")
+                f = Esc_Livres.Área(t, Y2, EY1, "Trapezoidal")
+                u = Esc_Livres.Perímetro_Molhado(t, Y2, EY1, "Trapezoidal")
                 rH_2 = Esc_Livres.Raio_Hidráulico(f, u)
 
                 g = (1 - ((a ^ 2 * EY1) / (9.81 * (t + EY1 * Y2) ^ 3 * Y2 ^ 2)))
@@ -312,6 +312,7 @@ erro_:
                 f = Esc_Livres.Área(Phi, A_, 0, "Circular")
                 Per_Mold_2 = Esc_Livres.Perímetro_Molhado(Phi, A_, 0, "Circular")
                 rH_2 = Esc_Livres.Raio_Hidráulico(f, Per_Mold_2)
+                Phi = (Phi * 3.141592654) / 180
                 g = (0.25 * A_ * Sin(Phi / 2))
                 i = (a ^ 2 * 0.125 * (1 - Cos(Phi)) / (9.81 * (0.125 * (Phi - Sin(Phi))) ^ 3 * A_ ^ 4))
                 k_ = (4 / 3 * Cte * (c * a) ^ 2)
@@ -319,7 +320,9 @@ erro_:
                 m = ((0.125 * (1 - Cos(Phi)) * A_ / (Phi)) - ((rH_2) / (2 * (Phi))))
                 n = (Cte * (a * c) ^ 2 * 0.125 * (1 - Cos(Phi)) * A_ ^ 2)
                 p = (Esc_Livres.Média(rH_1, rH_2) ^ (4 / 3) * Esc_Livres.Média(d, f) ^ 3)
-                GV_EqDerivada = (g - i) + k_ * m / j1 + n / p
+                ' The terms above are derivatives with respect to Phi; dividing by g, which is dY2/dPhi,
+                ' gives the derivative with respect to Y2 that Newton_Raphson needs.
+                GV_EqDerivada = ((g - i) + k_ * m / j1 + n / p) / g
         End Select
         Exit Function
 erro_:
