@@ -61,24 +61,31 @@ Partial Friend Class frmRedesRamificadas
             DialogredeSave.CheckPathExists = True
             DialogredeSave.OverwritePrompt = True
             Dialogrede.Flags = MSComDlg.FileOpenConstants.cdlOFNExplorer
-            Dialogrede.Flags = MSComDlg.FileOpenConstants.cdlOFNLongNames
+            Dialogrede.Flags = MSComDlg.FileOpenConstants.cdlOFNExplorer Or MSComDlg.FileOpenConstants.cdlOFNLongNames
             DialogredeOpen.Title = "Salvar Como..."
             DialogredeSave.Title = "Salvar Como..."
             DialogredeOpen.Filter = "Redes Ramificadas(*.Red)|*.Red|Todos(*.*)|*.*"
             DialogredeSave.Filter = "Redes Ramificadas(*.Red)|*.Red|Todos(*.*)|*.*"
             DialogredeOpen.FilterIndex = 1
             DialogredeSave.FilterIndex = 1
-            DialogredeOpen.DefaultExt = "Redes Ramificadas(*.Red)|*.Red|"
-            DialogredeSave.DefaultExt = "Redes Ramificadas(*.Red)|*.Red|"
+            DialogredeOpen.DefaultExt = "Red"
+            DialogredeSave.DefaultExt = "Red"
             DialogredeOpen.InitialDirectory = "C:\meus documentos\"
             DialogredeSave.InitialDirectory = "C:\meus documentos\"
             ' The name chosen in the save dialog is copied into the open dialog, which is then
             ' shown. Whatever name the open dialog ends with is the one written.
-            DialogredeSave.ShowDialog()
+            If DialogredeSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+                Return 0
+            End If
             DialogredeOpen.FileName = DialogredeSave.FileName
 
             DialogredeOpen.InitialDirectory = "C:\Program Files"
-            DialogredeOpen.ShowDialog()
+            DialogredeOpen.CheckFileExists = False
+            Dim escolha As DialogResult = DialogredeOpen.ShowDialog()
+            DialogredeOpen.CheckFileExists = True
+            If escolha <> System.Windows.Forms.DialogResult.OK Then
+                Return 0
+            End If
             n = Text1.Text
             l = Textrecho.Text
             caminho = Me.DialogredeOpen.FileName
@@ -482,7 +489,7 @@ Partial Friend Class frmRedesRamificadas
             Exit Sub
         End If
 
-        cont = Textrecho.Text
+        cont = Val(Textrecho.Text)
         nt = Text1.Text
         nt1 = nt - 1
         ' A branched network with nt nodes has exactly nt - 1 segments, so any other count is

@@ -344,7 +344,7 @@ Partial Friend Class frmRedesRamificadas
 		DialogredeSave.OverwritePrompt = True
 		
 		Dialogrede.Flags = MSComDlg.FileOpenConstants.cdlOFNExplorer
-		Dialogrede.Flags = MSComDlg.FileOpenConstants.cdlOFNLongNames
+		Dialogrede.Flags = MSComDlg.FileOpenConstants.cdlOFNExplorer Or MSComDlg.FileOpenConstants.cdlOFNLongNames
 		
 		DialogredeOpen.Title = "Abrir..."
 		DialogredeSave.Title = "Abrir..."
@@ -352,12 +352,13 @@ Partial Friend Class frmRedesRamificadas
 		DialogredeSave.FilterIndex = 1
 		DialogredeOpen.InitialDirectory = "C:\meus documentos\"
 		DialogredeSave.InitialDirectory = "C:\meus documentos\"
-		DialogredeOpen.ShowDialog()
+		If DialogredeOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+			Return 0
+		End If
 		DialogredeSave.FileName = DialogredeOpen.FileName
 		j = DialogredeOpen.FileName
 		' The last three characters choose the loader, and both "Red" and "Pre" go to Abrir1. A
-		' dialog closed without a file leaves FileName empty, which gives "" here and loads
-		' nothing.
+		' cancelled dialog has returned above, so a name left from an earlier file is not loaded.
 		o = Microsoft.VisualBasic.Right(j, 3)
 		k = o
 		If (k = "Red") Then

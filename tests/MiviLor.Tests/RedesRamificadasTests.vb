@@ -254,7 +254,7 @@ Public Class RedesRamificadasTests
         Dim relogio As New Timer With {.Interval = 300}
         AddHandler relogio.Tick, Sub()
                                      For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                         If d.Text = "Abrir..." Then d.DialogResult = DialogResult.OK
+                                         If d.Text = "Abrir..." Then d.AcceptButton.PerformClick()
                                      Next
                                  End Sub
         relogio.Start()
