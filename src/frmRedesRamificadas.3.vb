@@ -372,7 +372,7 @@ Partial Friend Class frmRedesRamificadas
         End If
 
         diam = textdia.Text
-        If Textcomtre.Text < 0 Then
+        If Textcomtre.Text <= 0 Then
             MsgBox("Entre com valor apropriado para o comprimento do trecho. Valor maior que 0.", 48, "Entrada incorreta de dados!")
             Textcomtre.Focus()
             Textcomtre.Text = 1
@@ -381,7 +381,7 @@ Partial Friend Class frmRedesRamificadas
 
         row2 = CShort(Combodados.Text)
         ' 32767 is the largest Short, so this check must stay ahead of the CShort conversion
-        ' below, which would overflow. Zero passes the earlier negative check.
+        ' below, which would overflow. Zero is rejected by the earlier check.
         If Textcomtre.Text > 32767 Then
             MsgBox("Entre com valor apropriado para o comprimento do trecho. Valor menor que 32767.", 48, "Entrada incorreta de dados!")
             Textcomtre.Focus()
