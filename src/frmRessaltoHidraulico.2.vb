@@ -419,6 +419,7 @@ Partial Friend Class frmRessaltoHidraulico
         lblResultado3_ressalto.Text = " "
         lblResultado4_ressalto.Text = " "
         lblResultado5_ressalto.Text = " "
+        lblResultado6_ressalto.Text = " "
         lblResultado7_ressalto.Text = " "
         lblResultado8_ressalto.Text = " "
         lblClassif_ressalto.Text = " "
