@@ -40,12 +40,13 @@ Partial Class frmRessaltoHidraulico
                                          txtRessalto3.Text = vbNullString Then GoTo falta_dados
 
                                         ' Each box's text is replaced by Configuração_PV before
-                                        ' CDbl reads it. CDbl throws on text it cannot convert,
-                                        ' and nothing here catches that.
+                                        ' CDbl reads it. Text that CDbl cannot convert gets the
+                                        ' second warning before CDbl runs.
                                         txtRessalto1.Text = Configuração_PV(txtRessalto1.Text)
                                         txtRessalto2.Text = Configuração_PV(txtRessalto2.Text)
                                         txtRessalto3.Text = Configuração_PV(txtRessalto3.Text)
 
+                                        If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Then GoTo falta_dados2
                                         Dim Y30, X3, X6 As Double
                                         Y30 = CDbl(txtRessalto1.Text)
                                         X3 = CDbl(txtRessalto2.Text)
@@ -71,6 +72,7 @@ Partial Class frmRessaltoHidraulico
                                         txtRessalto3.Text = Configuração_PV(txtRessalto3.Text)
                                         txtRessalto4.Text = Configuração_PV(txtRessalto4.Text)
 
+                                        If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Or Not IsNumeric(txtRessalto4.Text) Then GoTo falta_dados2
                                         Dim Y30, X3, X6, X7 As Double
                                         Y30 = CDbl(txtRessalto1.Text)
                                         X3 = CDbl(txtRessalto2.Text)
@@ -95,6 +97,7 @@ Partial Class frmRessaltoHidraulico
                                 txtRessalto3.Text = Configuração_PV(txtRessalto3.Text)
                                 txtRessalto4.Text = Configuração_PV(txtRessalto4.Text)
 
+                                If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Or Not IsNumeric(txtRessalto4.Text) Then GoTo falta_dados2
                                 Dim Y30, X3, X6, X7 As Double
                                 Y30 = CDbl(txtRessalto1.Text)
                                 X3 = CDbl(txtRessalto2.Text)
@@ -114,6 +117,7 @@ Partial Class frmRessaltoHidraulico
                                 txtRessalto2.Text = Configuração_PV(txtRessalto2.Text)
                                 txtRessalto3.Text = Configuração_PV(txtRessalto3.Text)
 
+                                If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Then GoTo falta_dados2
                                 Dim Y30, X3, X6 As Double
                                 Y30 = CDbl(txtRessalto1.Text)
                                 X3 = CDbl(txtRessalto2.Text)
@@ -134,6 +138,7 @@ Partial Class frmRessaltoHidraulico
                                 txtRessalto3.Text = Configuração_PV(txtRessalto3.Text)
 
 
+                                If Not IsNumeric(txtRessalto1.Text) Or Not IsNumeric(txtRessalto2.Text) Or Not IsNumeric(txtRessalto3.Text) Then GoTo falta_dados2
                                 Dim Y30, X3, X6 As Double
                                 Y30 = CDbl(txtRessalto1.Text)
                                 X3 = CDbl(txtRessalto2.Text)

@@ -156,7 +156,9 @@ Partial Friend Class frmSkimmingFlow
 
         Else
             ' Because Option Strict is Off, the text converts to Double implicitly, using the
-            ' current culture's rules for the comma.
+            ' current culture's rules for the comma. Text that cannot convert (a lone comma) gets the
+            ' incompatible-data message instead.
+            If Not IsNumeric(txtVazao_Escadas.Text) Or Not IsNumeric(txtAltura_Escadas.Text) Or Not IsNumeric(txtComprimento_Escada.Text) Or Not IsNumeric(txtLargura_Escadas.Text) Or Not IsNumeric(txtAltura_degr_Escadas.Text) Then GoTo Incompativel
             vazao = txtVazao_Escadas.Text
             lado_vertical = txtAltura_Escadas.Text
             lado_horizontal = txtComprimento_Escada.Text
