@@ -65,15 +65,12 @@ Partial Public Class frmSecoesIrregularesCritico
         ' closes it again.
         consultaPlanilha()
 
-        limpaPontosPlanilha()
+        If xlw IsNot Nothing Then limpaPontosPlanilha()
     End Sub
     'enverramento do formulário
     Private Sub Form_FormClosing(ByVal sender As Object, _
        ByVal e As System.Windows.Forms.FormClosingEventArgs) _
        Handles Me.FormClosing
-        'liberando a memória
-        Me.Dispose()
-
         ''fechando o excel
         ''pedindo a lista de processos do excel
         Dim arrProcess() As Process _
@@ -93,9 +90,6 @@ Partial Public Class frmSecoesIrregularesCritico
             ''próximo índice
             i += 1
         Loop
-
-        'fechando o formulário
-        Me.Close()
     End Sub
     '----------------------------------------------------------------------------------
     'CONSULTAR PLANILHA
@@ -108,9 +102,10 @@ Partial Public Class frmSecoesIrregularesCritico
         nomePlanilha = "SecaoComposta"
 
         Try
-            ' On failure only a message is shown and xlw keeps whatever it held before.
+            ' On failure a message is shown and xlw is cleared.
             xlw = xl.Workbooks.Open(caminhoExcel) 'abre o arquivo xls
         Catch ex As Exception
+            xlw = Nothing
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
@@ -287,15 +282,20 @@ Partial Public Class frmSecoesIrregularesCritico
         pl.ToImage(caminhoGrafico, ImageFormat.Png)
         'obtendo a imagem do gráfico
         fs = New System.IO.FileStream(caminhoGrafico, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-        'seta a imagem para o form
-        picGraphic.BackgroundImage = Image.FromStream(fs)
-        picGraphic.BorderStyle = BorderStyle.None
-        PictureBox1.BackgroundImage = Image.FromStream(fs)
-        PictureBox1.BorderStyle = BorderStyle.None
-        'fecha o aquivo de imagem
-        fs.Close()
-        'deletando o arquivo
-        File.Delete(caminhoGrafico)
+        Try
+            'seta a imagem para o form
+            Using img As Image = Image.FromStream(fs)
+                picGraphic.BackgroundImage = New Bitmap(img)
+                picGraphic.BorderStyle = BorderStyle.None
+                PictureBox1.BackgroundImage = New Bitmap(img)
+                PictureBox1.BorderStyle = BorderStyle.None
+            End Using
+        Finally
+            'fecha o aquivo de imagem
+            fs.Close()
+            'deletando o arquivo
+            File.Delete(caminhoGrafico)
+        End Try
     End Sub
 
 End Class
