@@ -25,12 +25,16 @@ Partial Public Class frmSecoesIrregularesCritico
 
 
         fs = New FileStream(caminhoGrafico, FileMode.Open, FileAccess.Read)
-        PictureBox1.BackgroundImage = Image.FromStream(fs)
+        Using img As Image = Image.FromStream(fs)
+            PictureBox1.BackgroundImage = New System.Drawing.Bitmap(img)
+        End Using
         PictureBox1.BorderStyle = BorderStyle.None
         fs.Close()
 
         File.Delete(caminhoGrafico)
     End Sub
+    Private macroFalhou As Boolean
+
     Private Sub formataDadosEntrada()
         'This function enables frameDados
 
@@ -83,6 +87,7 @@ Partial Public Class frmSecoesIrregularesCritico
         'Calcula 
         If optProfundidade.Checked Then
             calcularProfundidade()
+            If macroFalhou Then Exit Sub
 
         ElseIf optVazao.Checked Then
             calcularVazao()
@@ -112,6 +117,7 @@ Partial Public Class frmSecoesIrregularesCritico
 
         ' The discharge goes to O3. The macros "inicio" and then "ycritico" read it in that order.
         xlw.Application.Cells(3, 15).Value = vazao
+        macroFalhou = False
         Try
 
             xl.Run("inicio")
@@ -119,6 +125,9 @@ Partial Public Class frmSecoesIrregularesCritico
             MessageBox.Show(ex.Message, _
                             "Aviso", _
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
+            macroFalhou = True
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         Try
@@ -127,6 +136,9 @@ Partial Public Class frmSecoesIrregularesCritico
             MessageBox.Show(ey.Message, _
                             "Aviso", _
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
+            macroFalhou = True
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         ' Cells(row, column) mapping: P3 critical depth, F3 area, G3 perimeter, K3 hydraulic
@@ -259,9 +271,11 @@ Partial Public Class frmSecoesIrregularesCritico
 
         If optVazao.Checked = True Then
 
-            ' The text is converted implicitly to Double. Non-numeric text throws
-            ' InvalidCastException instead of returning False.
-            profundidade = txtVariavel01.Text
+            ' The text is parsed as Double. Non-numeric text returns False.
+            If Not Double.TryParse(txtVariavel01.Text, profundidade) Then
+                MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return False
+            End If
             ' The elevation must be positive, not below minpt and not above maxprof.
             If profundidade <= 0 Or profundidade < minpt Then
                 MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -274,13 +288,16 @@ Partial Public Class frmSecoesIrregularesCritico
             End If
 
         ElseIf optProfundidade.Checked = True Then
-            vazao = txtVariavel01.Text
+            If Not Double.TryParse(txtVariavel01.Text, vazao) Then
+                MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return False
+            End If
             If vazao <= 0 Then
                 MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
 
-            If vazao > maxvaz Or profundidade > maxprof Then
+            If vazao > maxvaz Then
                 MessageBox.Show("Atenção! A vazão fornecida excede a capacidade máxima de vazão do canal. Digite outro valor.", _
                                 "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
