@@ -403,20 +403,24 @@ Partial Public Class frmSecoesIrregularesCritico
     End Sub
 
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' The two macros run in this order. A failure in either one is only shown to the user, so
-        ' the later steps still run and read whatever the sheet currently holds.
+        ' The two macros run in this order. A failure in either one is shown to the user, the
+        ' workbook is closed without saving and the later steps are skipped.
         consultaPlanilha()
 
         Try
             xl.Run("subumesq")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         Try
             xl.Run("LEcorr")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         ' Application.Cells refers to the active sheet. Row 4/5, column 11 hold the left and right
