@@ -145,18 +145,22 @@ Partial Public Class frmSecoesIrregularesCritico
         End If
         consultaPlanilha()
 
-        ' A failed macro only shows its message; the next macro and the cell reads still run, so
-        ' the values read may be left over from before.
+        ' A failed macro shows its message, and the workbook is then closed without saving, so
+        ' no values left over from before are read or shown.
         Try
             xl.Run("NAcorrect")
         Catch exc As Exception
             MessageBox.Show(exc.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         Try
             xl.Run("namais")
         Catch exc As Exception
             MessageBox.Show(exc.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
         ' Level and results come through the workbook's Application, so every read must happen
         ' before Save and Close below.
@@ -178,12 +182,10 @@ Partial Public Class frmSecoesIrregularesCritico
             n_froude = xlw.Application.Cells(2, 14).Value
             velocidade = xlw.Application.Cells(1, 13).Value
             profluxo = xlw.Application.Cells(1, 5).Value
+            If nivelagua < maxprof Then
+                Button5.Enabled = True
+            End If
 
-
-        End If
-
-        If nivelagua < maxprof Then
-            Button5.Enabled = True
         End If
 
         If nivelagua > minpt Then
@@ -193,9 +195,9 @@ Partial Public Class frmSecoesIrregularesCritico
         xlw.Save()
         xlw.Close()
 
-        ' A depth of 0 gives Infinity or NaN here, not an error, since both values are Double.
+        ' A wetted perimeter of 0 gives Infinity or NaN here, not an error, since both values are Double.
         ' Example: 2.4 / 0.8 = 3.0.
-        raiohid = area / profundidade
+        raiohid = area / perimetro
 
         ' Three decimals, so 1.2 is shown as 1.200.
         Label24.Text = Format(nivelagua, "F3")
@@ -226,12 +228,16 @@ Partial Public Class frmSecoesIrregularesCritico
             xl.Run("NAcorrect")
         Catch exc As Exception
             MessageBox.Show(exc.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         Try
             xl.Run("namenos1")
         Catch exc As Exception
             MessageBox.Show(exc.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
         nivelagua = xlw.Application.Cells(3, 5).Value
 
@@ -250,16 +256,15 @@ Partial Public Class frmSecoesIrregularesCritico
             n_froude = xlw.Application.Cells(2, 14).Value
             velocidade = xlw.Application.Cells(1, 13).Value
             profluxo = xlw.Application.Cells(1, 5).Value
-        End If
-
-        If nivelagua > minpt Then
-            Button8.Enabled = True
+            If nivelagua > minpt Then
+                Button8.Enabled = True
+            End If
         End If
 
         xlw.Save()
         xlw.Close()
 
-        raiohid = area / profundidade
+        raiohid = area / perimetro
 
         Label24.Text = Format(nivelagua, "F3")
 
