@@ -193,14 +193,18 @@ Partial Public Class frmSecoesIrregularesGV
         ChartFront.ToImage(caminhoGrafico, System.Drawing.Imaging.ImageFormat.Png)
 
         fs = New FileStream(caminhoGrafico, FileMode.Open, FileAccess.Read)
-        picGraphic.BackgroundImage = System.Drawing.Image.FromStream(fs)
-        picGraphic.BorderStyle = BorderStyle.None
+        Try
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                picGraphic.BackgroundImage = New System.Drawing.Bitmap(img)
+                picGraphic.BorderStyle = BorderStyle.None
 
-        PictureBox1.BackgroundImage = System.Drawing.Image.FromStream(fs)
-        PictureBox1.BorderStyle = BorderStyle.None
-
-        fs.Close()
-        File.Delete(caminhoGrafico)
+                PictureBox1.BackgroundImage = New System.Drawing.Bitmap(img)
+                PictureBox1.BorderStyle = BorderStyle.None
+            End Using
+        Finally
+            fs.Close()
+            File.Delete(caminhoGrafico)
+        End Try
 
     End Sub
 
@@ -218,12 +222,15 @@ Partial Public Class frmSecoesIrregularesGV
         ChartFront.ToImage(caminhoGrafico, System.Drawing.Imaging.ImageFormat.Png)
 
         fs = New FileStream(caminhoGrafico, FileMode.Open, FileAccess.Read)
-
-        PictureBox1.BackgroundImage = System.Drawing.Image.FromStream(fs)
-        PictureBox1.BorderStyle = BorderStyle.None
-
-        fs.Close()
-        File.Delete(caminhoGrafico)
+        Try
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                PictureBox1.BackgroundImage = New System.Drawing.Bitmap(img)
+            End Using
+            PictureBox1.BorderStyle = BorderStyle.None
+        Finally
+            fs.Close()
+            File.Delete(caminhoGrafico)
+        End Try
 
     End Sub
 
@@ -419,6 +426,10 @@ Partial Public Class frmSecoesIrregularesGV
             Button7.Enabled = True
             Button1.Enabled = True
             Button2.Enabled = True
+            Button6.Visible = True
+            Button7.Visible = True
+            Button1.Visible = True
+            Button2.Visible = True
 
         Else
 
@@ -437,7 +448,7 @@ Partial Public Class frmSecoesIrregularesGV
             txtVariavel06.Enabled = False
             txtVariavel05.Enabled = False
 
-            ' These four buttons are hidden here, while the checked branch only enables them.
+            ' These four buttons are hidden here and shown again by the checked branch.
             Button6.Visible = False
             Button7.Visible = False
             Button1.Visible = False
