@@ -4,6 +4,8 @@ Imports Excel = Microsoft.Office.Interop.Excel
 Partial Public Class frmSecoesIrregularesGV
     Inherits System.Windows.Forms.Form
 
+    Private falhaProfundidade As Boolean
+
 
     Private Sub btnCalcular_Click(sender As System.Object, e As System.EventArgs) Handles btnCalcular.Click
 
@@ -44,7 +46,7 @@ Partial Public Class frmSecoesIrregularesGV
 
         End If
 
-
+        falhaProfundidade = False
         If optProfundidade.Checked Then
             Call calcularProfundidade()
         ElseIf optVazao.Checked Then
@@ -54,6 +56,7 @@ Partial Public Class frmSecoesIrregularesGV
         ElseIf optDeclividade.Checked Then
             Call calcularDeclividade()
         End If
+        If falhaProfundidade Then Exit Sub
 
         ' The calculation has already saved and closed the workbook, so the results shown next
         ' come after this second call.
@@ -102,13 +105,19 @@ Partial Public Class frmSecoesIrregularesGV
             Catch ex As Exception
 
                 MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaProfundidade = True
+                xlw.Close(False)
+                Exit Sub
             End Try
-            ' Each macro failure only shows its message, and the steps after it still run.
+            ' A macro failure shows its message and ends the calculation without saving.
             Try
                 xl.Run("LEpt")
             Catch ex As Exception
 
                 MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaProfundidade = True
+                xlw.Close(False)
+                Exit Sub
             End Try
 
             ladoesq = CType(xlw.Application.Cells(4, 11), Excel.Range).Value
@@ -124,10 +133,12 @@ Partial Public Class frmSecoesIrregularesGV
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            falhaProfundidade = True
+            xlw.Close(False)
+            Exit Sub
         End Try
 
-        ' These reads run even when ynormal failed, so a failed macro leaves the previous values
-        ' in these fields.
+        ' These reads run only when ynormal succeeded.
         profundidade = CType(xlw.Application.Cells(3, 17), Excel.Range).Value
         area = CType(xlw.Application.Cells(3, 6), Excel.Range).Value
         perimetro = CType(xlw.Application.Cells(3, 7), Excel.Range).Value
@@ -175,12 +186,18 @@ Partial Public Class frmSecoesIrregularesGV
             Catch ex As Exception
 
                 MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaProfundidade = True
+                xlw.Close(False)
+                Exit Sub
             End Try
             Try
                 xl.Run("LEpt")
             Catch ex As Exception
 
                 MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaProfundidade = True
+                xlw.Close(False)
+                Exit Sub
             End Try
             ladoesq = CType(xlw.Application.Cells(4, 11), Excel.Range).Value
             ladodir = CType(xlw.Application.Cells(5, 11), Excel.Range).Value
