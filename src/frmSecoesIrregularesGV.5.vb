@@ -32,12 +32,14 @@ Partial Public Class frmSecoesIrregularesGV
             xlw.Application.Cells(50, 17).Value = ladodir
 
             Try
-                ' A failing macro only shows its message; the code after it still runs and reads
-                ' whatever the cells already hold.
+                ' A failing macro shows its message and ends the calculation without saving.
                 xl.Run("LDpt")
             Catch a
 
                 MessageBox.Show(a.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaProfundidade = True
+                xlw.Close(False)
+                Exit Sub
 
             End Try
 
@@ -46,6 +48,9 @@ Partial Public Class frmSecoesIrregularesGV
             Catch b
 
                 MessageBox.Show(b.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaProfundidade = True
+                xlw.Close(False)
+                Exit Sub
 
             End Try
 
@@ -64,6 +69,9 @@ Partial Public Class frmSecoesIrregularesGV
         Catch c
 
             MessageBox.Show(c.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            falhaProfundidade = True
+            xlw.Close(False)
+            Exit Sub
 
         End Try
 
@@ -122,6 +130,9 @@ Partial Public Class frmSecoesIrregularesGV
             Catch a
 
                 MessageBox.Show(a.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaProfundidade = True
+                xlw.Close(False)
+                Exit Sub
 
             End Try
 
@@ -130,6 +141,9 @@ Partial Public Class frmSecoesIrregularesGV
             Catch b
 
                 MessageBox.Show(b.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaProfundidade = True
+                xlw.Close(False)
+                Exit Sub
 
             End Try
             ladoesq = CDbl(xlw.Application.Cells(4, 11).Value)
@@ -143,6 +157,9 @@ Partial Public Class frmSecoesIrregularesGV
         Catch C
 
             MessageBox.Show(C.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            falhaProfundidade = True
+            xlw.Close(False)
+            Exit Sub
 
         End Try
 
