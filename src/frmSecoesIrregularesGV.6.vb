@@ -92,7 +92,7 @@ Partial Public Class frmSecoesIrregularesGV
                 MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
-            If vazao > maxvaz Or profundidade > maxprof Then
+            If vazao > maxvaz Then
                 MessageBox.Show("Atenção! A vazão fornecida excede a capacidade máxima de vazão do canal. Digite outro valor.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
 
@@ -106,7 +106,7 @@ Partial Public Class frmSecoesIrregularesGV
             vazao = CDbl(txtVariavel01.Text)
             profundidade = CDbl(txtVariavel02.Text)
             coefManningCalha = CDbl(txtVariavel03.Text)
-            If vazao <= 0 Or profundidade <= 0 Or coefManningCalha <= 0 Then
+            If vazao <= 0 Or profundidade <= 0 Or coefManningCalha <= 0 Or profundidade < minpt Then
                 MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
 
