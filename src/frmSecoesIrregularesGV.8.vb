@@ -173,11 +173,13 @@ Partial Public Class frmSecoesIrregularesGV
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         consultaPlanilha()
         Try
-            ' A failing macro only shows a message, and the steps after it still run. The
-            ' correction macro and the cell reads then work on a sheet that was not shifted.
+            ' A failing macro shows a message, and the workbook is then closed without saving,
+            ' so the correction macro and the cell reads do not run on an unshifted sheet.
             xl.Run("subumesq")
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
         Try
             ' Left-side shifts are followed by LEcorr, and right-side shifts use LDcorr.
@@ -215,6 +217,8 @@ Partial Public Class frmSecoesIrregularesGV
             xl.Run("somaumesq")
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
         Try
             xl.Run("LEcorr")
@@ -243,6 +247,8 @@ Partial Public Class frmSecoesIrregularesGV
             xl.Run("somaumdir")
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
         Try
             xl.Run("LDcorr")
@@ -271,6 +277,8 @@ Partial Public Class frmSecoesIrregularesGV
             xl.Run("subumdir")
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
         Try
             xl.Run("LDcorr")
