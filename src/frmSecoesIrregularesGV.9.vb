@@ -14,18 +14,22 @@ Partial Public Class frmSecoesIrregularesGV
 
         consultaPlanilha()
 
-        ' A failing macro only shows its message; the cells below are still read with whatever
-        ' values they hold.
+        ' A failing macro shows its message, and the workbook is then closed without saving, so
+        ' no values left over from before are read or shown.
         Try
             xl.Run("NAcorrect")
         Catch exception As Exception
             MessageBox.Show(exception.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         Try
             xl.Run("namais")
         Catch exception As Exception
             MessageBox.Show(exception.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         ' Application.Cells addresses the active worksheet of the Excel instance, so these reads
@@ -54,10 +58,9 @@ Partial Public Class frmSecoesIrregularesGV
             n_froude = CDbl(xlw.Application.Cells(2, 14).Value)
             velocidade = CDbl(xlw.Application.Cells(1, 13).Value)
             profluxo = CDbl(xlw.Application.Cells(1, 5).Value)
-        End If
-
-        If (nivelagua < maxprof) Then
-            Button5.Enabled = True
+            If (nivelagua < maxprof) Then
+                Button5.Enabled = True
+            End If
         End If
 
         If nivelagua > minpt Then
@@ -68,8 +71,8 @@ Partial Public Class frmSecoesIrregularesGV
         ' closed.
         xlw.Save()
         xlw.Close()
-        ' Double division, so a zero depth gives Infinity or NaN instead of raising an error.
-        raiohid = area / profundidade
+        ' Double division, so a zero perimeter gives Infinity or NaN instead of raising an error.
+        raiohid = area / perimetro
 
         Label24.Text = Format(nivelagua, "F3")
 
@@ -97,6 +100,8 @@ Partial Public Class frmSecoesIrregularesGV
             xl.Run("NAcorrect")
         Catch exception As Exception
             MessageBox.Show(exception.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         Try
@@ -104,6 +109,8 @@ Partial Public Class frmSecoesIrregularesGV
             xl.Run("namenos1")
         Catch exception As Exception
             MessageBox.Show(exception.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         coefManningCalha = CDbl(xlw.Application.Cells(3, 9).Value)
@@ -126,15 +133,14 @@ Partial Public Class frmSecoesIrregularesGV
             n_froude = CDbl(xlw.Application.Cells(2, 14).Value)
             velocidade = CDbl(xlw.Application.Cells(1, 13).Value)
             profluxo = CDbl(xlw.Application.Cells(1, 5).Value)
-        End If
-
-        If nivelagua > minpt Then
-            Button8.Enabled = True
+            If nivelagua > minpt Then
+                Button8.Enabled = True
+            End If
         End If
 
         xlw.Save()
         xlw.Close()
-        raiohid = area / profundidade
+        raiohid = area / perimetro
 
         Label24.Text = Format(nivelagua, "F3")
 
