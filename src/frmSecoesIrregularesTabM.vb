@@ -90,7 +90,7 @@ Friend Class frmSecoesIrregularesTabM
 		Sela = True
 		
 		' All three options are re-enabled and unchecked, so a choice made for the previous item
-		' does not carry over. Inserir is left as it was.
+		' does not carry over. Inserir stays off until an option is checked again.
 		optsr_TM_1.Enabled = True
 		optsr_TM_2.Enabled = True
 		optsr_TM_3.Enabled = True
@@ -98,6 +98,7 @@ Friend Class frmSecoesIrregularesTabM
 		optsr_TM_1.Checked = False
 		optsr_TM_2.Checked = False
 		optsr_TM_3.Checked = False
+		cmdsr_TM_Inserir.Enabled = False
 		
 		' The combo stays disabled until one type is checked, so False here means natural.
 		Select Case optsr_TM_artificial.Checked
@@ -183,7 +184,7 @@ Friend Class frmSecoesIrregularesTabM
                         lblsr_TM_22.Text = CStr(0.035)
                         lblsr_TM_33.Text = CStr(0.07)
 
-                    Case 6 'Rocha sem revestimento
+                    Case 10
                         lblsr_TM_11.Text = CStr(0.01)
                         lblsr_TM_22.Text = CStr(0.012)
                         lblsr_TM_33.Text = CStr(0.014)
@@ -201,7 +202,7 @@ Friend Class frmSecoesIrregularesTabM
                         lblsr_TM_11.Text = CStr(0.016)
                         lblsr_TM_22.Text = CStr(0.023)
                         lblsr_TM_33.Text = CStr(0.028)
-                    Case 10
+                    Case 6 'Rocha sem revestimento
                         lblsr_TM_11.Text = CStr(0.025)
                         lblsr_TM_22.Text = CStr(0.035)
                         lblsr_TM_33.Text = CStr(0.04)

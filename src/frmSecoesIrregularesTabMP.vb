@@ -87,6 +87,7 @@ Friend Class frmSecoesIrregularesTabMP
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        cmdsr_TM_Inserir.Enabled = False
         ' False selects the natural table, True the artificial one; the index meanings differ
         ' between the two.
         Select Case optsr_TM_artificial.Checked
@@ -162,7 +163,7 @@ Friend Class frmSecoesIrregularesTabMP
                         lblsr_TM_11.Text = 0.025
                         lblsr_TM_22.Text = 0.035
                         lblsr_TM_33.Text = 0.07
-                    Case 6
+                    Case 10
                         lblsr_TM_11.Text = 0.01
                         lblsr_TM_22.Text = 0.012
                         lblsr_TM_33.Text = 0.014
@@ -178,7 +179,7 @@ Friend Class frmSecoesIrregularesTabMP
                         lblsr_TM_11.Text = 0.016
                         lblsr_TM_22.Text = 0.023
                         lblsr_TM_33.Text = 0.028
-                    Case 10
+                    Case 6
                         lblsr_TM_11.Text = 0.025
                         lblsr_TM_22.Text = 0.035
                         lblsr_TM_33.Text = 0.04

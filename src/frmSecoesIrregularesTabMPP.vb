@@ -124,6 +124,7 @@ Friend Class frmSecoesIrregularesTabMPP
 		optsr_TM_1.Checked = False
 		optsr_TM_2.Checked = False
 		optsr_TM_3.Checked = False
+		cmdsr_TM_Inserir.Enabled = False
 		
 		' The False branch holds the natural-channel values. The combo stays disabled until one of
 		' the two kinds is picked, so it does not run with neither kind checked.
@@ -260,7 +261,7 @@ Friend Class frmSecoesIrregularesTabMPP
 							lblsr_TM_22.Text = CStr(0.035)
 							lblsr_TM_33.Text = CStr(0.07)
 							
-						Case 6 '__15
+						Case 10 '__15
 							lblsr_TM_11.Text = CStr(0.01)
 							lblsr_TM_22.Text = CStr(0.012)
 							lblsr_TM_33.Text = CStr(0.014)
@@ -280,7 +281,7 @@ Friend Class frmSecoesIrregularesTabMPP
 							lblsr_TM_22.Text = CStr(0.023)
 							lblsr_TM_33.Text = CStr(0.028)
 							
-						Case 10 '____19
+						Case 6 '____19
 							lblsr_TM_11.Text = CStr(0.025)
 							lblsr_TM_22.Text = CStr(0.035)
 							lblsr_TM_33.Text = CStr(0.04)
