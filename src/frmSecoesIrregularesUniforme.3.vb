@@ -81,17 +81,15 @@ Partial Public Class frmSecoesIrregularesUniforme
         DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
 
 
-        ' The workbook is opened before limpaPontosPlanilha runs, so that call finds it already
+        ' The workbook is opened before limpaPontosPlanilha runs, which is skipped if it fails to
         ' open.
         consultaPlanilha()
 
-        limpaPontosPlanilha()
+        If xlw IsNot Nothing Then limpaPontosPlanilha()
 
     End Sub
 
     Private Sub Form_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
-        Me.Dispose()
 
         Dim myProcess As System.Diagnostics.Process
         Dim myProcesses() As System.Diagnostics.Process
@@ -104,7 +102,6 @@ Partial Public Class frmSecoesIrregularesUniforme
             ' only the one this form opened.
             If myProcess.MainWindowTitle.Trim = "" Then myProcess.Kill()
         Next
-        Close()
 
 
     End Sub
@@ -122,6 +119,7 @@ Partial Public Class frmSecoesIrregularesUniforme
             'Abre o arquivo da planilha
             xlw = xl.Workbooks.Open(caminhoExcel)
         Catch ex As Exception
+            xlw = Nothing
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
 
