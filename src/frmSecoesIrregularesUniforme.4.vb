@@ -211,15 +211,18 @@ Partial Public Class frmSecoesIrregularesUniforme
 
         fs = New System.IO.FileStream(caminhoGrafico, FileMode.Open, FileAccess.Read)
 
-        picGraphic.BackgroundImage = System.Drawing.Image.FromStream(fs)
-        picGraphic.BorderStyle = BorderStyle.None
+        Try
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                picGraphic.BackgroundImage = New System.Drawing.Bitmap(img)
+                picGraphic.BorderStyle = BorderStyle.None
 
-        PictureBox1.BackgroundImage = System.Drawing.Image.FromStream(fs)
-        PictureBox1.BorderStyle = BorderStyle.None
-
-        fs.Close()
-
-        File.Delete(caminhoGrafico)
+                PictureBox1.BackgroundImage = New System.Drawing.Bitmap(img)
+                PictureBox1.BorderStyle = BorderStyle.None
+            End Using
+        Finally
+            fs.Close()
+            File.Delete(caminhoGrafico)
+        End Try
 
     End Sub
 
@@ -235,12 +238,15 @@ Partial Public Class frmSecoesIrregularesUniforme
 
         fs = New System.IO.FileStream(caminhoGrafico, FileMode.Open, FileAccess.Read)
 
-        PictureBox1.BackgroundImage = System.Drawing.Image.FromStream(fs)
-        PictureBox1.BorderStyle = BorderStyle.None
-
-        fs.Close()
-
-        File.Delete(caminhoGrafico)
+        Try
+            Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                PictureBox1.BackgroundImage = New System.Drawing.Bitmap(img)
+            End Using
+            PictureBox1.BorderStyle = BorderStyle.None
+        Finally
+            fs.Close()
+            File.Delete(caminhoGrafico)
+        End Try
 
     End Sub
 
