@@ -7,6 +7,8 @@ Imports Microsoft.Office
 Partial Public Class frmSecoesIrregularesUniforme
     Inherits System.Windows.Forms.Form
 
+    Private falhaCalculo As Boolean = False
+
     Private Sub btnCalcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalcular.Click
 
         If frameDados.Enabled = False Then
@@ -44,6 +46,7 @@ Partial Public Class frmSecoesIrregularesUniforme
                     CorrectLados()
                 End If
 
+                falhaCalculo = False
                 If optProfundidade.Checked = True Then
                     calcularProfundidade()
                 ElseIf optVazao.Checked = True Then
@@ -52,6 +55,10 @@ Partial Public Class frmSecoesIrregularesUniforme
                     calcularManning()
                 ElseIf optDeclividade.Checked = True Then
                     calcularDeclividade()
+                End If
+
+                If falhaCalculo = True Then
+                    Exit Sub
                 End If
 
                 ' calcularProfundidade and calcularVazao save and close xlw before returning,
@@ -94,17 +101,22 @@ Partial Public Class frmSecoesIrregularesUniforme
             ' the entered ones.
             xl.Cells(45, 17).Value = ladoesq
             xl.Cells(50, 17).Value = ladodir
-            ' A failing macro only shows its message. The later reads still take whatever the
-            ' cells hold.
+            ' A failing macro shows its message and ends the calculation without saving.
             Try
                 xl.Run("LDpt")
             Catch Ex As Exception
                 MessageBox.Show(Ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaCalculo = True
+                xlw.Close(False)
+                Exit Sub
             End Try
             Try
                 xl.Run("LEpt")
             Catch Ex As Exception
                 MessageBox.Show(Ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaCalculo = True
+                xlw.Close(False)
+                Exit Sub
             End Try
             ladoesq = xl.Cells(4, 11).Value
             ladodir = xl.Cells(5, 11).Value
@@ -116,6 +128,9 @@ Partial Public Class frmSecoesIrregularesUniforme
             xl.Run("ynormal")
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            falhaCalculo = True
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         ' Depth is read from Q3 after ynormal; E3 is the water level.
@@ -167,11 +182,17 @@ Partial Public Class frmSecoesIrregularesUniforme
                 xl.Run("LDpt")
             Catch Ex As Exception
                 MessageBox.Show(Ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaCalculo = True
+                xlw.Close(False)
+                Exit Sub
             End Try
             Try
                 xl.Run("LEpt")
             Catch Ex As Exception
                 MessageBox.Show(Ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaCalculo = True
+                xlw.Close(False)
+                Exit Sub
             End Try
             ladoesq = xl.Cells(4, 11).Value
             ladodir = xl.Cells(5, 11).Value
