@@ -43,11 +43,17 @@ Partial Public Class frmSecoesIrregularesUniforme
             'Chama a Macro
             Try : xl.Run("LDpt")
             Catch ex As Exception : MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaCalculo = True
+                xlw.Close(False)
+                Exit Sub
             End Try
 
             'Chama a macro que calcula as bandas de planicie para o lado esquerdo
             Try : xl.Run("LEpt")
             Catch ex As Exception : MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaCalculo = True
+                xlw.Close(False)
+                Exit Sub
             End Try
 
             ' The widths are read back after the macros, so the sheet's values replace the ones
@@ -62,6 +68,10 @@ Partial Public Class frmSecoesIrregularesUniforme
         'Chama a Macro para achar a Declividade
         Try : xl.Run("variaI")
         Catch ex As Exception : MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            falhaCalculo = True
+            'Fecha o arquivo sem salvar
+            xlw.Close(False)
+            Exit Sub
         End Try
 
 
@@ -122,11 +132,17 @@ Partial Public Class frmSecoesIrregularesUniforme
             'Chama a Macro
             Try : xl.Run("LDpt")
             Catch ex As Exception : MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaCalculo = True
+                xlw.Close(False)
+                Exit Sub
             End Try
 
             'Chama a macro que calcula as bandas de planicie para o lado esquerdo
             Try : xl.Run("LEpt")
             Catch ex As Exception : MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                falhaCalculo = True
+                xlw.Close(False)
+                Exit Sub
             End Try
 
             ladoesq = xlw.Application.Cells(4, 11).Value
@@ -139,6 +155,9 @@ Partial Public Class frmSecoesIrregularesUniforme
         'Chama a Macro para achar a propriedade de Manning
         Try : xl.Run("Naequi")
         Catch ex As Exception : MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            falhaCalculo = True
+            xlw.Close(False)
+            Exit Sub
         End Try
 
         ' The solved channel coefficient replaces the value held in the form.
