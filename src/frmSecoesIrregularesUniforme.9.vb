@@ -22,17 +22,21 @@ Partial Public Class frmSecoesIrregularesUniforme
 
 		consultaPlanilha()
 		Try
-			' "NAcorrect" runs before the level macro. A macro error only shows a message, and the
-			' cells are still read afterwards.
+			' "NAcorrect" runs before the level macro. A macro error shows a message and closes the
+			' workbook without saving, so no cells are read afterwards.
 			xl.Run("NAcorrect")
 		Catch ex As Exception
 			MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+			xlw.Close(False)
+			Exit Sub
 		End Try
 
 		Try
 			xl.Run("namais")
 		Catch ex As Exception
 			MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+			xlw.Close(False)
+			Exit Sub
 		End Try
 
 
@@ -64,9 +68,9 @@ Partial Public Class frmSecoesIrregularesUniforme
 			n_froude = xlw.Application.Cells(2, 14).Value
 			velocidade = xlw.Application.Cells(1, 13).Value
 			profluxo = xlw.Application.Cells(1, 5).Value
-		End If
-		If nivelagua < maxprof Then
-			Button5.Enabled = True
+			If nivelagua < maxprof Then
+				Button5.Enabled = True
+			End If
 		End If
 
 		If nivelagua > minpt Then
@@ -109,12 +113,16 @@ Partial Public Class frmSecoesIrregularesUniforme
 			xl.Run("NAcorrect")
 		Catch ex As Exception
 			MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+			xlw.Close(False)
+			Exit Sub
 		End Try
 
 		Try
 			xl.Run("namenos1")
 		Catch ex As Exception
 			MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+			xlw.Close(False)
+			Exit Sub
 		End Try
 
 		coefManningCalha = xlw.Application.Cells(3, 9).Value
@@ -140,10 +148,9 @@ Partial Public Class frmSecoesIrregularesUniforme
 			n_froude = xlw.Application.Cells(2, 14).Value
 			velocidade = xlw.Application.Cells(1, 13).Value
 			profluxo = xlw.Application.Cells(1, 5).Value
-		End If
-
-		If nivelagua > minpt Then
-			Button8.Enabled = True
+			If nivelagua > minpt Then
+				Button8.Enabled = True
+			End If
 		End If
 
 		xlw.Save()
