@@ -93,6 +93,8 @@ Friend Class frmSecoesRegularesTabM
         optsr_TM_1.Checked = False
         optsr_TM_2.Checked = False
         optsr_TM_3.Checked = False
+        Y = 0
+        cmdsr_TM_Inserir.Enabled = False
         ' Case False takes the natural table and Case Habilitar, which is always True, takes the
         ' artificial table. The indexes in each table follow the order in which the matching
         ' CheckedChanged handler adds its combo items. Adding, removing or reordering an item
@@ -230,7 +232,8 @@ Friend Class frmSecoesRegularesTabM
         Dim Habilitar As Boolean = True
         ' Shape code Y1 is 1 for rectangular, 2 for trapezoidal, 3 for triangular and 4 for
         ' circular. All three calculation forms are tested, and the first shape found checked on
-        ' any of them wins, in this order. If none is checked, Y1 stays 0 and nothing is copied
+        ' any of them wins, in this order, except that a circular section on the uniform-flow form
+        ' is taken from that form below. If none is checked, Y1 stays 0 and nothing is copied
         ' below.
         If frmcn_sr.optsr_retangular.Checked Or frmGVariado.optgv_retangular.Checked Or frmMaxEf.optme_retangular.Checked Then
             Y1 = 1
@@ -246,6 +249,7 @@ Friend Class frmSecoesRegularesTabM
         ' field is written.
         Select Case Esc_Livres.Form
             Case "Uniforme - Seções regulares"
+                If frmcn_sr.optsr_circular.Checked Then Y1 = 4
                 If frmcn_sr.optsr_Profundidade.Checked Then
                     Y2 = 1
                 ElseIf frmcn_sr.optsr_Vazao.Checked Then
