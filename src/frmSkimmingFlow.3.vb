@@ -439,7 +439,7 @@ Partial Friend Class frmSkimmingFlow
                                 V_rep = q_quadrado / y_representative
                                 L_s_Lc = q_quadrado / y_full
                                 X_energy = Energ_residual_Escadas(y_representative, Yc, tetha, tetha_rad, L_attrition, h, TipoE, Classificação)
-                                Impressão_de_resultados_Escadas(Math.Round(tetha, 3), Math.Round(q_quadrado, 3), Math.Round(Yc, 3), Math.Round(Concentration_meanair, 3), Math.Round(Coef_max, 3), Math.Round(y_full, 3), Math.Round(y_wall, 3), Math.Round(V_rep, 3), Math.Round(X_energy, 3), Math.Round(h, 2), Math.Round(height_degr, 3), Math.Round(L_degrau, 3), Math.Round(L_s_Lc, 2), Math.Round(y_representative, 3))
+                                Impressão_de_resultados_Escadas(Math.Round(tetha, 3), Math.Round(q_quadrado, 3), Math.Round(Yc, 3), Math.Round(Concentration_meanair, 3), Math.Round(Coef_max, 3), Math.Round(y_full, 3), Math.Round(y_wall, 3), Math.Round(V_rep, 3), Math.Round(X_energy, 3), Math.Round(h, 2), Math.Round(height_degr, 3), Math.Round(L_degrau, 3), Math.Round(L_s_Lc, 3), Math.Round(y_representative, 3))
                                 Imagem_Escadas(TipoE, tetha)
                                 Relatório_Escadas()
                                 Exit Sub
