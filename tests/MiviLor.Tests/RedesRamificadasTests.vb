@@ -105,6 +105,19 @@ Public Class RedesRamificadasTests
     End Sub
 
     <Fact>
+    Public Sub TrechosEmBrancoEComprimentoNulo()
+        ' An empty segment count is replaced by nodes - 1, as a wrong one is.
+        Assert.Contains(Incorreta & "Entre com valores apropriados. Existem nós sobrando ou faltando.", Contar("5", ""))
+        Assert.Equal("4", f.Textrecho.Text)
+        Assert.Equal(4, f.GridTrechos.Rows.Count)
+        ' A section 0 m long is refused before anything is written.
+        Responder(Sub() f.Option1.Checked = True)
+        f.Textc.Text = "100" : f.Combodados.SelectedIndex = 0 : f.textdia.Text = "100" : f.Textcomtre.Text = "0"
+        Assert.Equal({Incorreta & "Entre com valor apropriado para o comprimento do trecho. Valor maior que 0."}, Responder(Sub() f.Command1.PerformClick()))
+        Assert.Null(f.GridTrechos(3, 0).Value)
+    End Sub
+
+    <Fact>
     Public Sub NosNaoNumericos()
         Dim vistas = Responder(Sub()
                                    f.Text1.Focus() : f.Text1.Text = "x" : f.Textrecho.Focus()
