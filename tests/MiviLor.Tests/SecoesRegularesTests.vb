@@ -167,6 +167,28 @@ Public Class SecoesRegularesTests
     End Sub
 
     <Fact>
+    Public Sub VariadoPassoEmDistancia()
+        Dim f = Variado()
+        f.optgv_retangular.Checked = True
+        f.optgv_deltaX.Checked = True
+        Digitar({f.txtgv_variável1, f.txtgv_variável2, f.txtgv_variável3, f.txtgv_variável4, f.txtgv_variável5, f.txtgv_intervalo}, "1", "0.013", "0", "1", "1.2", "100")
+        Assert.Empty(Responder(Sub() f.cmdgv_calcular.PerformClick()))
+        ' Horizontal bed: from yc = 0.46714 each 100 m step solves E2 = E1 + Sf·ΔX (Sf from the mean A
+        ' and Rh), giving 0.84574 … 1.16335; the last step to Yi = 1.2 is 70.426 m. Listed from Yi.
+        Assert.Equal({"0|1.2|0.833|0.243", "70.426|1.16335|0.86|0.254", "470.426|0.84574|1.182|0.41", "570.426|0.46714|2.141|1"},
+                     {Linha(f.GridPontosGV, 0), Linha(f.GridPontosGV, 1), Linha(f.GridPontosGV, 5), Linha(f.GridPontosGV, 6)})
+        f = Variado()
+        f.optgv_circular.Checked = True
+        f.optgv_deltaX.Checked = True
+        Digitar({f.txtgv_variável1, f.txtgv_variável2, f.txtgv_variável3, f.txtgv_variável4, f.txtgv_variável5, f.txtgv_intervalo}, "0.5", "0.013", "0.001", "1", "0.8", "50")
+        Assert.Empty(Responder(Sub() f.cmdgv_calcular.PerformClick()))
+        ' D = 1, M1 from Yi = 0.8: 50 m upstream y = 0.77157, A = 0.6503, T = D·sin(θ/2) = 0.8396, Fr = 0.279.
+        Assert.Equal(28, f.GridPontosGV.Rows.Count)
+        Assert.Equal({"1300|0.77157|0.769|0.279", "1350|0.8|0.742|0.258"}, {Linha(f.GridPontosGV, 26), Linha(f.GridPontosGV, 27)})
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub VariadoComErroNaoDesenhaNemRelata()
         Dim f = Variado()
         f.optgv_retangular.Checked = True
