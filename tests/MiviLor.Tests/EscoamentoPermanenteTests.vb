@@ -158,6 +158,8 @@ Public Class EscoamentoPermanenteTests
         Assert.Contains("Coeficiente C" & New String(vbTab, 6) & "100", linhas)
         Assert.Contains("Velocidade (m/s)" & New String(vbTab, 6) & "1.273239", linhas)
         Assert.Contains("Perda de Carga Unitária (m/m)" & New String(vbTab, 6) & "0.03140086", linhas)
+        Assert.Contains("Fórmula utilizada           " & New String(vbTab, 5) & "Hazen-Williams", linhas)
+        Assert.DoesNotContain("Perda de Carga", linhas)
         f.Close()
     End Sub
 

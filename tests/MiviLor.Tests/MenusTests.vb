@@ -60,7 +60,8 @@ Public Class MenusTests
             FechaTudo()
             Assert.Equal({rota.Item2}, Abre(rota.Item1))
         Next
-        ' The option windows: each option with Ok opens its calculator.
+        ' The option windows: each option with Ok opens its calculator. Options left checked from an
+        ' earlier choice open nothing more, and Ok is on when such an option's parent is chosen again.
         Dim l = Forms.frmEscoamentosLivres, h = Forms.frmEstruturasHidraulicas, s = Forms.frmSingularidades, c = Forms.frmCondutosForcados
         Dim opcoes As New List(Of Tuple(Of Form, Object(), Object, String)) From {
             Tuple.Create(Of Form, Object(), Object, String)(l, {l.optMaxEf}, l.cmdOk, "frmMaxEf"),
@@ -69,6 +70,10 @@ Public Class MenusTests
             Tuple.Create(Of Form, Object(), Object, String)(l, {l.optSR, l.optVariado, l.optGradualmente}, l.cmdOk, "frmGVariado"),
             Tuple.Create(Of Form, Object(), Object, String)(l, {l.optSR, l.optVariado, l.optBruscamente, l.optCaracterizacao}, l.cmdOk, "frmRessaltoHidraulico"),
             Tuple.Create(Of Form, Object(), Object, String)(l, {l.optSR, l.optCanaisEnro}, l.cmdOk, "frmCanaisEmEnrocamento"),
+            Tuple.Create(Of Form, Object(), Object, String)(l, {l.optSR, l.optUniforme, l.optMaxEf}, l.cmdOk, "frmMaxEf"),
+            Tuple.Create(Of Form, Object(), Object, String)(l, {l.optSR}, l.cmdOk, "frmcn_sr"),
+            Tuple.Create(Of Form, Object(), Object, String)(l, {l.optVariado, l.optGradualmente, l.optUniforme, l.optVariado}, l.cmdOk, "frmGVariado"),
+            Tuple.Create(Of Form, Object(), Object, String)(l, {l.optBruscamente, l.optCaracterizacao, l.optUniforme, l.optVariado, l.optGradualmente, l.optBruscamente}, l.cmdOk, "frmRessaltoHidraulico"),
             Tuple.Create(Of Form, Object(), Object, String)(h, {h.optBueiros}, h.cmdOk, "frmBueiros"),
             Tuple.Create(Of Form, Object(), Object, String)(h, {h.optBaciasDissipacao}, h.cmdOk, "frmBaciasDissipacao"),
             Tuple.Create(Of Form, Object(), Object, String)(h, {h.optBaciasDissipacaoEnro}, h.cmdOk, "frmBaciasEmEnrocamento"),
@@ -77,6 +82,7 @@ Public Class MenusTests
             Tuple.Create(Of Form, Object(), Object, String)(h, {h.optEscoamentoDegraus, h.optRE}, h.cmdOk, "frmRegimeEscoamento"),
             Tuple.Create(Of Form, Object(), Object, String)(h, {h.optEscoamentoDegraus, h.optCTD}, h.cmdOk, "frmCanaisTrechosDistintos"),
             Tuple.Create(Of Form, Object(), Object, String)(h, {h.optEscoamentoDegraus, h.optQS}, h.cmdOk, "frmQuedas"),
+            Tuple.Create(Of Form, Object(), Object, String)(h, {h.optBueiros, h.optEscoamentoDegraus}, h.cmdOk, "frmQuedas"),
             Tuple.Create(Of Form, Object(), Object, String)(s, {s.optCurvasCanais}, s.cmdOk, "frmCurvas"),
             Tuple.Create(Of Form, Object(), Object, String)(s, {s.optConfluCanais}, s.cmdOk, "frmConfluencias"),
             Tuple.Create(Of Form, Object(), Object, String)(c, {c.optCSimples, c.optEscPermanente}, c.cmdOk, "frmEscoamentoPermanente")}

@@ -92,6 +92,7 @@ Public Class RessaltoTests
     Public Sub DadosRejeitados()
         Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Calcular(0, True, "2", "1"))
         Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Calcular(0, True, "2", "0", "0.3"))
+        Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Calcular(0, True, "2", ",", "0.3"))
         ' yc = 0.74: Y1 = 0.8 and Y2 = 0.5 are on the wrong side of it.
         Assert.Contains("profundidade a montante (Y1) é maior que a profundidade crítica", Calcular(0, True, "2", "1", "0.8").Single())
         Assert.Contains("profundidade a jusante (Y2) é menor que a profundidade crítica", Calcular(0, False, "2", "1", "0.5").Single())
