@@ -91,6 +91,11 @@ Public Class DegrausTests
             f.txtProfInicialCanal.Text = "0.8"
             f.txtLarguraFinalCanal.Text = "2"
             Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdMontar.PerformClick()))
+            ' A lone separator (a typed point becomes a comma) reads as zero instead of crashing.
+            f.txtNumeroTrechos.Text = ""
+            Digitar(f.txtNumeroTrechos, "."c)
+            Assert.Equal(",", f.txtNumeroTrechos.Text)
+            Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdMontar.PerformClick()))
             ' A typed digit enables Confirmar, but with no table built it only points to Montar.
             Digitar(f.txtVazaoEntrada, "3"c)
             Assert.Equal({"Aviso!: Clique em 'Montar Tabela' para confirmar novas entradas de dados!"}, Responder(Sub() f.cmdConfirmar.PerformClick()))
