@@ -59,8 +59,10 @@ Public Class EstruturasTests
         f.Show()
         f.txtLargura_bacias.Text = "1" : f.txtY1_bacias.Text = "1"
         Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.cmdCalcular_bacias.PerformClick()))
-        f.txtVazao_Bacias.Text = "0"
-        Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdCalcular_bacias.PerformClick()))
+        For Each vazao In {"0", ","}
+            f.txtVazao_Bacias.Text = vazao
+            Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdCalcular_bacias.PerformClick()))
+        Next
         ' Fr = 1/√9.81 = 0.32 < 1.2
         f.txtVazao_Bacias.Text = "1"
         Assert.Equal({"Aviso!: Os resultados obtidos estão fora do intervalo estabelecido para o cálculo. Tente outros dados."}, Responder(Sub() f.cmdCalcular_bacias.PerformClick()))
@@ -181,8 +183,10 @@ Public Class EstruturasTests
         f.Show()
         f.txtAltura_Escadas.Text = "5" : f.txtComprimento_Escada.Text = "1" : f.txtLargura_Escadas.Text = "1" : f.txtAltura_degr_Escadas.Text = "0.5"
         Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.cmdCalcular_Escadas.PerformClick()))
-        f.txtVazao_Escadas.Text = "0"
-        Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdCalcular_Escadas.PerformClick()))
+        For Each vazao In {"0", ","}
+            f.txtVazao_Escadas.Text = vazao
+            Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdCalcular_Escadas.PerformClick()))
+        Next
         ' θ = atan(0.05) = 2.86°
         f.txtVazao_Escadas.Text = "2" : f.txtAltura_degr_Escadas.Text = "0.05"
         Assert.Equal({"Aviso!: O cálculo é válido para a faixa de inclinações com ângulos entre 5,7° e 55º."}, Responder(Sub() f.cmdCalcular_Escadas.PerformClick()))
