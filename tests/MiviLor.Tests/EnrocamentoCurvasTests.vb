@@ -30,6 +30,12 @@ Public Class EnrocamentoCurvasTests
         Assert.Equal({"10", "0.3", "0.544", "0.6"}, {f.GridRelatorioDados(1, 1).Value, f.GridRelatorioDados(1, 9).Value,
                                                       f.GridRelatorioDados(1, 21).Value, f.GridRelatorioDados(1, 24).Value})
         Assert.Matches("Profundidade Normal - y \(m\)\t+0.544\n", Exportar(f.cmdExportarExcel))
+        ' Uma vírgula digitada no D50 adotado apaga os resultados que dele derivam e é recusada
+        f.SSTabCanaisEnrocamento.SelectedIndex = 1 : f.txtd50Adotado.Text = ""
+        Dim m = Message.Create(f.txtd50Adotado.Handle, &H102, New IntPtr(AscW(","c)), IntPtr.Zero)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtd50Adotado, {m})
+        Assert.Equal({",", "", ""}, {f.txtd50Adotado.Text, f.lblVelocidadeEscoamentoResp.Text, f.lblEenroc2Resp.Text})
+        Assert.Equal({"Aviso!: D50 incorreto, Digite outro D50!"}, Responder(Sub() f.cmdOkD50.PerformClick()))
         f.Close()
     End Sub
 
@@ -39,6 +45,8 @@ Public Class EnrocamentoCurvasTests
         f.Show()
         f.txtVazaoProjeto.Text = "10" : f.txtBaseMenor.Text = "5" : f.txtInclinacaoLateral.Text = "2" : f.txtCu.Text = "2.12"
         Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.cmdCalcular.PerformClick()))
+        f.txtDeclividade.Text = ","
+        Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdCalcular.PerformClick()))
         f.txtDeclividade.Text = "0.5"
         Assert.Equal({": A declividade está fora das condições estabelecidas pela metodologia de cálculo do D50 (Declividade deve ser igual/maior a 0,01 m/m ou igual/menor que 0,45 m/m)."},
                      Responder(Sub() f.cmdCalcular.PerformClick()))
@@ -73,8 +81,10 @@ Public Class EnrocamentoCurvasTests
         Assert.Empty(Responder(Sub() f.cmdCalcular.PerformClick()))
         f.optBestFitCurve.Checked = True
         Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.cmdCalcular.PerformClick()))
-        f.txtVelocidadeMontante.Text = "0"
-        Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdCalcular.PerformClick()))
+        For Each v In {"0", ","}
+            f.txtVelocidadeMontante.Text = v
+            Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Responder(Sub() f.cmdCalcular.PerformClick()))
+        Next
         f.Close()
     End Sub
 
@@ -100,6 +110,8 @@ Public Class EnrocamentoCurvasTests
         f.txtYnormal.Text = "1.2" : f.txtVelocidade.Text = "3" : f.txtNumeroFroude.Text = "0.5" : f.txtLarguraCanal.Text = "4"
         f.txtRaioEixo.Text = "20" : f.txtInclinacao.Text = "1.5"
         Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.cmdCalcular.PerformClick()))
+        f.txtBaseMenor.Text = ","
+        Assert.Equal({"Aviso!: Dados incompatíveis para resolução do problema!"}, Responder(Sub() f.cmdCalcular.PerformClick()))
         Assert.False(f.IsDisposed)
         f.Close()
     End Sub
