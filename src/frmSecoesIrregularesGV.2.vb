@@ -69,16 +69,15 @@ Partial Public Class frmSecoesIrregularesGV
         DataGridView1.Columns(0).SortMode = DataGridViewColumnSortMode.NotSortable
         DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
 
-        ' If the workbook fails to open, a message is shown and limpaPontosPlanilha still runs.
+        ' If the workbook fails to open, a message is shown and limpaPontosPlanilha is skipped.
         consultaPlanilha()
-        limpaPontosPlanilha()
+        If xlw IsNot Nothing Then limpaPontosPlanilha()
     End Sub
 
     ''' <summary>
-    ''' Disposes the form, then ends leftover spreadsheet processes.
+    ''' Ends leftover spreadsheet processes.
     ''' </summary>
     Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Dispose()
         ' Every process named EXCEL on the machine is checked, not only ones this program started.
         For Each PROCESSO As Process In Process.GetProcessesByName("EXCEL")
             ' A title that is blank or only spaces counts as windowless, and that process is ended
@@ -86,7 +85,6 @@ Partial Public Class frmSecoesIrregularesGV
             If PROCESSO.MainWindowTitle.Trim = "" Then PROCESSO.Kill()
 
         Next
-        Me.Close()
     End Sub
     ''' <summary>
     ''' Opens the calculation workbook from dirCompleto and names "SecaoComposta" as the sheet to
@@ -96,10 +94,10 @@ Partial Public Class frmSecoesIrregularesGV
         caminhoExcel = dirCompleto & "\" & NOME_ARQUIVO_EXCEL ' Set that to the path of your document.  
         nomePlanilha = "SecaoComposta"
         Try
-            ' On failure xlw keeps whatever value it had before, and the caller is not told beyond
-            ' the message.
+            ' On failure a message is shown and xlw is cleared.
             xlw = xl.Workbooks.Open(caminhoExcel)
         Catch ex As Exception
+            xlw = Nothing
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
 
