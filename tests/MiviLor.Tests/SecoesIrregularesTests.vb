@@ -5,9 +5,9 @@ Public Class SecoesIrregularesTests
     <Fact>
     Public Sub UniformeFiltraOCoeficienteEGuardaAsAbas()
         Dim f = Forms.frmSecoesIrregularesUniforme
-        ' The workbook with the macros is not here, so the form can't finish its Load: its
-        ' controls are reached as they stand after construction.
-        Assert.NotEqual(IntPtr.Zero, f.TabControl.Handle)
+        ' The workbook with the macros is not here: the form shows Excel's message and opens.
+        Assert.StartsWith("Aviso: '", Assert.Single(Responder(Sub() f.Show())))
+        Assert.True(f.Visible)
         Dim tecla = Function(c As Char)
                         Dim e As New KeyPressEventArgs(c)
                         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.coefplan, {e})
