@@ -4,7 +4,7 @@ Imports Excel = Microsoft.Office.Interop.Excel
 Partial Public Class frmSecoesIrregularesGV
     Inherits System.Windows.Forms.Form
 
-    Private falhaProfundidade As Boolean
+    Private falhaCalculo As Boolean
 
 
     Private Sub btnCalcular_Click(sender As System.Object, e As System.EventArgs) Handles btnCalcular.Click
@@ -46,7 +46,7 @@ Partial Public Class frmSecoesIrregularesGV
 
         End If
 
-        falhaProfundidade = False
+        falhaCalculo = False
         If optProfundidade.Checked Then
             Call calcularProfundidade()
         ElseIf optVazao.Checked Then
@@ -56,7 +56,7 @@ Partial Public Class frmSecoesIrregularesGV
         ElseIf optDeclividade.Checked Then
             Call calcularDeclividade()
         End If
-        If falhaProfundidade Then Exit Sub
+        If falhaCalculo Then Exit Sub
 
         ' The calculation has already saved and closed the workbook, so the results shown next
         ' come after this second call.
@@ -105,7 +105,7 @@ Partial Public Class frmSecoesIrregularesGV
             Catch ex As Exception
 
                 MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                falhaProfundidade = True
+                falhaCalculo = True
                 xlw.Close(False)
                 Exit Sub
             End Try
@@ -115,7 +115,7 @@ Partial Public Class frmSecoesIrregularesGV
             Catch ex As Exception
 
                 MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                falhaProfundidade = True
+                falhaCalculo = True
                 xlw.Close(False)
                 Exit Sub
             End Try
@@ -133,7 +133,7 @@ Partial Public Class frmSecoesIrregularesGV
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            falhaProfundidade = True
+            falhaCalculo = True
             xlw.Close(False)
             Exit Sub
         End Try
@@ -186,7 +186,7 @@ Partial Public Class frmSecoesIrregularesGV
             Catch ex As Exception
 
                 MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                falhaProfundidade = True
+                falhaCalculo = True
                 xlw.Close(False)
                 Exit Sub
             End Try
@@ -195,7 +195,7 @@ Partial Public Class frmSecoesIrregularesGV
             Catch ex As Exception
 
                 MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                falhaProfundidade = True
+                falhaCalculo = True
                 xlw.Close(False)
                 Exit Sub
             End Try

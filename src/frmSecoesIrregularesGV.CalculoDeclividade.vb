@@ -37,7 +37,7 @@ Partial Public Class frmSecoesIrregularesGV
             Catch a
 
                 MessageBox.Show(a.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                falhaProfundidade = True
+                falhaCalculo = True
                 xlw.Close(False)
                 Exit Sub
 
@@ -48,7 +48,7 @@ Partial Public Class frmSecoesIrregularesGV
             Catch b
 
                 MessageBox.Show(b.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                falhaProfundidade = True
+                falhaCalculo = True
                 xlw.Close(False)
                 Exit Sub
 
@@ -69,7 +69,7 @@ Partial Public Class frmSecoesIrregularesGV
         Catch c
 
             MessageBox.Show(c.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            falhaProfundidade = True
+            falhaCalculo = True
             xlw.Close(False)
             Exit Sub
 
@@ -130,7 +130,7 @@ Partial Public Class frmSecoesIrregularesGV
             Catch a
 
                 MessageBox.Show(a.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                falhaProfundidade = True
+                falhaCalculo = True
                 xlw.Close(False)
                 Exit Sub
 
@@ -141,7 +141,7 @@ Partial Public Class frmSecoesIrregularesGV
             Catch b
 
                 MessageBox.Show(b.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                falhaProfundidade = True
+                falhaCalculo = True
                 xlw.Close(False)
                 Exit Sub
 
@@ -157,7 +157,7 @@ Partial Public Class frmSecoesIrregularesGV
         Catch C
 
             MessageBox.Show(C.Message(), "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            falhaProfundidade = True
+            falhaCalculo = True
             xlw.Close(False)
             Exit Sub
 

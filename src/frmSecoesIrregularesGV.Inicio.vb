@@ -23,7 +23,7 @@ Partial Public Class frmSecoesIrregularesGV
     ''' Starts with only the command frame usable; the variable and data frames and the OK button
     ''' stay disabled.
     ''' </summary>
-    Private Sub frmSecoesIrregularesUniforme_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSecoesIrregularesGV_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         frameVariavel.Enabled = False
         frameDados.Enabled = False
         frameComandos.Enabled = True
