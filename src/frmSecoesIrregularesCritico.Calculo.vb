@@ -25,13 +25,15 @@ Partial Public Class frmSecoesIrregularesCritico
 
 
         fs = New FileStream(caminhoGrafico, FileMode.Open, FileAccess.Read)
-        Using img As Image = Image.FromStream(fs)
-            PictureBox1.BackgroundImage = New System.Drawing.Bitmap(img)
-        End Using
-        PictureBox1.BorderStyle = BorderStyle.None
-        fs.Close()
-
-        File.Delete(caminhoGrafico)
+        Try
+            Using img As Image = Image.FromStream(fs)
+                PictureBox1.BackgroundImage = New System.Drawing.Bitmap(img)
+            End Using
+            PictureBox1.BorderStyle = BorderStyle.None
+        Finally
+            fs.Close()
+            File.Delete(caminhoGrafico)
+        End Try
     End Sub
     Private macroFalhou As Boolean
 
