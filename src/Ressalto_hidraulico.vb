@@ -408,7 +408,7 @@ Module Ressalto_hidraulico
 
         ' Combines A, hH, dAdy and dHdy at the current depth. rtsafe uses this only as the Newton
         ' slope and bisects whenever a step leaves the bracket.
-        dFdy = Q * Q * dAdy_ / (9.81 * A * A) + dAdy_ * hH + dHdy_ * A
+        dFdy = -Q * Q * dAdy_ / (9.81 * A * A) + dAdy_ * hH + dHdy_ * A
     End Function
 
     Function rtsafe(ByVal x1 As Single, ByVal x2 As Single, ByVal xacc As Single, _

@@ -66,6 +66,9 @@ Public Class RessaltoTests
         Assert.Equal("0.91 0.21 4.22 4.35 1.13 2.69 0.38 0.56", Respostas())
         Assert.Empty(Calcular(1, False, "3", "2", "1", "1.2"))
         Assert.Equal("0.19 1.14 6.98 7.25 0.78 5.32 0.23 0.56", Respostas())
+        ' b = 3, Z = 0.5: momentum 0.96741 at Y1 0.4 and at Y2 0.51489 (a Newton slope of the wrong sign stopped at 0.5153, 0.96761).
+        Assert.Empty(Calcular(1, True, "3", "3", "0.5", "0.4"))
+        Assert.Equal("0.51 0 0.79 2.34 1.79 1.22 0.8 0.46", Respostas())
     End Sub
 
     <Fact>
@@ -75,6 +78,9 @@ Public Class RessaltoTests
         Assert.Equal("1.21 0.27 5.58 6.25 0.68 3.16 0.199 0.73", Respostas())
         Assert.Empty(Calcular(2, False, "2", "2", "1.2"))
         Assert.Equal("0.4 0.26 5.49 6.13 0.69 3.08 0.2 0.73", Respostas())
+        ' Q = 1.5: momentum 1.23164 at Y2 1.2 and at Y1 0.30757, so V1 = Q/(Zy1²) 7.93 (not 0.30763, 1.23117, 7.92).
+        Assert.Empty(Calcular(2, False, "1.5", "2", "1.2"))
+        Assert.Equal("0.31 0.48 6.16 7.93 0.52 4.56 0.15 0.65", Respostas())
     End Sub
 
     <Fact>
