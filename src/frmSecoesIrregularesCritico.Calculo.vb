@@ -271,6 +271,7 @@ Partial Public Class frmSecoesIrregularesCritico
 
         End If
 
+        txtVariavel01.Text = Esc_Livres.Configuração_PV(txtVariavel01.Text)
         If optVazao.Checked = True Then
 
             ' The text is parsed as Double. Non-numeric text returns False.
@@ -306,8 +307,6 @@ Partial Public Class frmSecoesIrregularesCritico
             End If
         End If
 
-        ' The entry text is rewritten only after every check has passed.
-        txtVariavel01.Text = Esc_Livres.Configuração_PV(txtVariavel01.Text)
         Return True
 
     End Function

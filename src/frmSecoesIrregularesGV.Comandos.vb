@@ -49,6 +49,9 @@ Partial Public Class frmSecoesIrregularesGV
             MessageBox.Show("Entrada de dados incompleta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return False
         End If
+        txtVariavel01.Text = Configuração_PV(txtVariavel01.Text)
+        txtVariavel02.Text = Configuração_PV(txtVariavel02.Text)
+        txtVariavel03.Text = Configuração_PV(txtVariavel03.Text)
         ' Which variable each box feeds depends on the option chosen. For flow the boxes are
         ' slope, depth and n. For n they are flow, depth and slope. For depth they are flow, slope
         ' and n. For slope they are flow, depth and n.
@@ -118,12 +121,6 @@ Partial Public Class frmSecoesIrregularesGV
             End If
         End If
 
-        ' The boxes are rewritten through Configuração_PV only after the CDbl reads above, so
-        ' those reads use the text as typed.
-        txtVariavel01.Text = Configuração_PV(txtVariavel01.Text)
-        txtVariavel02.Text = Configuração_PV(txtVariavel02.Text)
-        txtVariavel03.Text = Configuração_PV(txtVariavel03.Text)
-
         If CheckPlanice.Checked Then
             Dim bx As Boolean
             bx = txtVariavel04.Text = vbNullString Or txtVariavel05.Text = vbNullString Or txtVariavel06.Text = vbNullString Or coefplan.Text = vbNullString
@@ -135,8 +132,6 @@ Partial Public Class frmSecoesIrregularesGV
                 txtVariavel05.Text = Configuração_PV(txtVariavel05.Text)
                 txtVariavel06.Text = Configuração_PV(txtVariavel06.Text)
                 coefplan.Text = Configuração_PV(coefplan.Text)
-                ' Here the floodplain values are read from the rewritten text, unlike the three
-                ' main inputs.
                 coefManningPlanicie = CDbl(txtVariavel04.Text)
                 ladoesq = CDbl(txtVariavel05.Text)
                 ladodir = CDbl(txtVariavel06.Text)

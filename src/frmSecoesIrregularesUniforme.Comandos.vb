@@ -55,6 +55,10 @@ Partial Public Class frmSecoesIrregularesUniforme
             Return False
         End If
 
+        txtVariavel01.Text = Configuração_PV(txtVariavel01.Text)
+        txtVariavel02.Text = Configuração_PV(txtVariavel02.Text)
+        txtVariavel03.Text = Configuração_PV(txtVariavel03.Text)
+
         If optVazao.Checked = True Then
             ' The implicit String-to-Double conversion uses the current culture. Text that is not
             ' numeric throws InvalidCastException instead of showing a message.
@@ -121,10 +125,6 @@ Partial Public Class frmSecoesIrregularesUniforme
                 Return False
             End If
         End If
-
-        txtVariavel01.Text = Configuração_PV(txtVariavel01.Text)
-        txtVariavel02.Text = Configuração_PV(txtVariavel02.Text)
-        txtVariavel03.Text = Configuração_PV(txtVariavel03.Text)
 
 
         ' With floodplains, all four extra boxes are required. Only the two floodplain Manning

@@ -21,6 +21,26 @@ Public Class SecoesIrregularesCriticoTests
     End Sub
 
     <Fact>
+    Public Sub CriticoLeAVirgulaComoDecimal()
+        ' Where the culture's separator is a point, 0,25 m lies below the section's lowest point
+        ' (0.3 m), not 25 m above its bank.
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+        Dim f As New frmSecoesIrregularesCritico
+        Try
+            Responder(Sub() f.Show())
+            Dim campo = Sub(nome As String, valor As Double) f.GetType().GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, valor)
+            campo("minpt", 0.3) : campo("maxprof", 2)
+            f.optVazao.Checked = True
+            f.txtVariavel01.Text = "0,25"
+            Assert.Equal({"Aviso: Entrada de dados incorreta."}, Responder(Sub() f.btnCalcular.PerformClick()))
+        Finally
+            f.Close()
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TabelaDeManningDaRochaSemRevestimento()
         Dim f As New frmSecoesIrregularesTabMPP
         f.Show()

@@ -27,4 +27,26 @@ Public Class SecoesIrregularesTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub UniformeLeAVirgulaComoDecimal()
+        ' Where the culture's separator is a point, the comma that the boxes take is still a decimal
+        ' comma: 0,25 m lies below the section's lowest point (0.3 m), not 25 m above its bank.
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+        Dim f As New frmSecoesIrregularesUniforme
+        Try
+            Responder(Sub() f.Show())
+            Dim campo = Sub(nome As String, valor As Double) f.GetType().GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, valor)
+            campo("minpt", 0.3) : campo("maxprof", 2) : campo("maxvaz", 10)
+            For Each modo In {f.optVazao, f.optCManning}
+                modo.Checked = True
+                f.txtVariavel01.Text = "1" : f.txtVariavel02.Text = "0,25" : f.txtVariavel03.Text = "0,035"
+                Assert.Equal({"Aviso: Entrada de dados incorreta."}, Responder(Sub() f.btnCalcular.PerformClick()))
+            Next
+        Finally
+            f.Dispose()
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
 End Class
