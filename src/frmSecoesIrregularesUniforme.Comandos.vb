@@ -114,7 +114,7 @@ Partial Public Class frmSecoesIrregularesUniforme
             vazao = txtVariavel01.Text
             profundidade = txtVariavel02.Text
             coefManningCalha = txtVariavel03.Text
-            var = vazao <= 0 Or profundidade <= 0 Or coefManningCalha <= 0
+            var = vazao <= 0 Or profundidade <= 0 Or coefManningCalha <= 0 Or profundidade < minpt
             If var = True Then
                 MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False

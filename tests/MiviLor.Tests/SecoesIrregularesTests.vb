@@ -30,7 +30,8 @@ Public Class SecoesIrregularesTests
     <Fact>
     Public Sub UniformeLeAVirgulaComoDecimal()
         ' Where the culture's separator is a point, the comma that the boxes take is still a decimal
-        ' comma: 0,25 m lies below the section's lowest point (0.3 m), not 25 m above its bank.
+        ' comma: 0,25 m lies below the section's lowest point (0.3 m), not 25 m above its bank. Every
+        ' mode that takes the depth refuses it.
         Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
         Dim f As New frmSecoesIrregularesUniforme
@@ -38,7 +39,7 @@ Public Class SecoesIrregularesTests
             Responder(Sub() f.Show())
             Dim campo = Sub(nome As String, valor As Double) f.GetType().GetField(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, valor)
             campo("minpt", 0.3) : campo("maxprof", 2) : campo("maxvaz", 10)
-            For Each modo In {f.optVazao, f.optCManning}
+            For Each modo In {f.optVazao, f.optCManning, f.optDeclividade}
                 modo.Checked = True
                 f.txtVariavel01.Text = "1" : f.txtVariavel02.Text = "0,25" : f.txtVariavel03.Text = "0,035"
                 Assert.Equal({"Aviso: Entrada de dados incorreta."}, Responder(Sub() f.btnCalcular.PerformClick()))
