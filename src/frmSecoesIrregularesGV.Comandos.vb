@@ -52,6 +52,10 @@ Partial Public Class frmSecoesIrregularesGV
         txtVariavel01.Text = Configuração_PV(txtVariavel01.Text)
         txtVariavel02.Text = Configuração_PV(txtVariavel02.Text)
         txtVariavel03.Text = Configuração_PV(txtVariavel03.Text)
+        If Not IsNumeric(txtVariavel01.Text) Or Not IsNumeric(txtVariavel02.Text) Or Not IsNumeric(txtVariavel03.Text) Then
+            MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
+        End If
         ' Which variable each box feeds depends on the option chosen. For flow the boxes are
         ' slope, depth and n. For n they are flow, depth and slope. For depth they are flow, slope
         ' and n. For slope they are flow, depth and n.
@@ -132,6 +136,10 @@ Partial Public Class frmSecoesIrregularesGV
                 txtVariavel05.Text = Configuração_PV(txtVariavel05.Text)
                 txtVariavel06.Text = Configuração_PV(txtVariavel06.Text)
                 coefplan.Text = Configuração_PV(coefplan.Text)
+                If Not IsNumeric(txtVariavel04.Text) Or Not IsNumeric(txtVariavel05.Text) Or Not IsNumeric(txtVariavel06.Text) Or Not IsNumeric(coefplan.Text) Then
+                    MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Return False
+                End If
                 coefManningPlanicie = CDbl(txtVariavel04.Text)
                 ladoesq = CDbl(txtVariavel05.Text)
                 ladodir = CDbl(txtVariavel06.Text)

@@ -58,10 +58,14 @@ Partial Public Class frmSecoesIrregularesUniforme
         txtVariavel01.Text = Configuração_PV(txtVariavel01.Text)
         txtVariavel02.Text = Configuração_PV(txtVariavel02.Text)
         txtVariavel03.Text = Configuração_PV(txtVariavel03.Text)
+        var = Not IsNumeric(txtVariavel01.Text) Or Not IsNumeric(txtVariavel02.Text) Or Not IsNumeric(txtVariavel03.Text)
+        If var = True Then
+            MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
+        End If
 
         If optVazao.Checked = True Then
-            ' The implicit String-to-Double conversion uses the current culture. Text that is not
-            ' numeric throws InvalidCastException instead of showing a message.
+            ' The implicit String-to-Double conversion uses the current culture.
             declividade = txtVariavel01.Text
             profundidade = txtVariavel02.Text
             coefManningCalha = txtVariavel03.Text
@@ -145,6 +149,11 @@ Partial Public Class frmSecoesIrregularesUniforme
             txtVariavel05.Text = Configuração_PV(txtVariavel05.Text)
             txtVariavel06.Text = Configuração_PV(txtVariavel06.Text)
             coefplan.Text = Configuração_PV(coefplan.Text)
+            ctrl = Not IsNumeric(txtVariavel04.Text) Or Not IsNumeric(txtVariavel05.Text) Or Not IsNumeric(txtVariavel06.Text) Or Not IsNumeric(coefplan.Text)
+            If ctrl = True Then
+                MessageBox.Show("Entrada de dados incorreta.", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return False
+            End If
 
             coefManningPlanicie = txtVariavel04.Text
             ladoesq = txtVariavel05.Text

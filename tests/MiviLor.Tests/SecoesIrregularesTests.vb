@@ -43,7 +43,14 @@ Public Class SecoesIrregularesTests
                 modo.Checked = True
                 f.txtVariavel01.Text = "1" : f.txtVariavel02.Text = "0,25" : f.txtVariavel03.Text = "0,035"
                 Assert.Equal({"Aviso: Entrada de dados incorreta."}, Responder(Sub() f.btnCalcular.PerformClick()))
+                ' A lone decimal comma, here or in a floodplain box, is refused with the same message,
+                ' not a crash.
+                f.txtVariavel02.Text = ","
+                Assert.Equal({"Aviso: Entrada de dados incorreta."}, Responder(Sub() f.btnCalcular.PerformClick()))
             Next
+            f.CheckPlanice.Checked = True
+            f.txtVariavel02.Text = "1" : f.txtVariavel04.Text = "," : f.txtVariavel05.Text = "1" : f.txtVariavel06.Text = "1" : f.coefplan.Text = "0,05"
+            Assert.Equal({"Aviso: Entrada de dados incorreta."}, Responder(Sub() f.btnCalcular.PerformClick()))
         Finally
             f.Dispose()
             Threading.Thread.CurrentThread.CurrentCulture = cultura
