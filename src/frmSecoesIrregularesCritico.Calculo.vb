@@ -330,12 +330,11 @@ Partial Public Class frmSecoesIrregularesCritico
 
     Private Sub btnTerminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTerminar.Click
         Dispose()
-        ' Every EXCEL process on the machine with an empty window title is killed, not only the
-        ' one this form opened.
+        ' The EXCEL process this form opened is killed when its window title is empty.
         Dim TaskList As Process() = Process.GetProcessesByName("EXCEL")
         Dim aProcess As Process
         For Each aProcess In TaskList
-            If aProcess.MainWindowTitle.Trim() = "" Then aProcess.Kill()
+            If aProcess.MainWindowTitle.Trim() = "" And excelDoFormulario.Contains(aProcess.Id) Then aProcess.Kill()
         Next
         Close()
 
@@ -442,7 +441,7 @@ Partial Public Class frmSecoesIrregularesCritico
         Dim TaskList As Process() = Process.GetProcessesByName("EXCEL")
         Dim aProcess As Process
         For Each aProcess In TaskList
-            If aProcess.MainWindowTitle.Trim() = "" Then aProcess.Kill()
+            If aProcess.MainWindowTitle.Trim() = "" And excelDoFormulario.Contains(aProcess.Id) Then aProcess.Kill()
         Next
         Close()
     End Sub

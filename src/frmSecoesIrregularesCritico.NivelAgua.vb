@@ -69,7 +69,7 @@ Partial Public Class frmSecoesIrregularesCritico
         Dim proc As Process
         For Each proc In Process.GetProcessesByName("EXCEL")
 
-            If proc.MainWindowTitle.Trim = "" Then
+            If proc.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(proc.Id) Then
                 proc.Kill()
             End If
 

@@ -77,13 +77,12 @@ Partial Public Class frmSecoesIrregularesCritico
             = Process.GetProcessesByName("EXCEL")
         ''percorrendo a lista a partir da posição zero
         Dim i As Integer = 0
-        ' Every EXCEL process whose main window has no title is killed, not only the one this form
-        ' opened.
+        ' Only the EXCEL process this form opened is killed, when its main window has no title.
         Do While (i < arrProcess.Length)
             ''atribuindo à memória para acesso mais rapido
             Dim p As Process = arrProcess(i)
             ''se a janela principal não exibe título
-            If p.MainWindowTitle.Trim() = "" Then
+            If p.MainWindowTitle.Trim() = "" And excelDoFormulario.Contains(p.Id) Then
                 ''fecha o aplicativo
                 p.Kill()
             End If

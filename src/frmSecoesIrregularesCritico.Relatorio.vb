@@ -375,14 +375,14 @@ Partial Public Class frmSecoesIrregularesCritico
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ' Only Excel processes with an empty main window title are killed. Excel windows the user
-        ' has visible and titled are left running.
+        ' Only the Excel process this form opened is killed, when its main window title is empty.
+        ' Excel windows the user has visible and titled are left running.
         Me.Dispose()
 
         Dim p As Process
 
         For Each p In Process.GetProcessesByName("EXCEL")
-            If p.MainWindowTitle.Trim = "" Then
+            If p.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(p.Id) Then
                 p.Kill()
             End If
         Next

@@ -39,12 +39,18 @@ Partial Class frmSecoesIrregularesCritico
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
 
+    ''' <summary>The EXCEL processes already running before xl below starts its own.</summary>
+    Private excelAnteriores As Integer() = Process.GetProcessesByName("EXCEL").Select(Function(p) p.Id).ToArray()
     ''' <summary>
     ''' This initializer starts an Excel instance each time the form is constructed, before the
     ''' constructor body and InitializeComponent run. If Excel interop cannot be created,
     ''' construction of the form fails here.
     ''' </summary>
     Private xl As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.Application
+    ''' <summary>
+    ''' The EXCEL process that appeared as xl was created, the only one the closing handlers end.
+    ''' </summary>
+    Private excelDoFormulario As Integer() = Process.GetProcessesByName("EXCEL").Select(Function(p) p.Id).Except(excelAnteriores).ToArray()
     Private xlw As Microsoft.Office.Interop.Excel.Workbook = Nothing
     Private xsheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
     Private xrange As Microsoft.Office.Interop.Excel.Range = Nothing

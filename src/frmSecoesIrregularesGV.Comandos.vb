@@ -175,10 +175,9 @@ Partial Public Class frmSecoesIrregularesGV
 
     Private Sub btnTerminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTerminar.Click
         Me.Dispose()
-        ' Every EXCEL process with an empty window title is killed, including instances this form
-        ' did not start.
+        ' The EXCEL process this form started is killed when its window title is empty.
         For Each objProcess As Process In Process.GetProcessesByName("EXCEL")
-            If objProcess.MainWindowTitle.Trim = "" Then
+            If objProcess.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(objProcess.Id) Then
                 objProcess.Kill()
             End If
         Next
@@ -280,7 +279,7 @@ Partial Public Class frmSecoesIrregularesGV
     Private Sub cmdTerminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTerminar.Click
         Me.Dispose()
         For Each objProcess As Process In Process.GetProcessesByName("EXCEL")
-            If objProcess.MainWindowTitle.Trim = "" Then
+            If objProcess.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(objProcess.Id) Then
                 objProcess.Kill()
             End If
         Next

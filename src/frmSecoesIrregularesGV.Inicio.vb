@@ -78,11 +78,11 @@ Partial Public Class frmSecoesIrregularesGV
     ''' Ends leftover spreadsheet processes.
     ''' </summary>
     Private Sub Form_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Every process named EXCEL on the machine is checked, not only ones this program started.
+        ' Of the processes named EXCEL, only the one this form started is ended.
         For Each PROCESSO As Process In Process.GetProcessesByName("EXCEL")
             ' A title that is blank or only spaces counts as windowless, and that process is ended
             ' without saving.
-            If PROCESSO.MainWindowTitle.Trim = "" Then PROCESSO.Kill()
+            If PROCESSO.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(PROCESSO.Id) Then PROCESSO.Kill()
 
         Next
     End Sub

@@ -167,7 +167,7 @@ Partial Public Class frmSecoesIrregularesGV
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         For Each p As System.Diagnostics.Process In System.Diagnostics.Process.GetProcessesByName("EXCEL")
-            If p.MainWindowTitle.Trim() = "" Then
+            If p.MainWindowTitle.Trim() = "" And excelDoFormulario.Contains(p.Id) Then
                 p.Kill()
             End If
         Next

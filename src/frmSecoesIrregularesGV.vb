@@ -54,12 +54,18 @@ Partial Public Class frmSecoesIrregularesGV
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
 
 #Region "... Declaração de Variaveis"
+    ''' <summary>The EXCEL processes already running before xl below starts its own.</summary>
+    Dim excelAnteriores As Integer() = Process.GetProcessesByName("EXCEL").Select(Function(p) p.Id).ToArray()
     ''' <summary>
     ''' Field initializers run before the constructor body, so every new instance of this form
     ''' creates an Excel Application COM object. Construction fails with an exception where Excel is
     ''' not registered.
     ''' </summary>
     Dim xl As New Excel.ApplicationClass
+    ''' <summary>
+    ''' The EXCEL process that appeared as xl was created, the only one the closing handlers end.
+    ''' </summary>
+    Dim excelDoFormulario As Integer() = Process.GetProcessesByName("EXCEL").Select(Function(p) p.Id).Except(excelAnteriores).ToArray()
     Dim xlw As Excel.Workbook = Nothing
     Dim xsheet As Excel.Worksheet = Nothing
     Dim xrange As Excel.Range = Nothing

@@ -187,11 +187,10 @@ Partial Public Class frmSecoesIrregularesUniforme
 
     Private Sub btnTerminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTerminar.Click
         Me.Dispose()
-        ' Kills every EXCEL process that has no visible main window, not only those opened by this
-        ' form.
+        ' Kills the EXCEL process this form started, when it has no visible main window.
         For Each prc As Process In Process.GetProcessesByName("EXCEL")
 
-            If prc.MainWindowTitle.Trim = "" Then
+            If prc.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(prc.Id) Then
                 prc.Kill()
             End If
         Next
@@ -298,7 +297,7 @@ Partial Public Class frmSecoesIrregularesUniforme
         Me.Dispose()
         For Each prc As Process In Process.GetProcessesByName("EXCEL")
 
-            If prc.MainWindowTitle.Trim = "" Then
+            If prc.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(prc.Id) Then
                 prc.Kill()
             End If
         Next

@@ -97,10 +97,9 @@ Partial Public Class frmSecoesIrregularesUniforme
         myProcesses = System.Diagnostics.Process.GetProcessesByName("EXCEL")
 
         For Each myProcess In myProcesses
-            ' Only Excel processes with no main window title are ended, so workbooks the user has
-            ' open in a visible window keep running; any windowless Excel instance is ended, not
-            ' only the one this form opened.
-            If myProcess.MainWindowTitle.Trim = "" Then myProcess.Kill()
+            ' Only the Excel process this form started is ended, and only while it has no main
+            ' window title, so workbooks the user has open in a visible window keep running.
+            If myProcess.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(myProcess.Id) Then myProcess.Kill()
         Next
 
 

@@ -112,8 +112,8 @@ Partial Public Class frmSecoesIrregularesUniforme
     End Sub
 
     ''' <summary>
-    ''' Ends every EXCEL process whose main window title is blank, not only one opened by this
-    ''' screen. Visible Excel windows have a title, so they are left running.
+    ''' Ends the EXCEL process this screen started when its main window title is blank. Visible
+    ''' Excel windows have a title, so they are left running.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
@@ -125,7 +125,7 @@ Partial Public Class frmSecoesIrregularesUniforme
         p = Process.GetProcessesByName("EXCEL")
 
         For i = 0 To p.Length - 1
-            If (p(i).MainWindowTitle.Trim = "") Then p(i).Kill()
+            If (p(i).MainWindowTitle.Trim = "") And excelDoFormulario.Contains(p(i).Id) Then p(i).Kill()
         Next
 
         Me.Close()

@@ -184,7 +184,7 @@ Partial Public Class frmSecoesIrregularesUniforme
 	Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		Dim p As Process
 		For Each p In System.Diagnostics.Process.GetProcessesByName("EXCEL")
-			If p.MainWindowTitle.Trim = "" Then
+			If p.MainWindowTitle.Trim = "" And excelDoFormulario.Contains(p.Id) Then
 				p.Kill()
 			End If
 		Next

@@ -102,12 +102,18 @@ Partial Public Class frmSecoesIrregularesUniforme
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
 
+    ''' <summary>The EXCEL processes already running before xl below starts its own.</summary>
+    Private excelAnteriores As Integer() = Process.GetProcessesByName("EXCEL").Select(Function(p) p.Id).ToArray()
     ''' <summary>
     ''' The Excel application is created as a field initializer, so an Excel instance starts every
     ''' time this form is constructed. This happens before InitializeComponent runs and whether or
     ''' not the user ever saves.
     ''' </summary>
     Private xl As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.ApplicationClass    'Aplicação do objeto excel
+    ''' <summary>
+    ''' The EXCEL process that appeared as xl was created, the only one the closing handlers end.
+    ''' </summary>
+    Private excelDoFormulario As Integer() = Process.GetProcessesByName("EXCEL").Select(Function(p) p.Id).Except(excelAnteriores).ToArray()
     Private xlw As Microsoft.Office.Interop.Excel.Workbook = Nothing    'Gerenciador do arquivo excel
     Private xsheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing    'Cria uma worksheet no xlw (arquivo do excel)
     Private xrange As Microsoft.Office.Interop.Excel.Range = Nothing    'Cria um espaço para manipular o conteúdo em xsheet
