@@ -40,8 +40,9 @@ Partial Friend Class frmBueiros
 					Case 1
 						If IsNothing(txtCoef_entrada.Text) Or IsNothing(txtCoef_saida.Text) Or IsNothing(txtbueiro1.Text) Or IsNothing(txtbueiro2.Text) Or IsNothing(txtbueiro3.Text) Or IsNothing(txtbueiro4.Text) Or IsNothing(txtbueiro5.Text) Or IsNothing(txtbueiro6.Text) Or IsNothing(txtbueiro7.Text) Then GoTo SemDados   'verifica se todas as variáveil estão preenchidas
 						If (Trim(txtCoef_entrada.Text) = "" Or Trim(txtCoef_saida.Text) = "" Or Trim(txtbueiro1.Text) = "" Or Trim(txtbueiro2.Text) = "" Or Trim(txtbueiro3.Text) = "" Or Trim(txtbueiro4.Text) = "" Or Trim(txtbueiro5.Text) = "" Or Trim(txtbueiro6.Text) = "" Or Trim(txtbueiro7.Text) = "") Then GoTo SemDados
-						' A non-numeric entry makes CSng throw an InvalidCastException here.
-						' Nothing in this method catches it, so that case never reaches SemDados.
+						' A non-numeric entry, such as a lone comma, would make CSng throw, so it goes to
+						' Dados_incompativeis first.
+						If Not IsNumeric(txtCoef_entrada.Text) Or Not IsNumeric(txtCoef_saida.Text) Or Not IsNumeric(txtbueiro1.Text) Or Not IsNumeric(txtbueiro2.Text) Or Not IsNumeric(txtbueiro3.Text) Or Not IsNumeric(txtbueiro4.Text) Or Not IsNumeric(txtbueiro5.Text) Or Not IsNumeric(txtbueiro6.Text) Or Not IsNumeric(txtbueiro7.Text) Then GoTo Dados_incompativeis
 						tr1 = CSng(txtCoef_entrada.Text)
 						tr2 = CSng(txtCoef_saida.Text)
 						pms1 = CSng(txtbueiro1.Text)
@@ -74,6 +75,7 @@ Partial Friend Class frmBueiros
 					Case 2
 						If IsNothing(txtbueiro1.Text) Or IsNothing(txtbueiro2.Text) Or IsNothing(txtbueiro3.Text) Or IsNothing(txtbueiro4.Text) Or IsNothing(txtbueiro5.Text) Or IsNothing(txtbueiro6.Text) Then GoTo SemDados
 						If (Trim(txtbueiro1.Text) = "" Or Trim(txtbueiro2.Text) = "" Or Trim(txtbueiro3.Text) = "" Or Trim(txtbueiro4.Text) = "" Or Trim(txtbueiro5.Text) = "" Or Trim(txtbueiro6.Text) = "") Then GoTo SemDados
+						If Not IsNumeric(txtbueiro1.Text) Or Not IsNumeric(txtbueiro2.Text) Or Not IsNumeric(txtbueiro3.Text) Or Not IsNumeric(txtbueiro4.Text) Or Not IsNumeric(txtbueiro5.Text) Or Not IsNumeric(txtbueiro6.Text) Then GoTo Dados_incompativeis
 
 						pms1 = CSng(txtbueiro1.Text)
 						pms2 = CSng(txtbueiro2.Text)
@@ -102,6 +104,7 @@ Partial Friend Class frmBueiros
 						' empty coefficient box counts as missing, and so does a dimension box that
 						' is empty or holds only spaces.
 						If (txtCoef_entrada.Text = Nothing Or txtCoef_saida.Text = Nothing Or Trim(txtbueiro1.Text) = "" Or Trim(txtbueiro2.Text) = "" Or Trim(txtbueiro3.Text) = "" Or Trim(txtbueiro4.Text) = "" Or Trim(txtbueiro5.Text) = "" Or Trim(txtbueiro6.Text) = "" Or Trim(txtbueiro7.Text) = "" Or Trim(txtbueiro8.Text) = "") Then GoTo SemDados
+						If Not IsNumeric(txtCoef_entrada.Text) Or Not IsNumeric(txtCoef_saida.Text) Or Not IsNumeric(txtbueiro1.Text) Or Not IsNumeric(txtbueiro2.Text) Or Not IsNumeric(txtbueiro3.Text) Or Not IsNumeric(txtbueiro4.Text) Or Not IsNumeric(txtbueiro5.Text) Or Not IsNumeric(txtbueiro6.Text) Or Not IsNumeric(txtbueiro7.Text) Or Not IsNumeric(txtbueiro8.Text) Then GoTo Dados_incompativeis
 						tr1 = CSng(txtCoef_entrada.Text)
 						tr2 = CSng(txtCoef_saida.Text)
 						pms1 = CSng(txtbueiro1.Text)
@@ -133,6 +136,7 @@ Partial Friend Class frmBueiros
 
 						If IsNothing(txtbueiro1.Text) Or IsNothing(txtbueiro2.Text) Or IsNothing(txtbueiro3.Text) Or IsNothing(txtbueiro4.Text) Or IsNothing(txtbueiro5.Text) Or IsNothing(txtbueiro6.Text) Or IsNothing(txtbueiro7.Text) Then GoTo SemDados
 						If (Trim(txtbueiro1.Text) = "" Or Trim(txtbueiro2.Text) = "" Or Trim(txtbueiro3.Text) = "" Or Trim(txtbueiro4.Text) = "" Or Trim(txtbueiro5.Text) = "" Or Trim(txtbueiro6.Text) = "" Or Trim(txtbueiro7.Text) = "") Then GoTo SemDados
+						If Not IsNumeric(txtbueiro1.Text) Or Not IsNumeric(txtbueiro2.Text) Or Not IsNumeric(txtbueiro3.Text) Or Not IsNumeric(txtbueiro4.Text) Or Not IsNumeric(txtbueiro5.Text) Or Not IsNumeric(txtbueiro6.Text) Or Not IsNumeric(txtbueiro7.Text) Then GoTo Dados_incompativeis
 						pms1 = CSng(txtbueiro1.Text)
 						pms2 = CSng(txtbueiro2.Text)
 						dm1 = CSng(txtbueiro3.Text)

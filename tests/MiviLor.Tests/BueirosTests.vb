@@ -191,6 +191,13 @@ Public Class BueirosTests
         Dim f = Abrir()
         Escolher(f, f.optCelular_simples, f.optNao, "1", "0.015", "0", "20", "2", "1.5", "3")
         Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Calcular(f))
+        ' A lone comma passes the key filter; it gets the same warning instead of a crash.
+        Escolher(f, f.optTubular_Simples, f.optNao, "1", ",", "0.005", "20", "1", "3")
+        Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Calcular(f))
+        Escolher(f, f.optCelular_simples, f.optSim, "2", "0.015", "0.01", "20", "2", "1.5", "3", "1")
+        f.txtCoef_entrada.Text = ","
+        f.txtCoef_saida.Text = "1"
+        Assert.Equal({"Aviso!: Dados incompatíveis para a resolução do problema!"}, Calcular(f))
     End Sub
 
     <Fact>
