@@ -80,6 +80,7 @@ Friend Class frmQuedas
             ' Any other keystroke, even one rejected above, invalidates the last calculation and
             ' forces a new Calcular before the result tabs open.
             ProgressBar1.Value = 0
+            Timer1.Enabled = False
             cmdOk.Enabled = False
 
         End If
@@ -97,6 +98,7 @@ Friend Class frmQuedas
             End If
 
             ProgressBar1.Value = 0
+            Timer1.Enabled = False
             cmdOk.Enabled = False
 
         End If
@@ -114,6 +116,7 @@ Friend Class frmQuedas
             End If
 
             ProgressBar1.Value = 0
+            Timer1.Enabled = False
             cmdOk.Enabled = False
 
         End If
@@ -131,6 +134,7 @@ Friend Class frmQuedas
             End If
 
             ProgressBar1.Value = 0
+            Timer1.Enabled = False
             cmdOk.Enabled = False
 
         End If
