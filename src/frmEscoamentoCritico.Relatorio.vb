@@ -254,6 +254,7 @@ Partial Friend Class frmEscoamentoCritico
             ' Any keystroke other than a rejected second comma resets the progress bar and
             ' disables cmdOk, even one that was just blocked.
             ProgressBar1.Value = 0
+            Timer1.Enabled = False
             cmdOk.Enabled = False
         End If
     End Sub
@@ -267,6 +268,7 @@ Partial Friend Class frmEscoamentoCritico
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> ChrW(8) And eventArgs.KeyChar <> ","c Then eventArgs.KeyChar = ChrW(0)
             ProgressBar1.Value = 0
+            Timer1.Enabled = False
             cmdOk.Enabled = False
         End If
     End Sub
@@ -281,6 +283,7 @@ Partial Friend Class frmEscoamentoCritico
         Else
             If (eventArgs.KeyChar < "0"c Or eventArgs.KeyChar > "9"c) And eventArgs.KeyChar <> ChrW(8) And eventArgs.KeyChar <> ","c Then eventArgs.KeyChar = ChrW(0)
             ProgressBar1.Value = 0
+            Timer1.Enabled = False
             cmdOk.Enabled = False
         End If
     End Sub

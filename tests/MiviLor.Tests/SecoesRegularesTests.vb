@@ -129,6 +129,22 @@ Public Class SecoesRegularesTests
     End Sub
 
     <Fact>
+    Public Sub CriticoEditadoComABarraEnchendoNaoLiberaResultadosVelhos()
+        Forms.frmEscoamentoCritico.Close()
+        Forms.frmPrincipal.CríticoToolStripMenuItem1.PerformClick()
+        Dim f = Forms.frmEscoamentoCritico
+        f.optcr_trapezoidal.Checked = True
+        f.optcr_profundidade.Checked = True
+        Digitar({f.txtcr_variável1, f.txtcr_variável2, f.txtcr_variável3}, "2", "1.5", "1")
+        Assert.Empty(Responder(Sub() f.cmdcr_calcular.PerformClick()))
+        ' A key in the discharge box while the bar fills: the results shown are still those of Q = 2.
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtcr_variável1, {New KeyPressEventArgs("0"c)})
+        Bombear(2500)
+        Assert.False(f.cmdOk.Enabled)
+        Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.SSTabcr.SelectedIndex = 1))
+    End Sub
+
+    <Fact>
     Public Sub CriticoCircularDaProfundidadeESecaoPlena()
         Forms.frmEscoamentoCritico.Close()
         Forms.frmPrincipal.CríticoToolStripMenuItem1.PerformClick()
