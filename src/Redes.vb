@@ -719,12 +719,12 @@ sairfora:
     End Sub
     Public Sub roterro2()
         Dim e As Double
-        e = Configuração_PV(frmRedesRamificadas.Texte.Text)
         ' A blank box is reset to 0.0015, the same as a value outside 0.0015 to 13.
         If frmRedesRamificadas.Texte.Text = "" Then
             MsgBox("Entre com valores apropriados para e. Valores entre 0.0015 e 13.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
             frmRedesRamificadas.Texte.Text = CStr(0.0015)
         Else
+            e = Configuração_PV(frmRedesRamificadas.Texte.Text)
             If e < 0.0015 Or e > 13 Then
                 MsgBox("Entre com valores apropriados para e. Valores entre 0.0015 e 13.", MsgBoxStyle.Exclamation, "Entrada incorreta de dados!")
                 frmRedesRamificadas.Texte.Focus()

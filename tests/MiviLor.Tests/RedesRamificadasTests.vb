@@ -172,6 +172,15 @@ Public Class RedesRamificadasTests
     End Sub
 
     <Fact>
+    Public Sub RugosidadeEmBranco()
+        Montar({"100", "90", "80"}, True, -1, {"100", "100"}, {"100", "100"})
+        f.SSTab1.SelectedIndex = 1 : f.Texte.Text = ""
+        Assert.Equal({Incorreta & "Entre com valores apropriados para e. Valores entre 0.0015 e 13."}, Responder(Sub() f.Command1.PerformClick()))
+        Assert.Equal(CStr(0.0015), f.Texte.Text)
+        Assert.Equal(0.0015, Val(CStr(f.GridTrechos(5, 1).Value)))
+    End Sub
+
+    <Fact>
     Public Sub VazaoEmMarchaGeralEEspecifica()
         Contar("4", "3")
         f.SSTab1.SelectedIndex = 2
