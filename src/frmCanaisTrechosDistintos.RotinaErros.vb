@@ -121,7 +121,7 @@ Partial Public Class frmCanaisTrechosDistintos
 
     ''' <summary>
     ''' Same rules as rotinaErro01, applied to the inflow, initial width, height, residual energy
-    ''' and final depth.
+    ''' and final depth; a reach not yet picked in cmboxTrecho also counts as incomplete.
     ''' </summary>
     Private Sub rotinaErro02()
         'errr 02
@@ -134,7 +134,7 @@ Partial Public Class frmCanaisTrechosDistintos
         If txtProfFinalEntrada.Text = "" Or txtProfFinalEntrada.Text = "," Then profundidadeFinalNoCanal = 0 Else profundidadeFinalNoCanal = CDbl(txtProfFinalEntrada.Text)
 
 
-        If txtVazaoEntrada.Text = vbNullString Or txtLarguraInicialEntrada.Text = vbNullString Or txtAlturaTrechoEntrada.Text = vbNullString Or txtEnergiaResidualEntrada.Text = vbNullString Or txtProfFinalEntrada.Text = vbNullString Then
+        If txtVazaoEntrada.Text = vbNullString Or txtLarguraInicialEntrada.Text = vbNullString Or txtAlturaTrechoEntrada.Text = vbNullString Or txtEnergiaResidualEntrada.Text = vbNullString Or txtProfFinalEntrada.Text = vbNullString Or cmboxTrecho.Text = vbNullString Then
         Else
 
             If (vazaoDeProjeto = 0) Or (larguraNoInicioDoCanal = 0) Or (alturaDoCanal = 0) Or (energiaResidualNoInicioDoCanal = 0) Or (profundidadeFinalNoCanal = 0) Then

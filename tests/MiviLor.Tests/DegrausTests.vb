@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Escoamento em Degraus: Regime de Escoamento and Canais com Trechos Distintos. Both compute
-''' through workbooks that aren't here, so the tests go as far as the input checks and the open.
+''' through workbooks that aren't here, so the tests go as far as the input checks and the open
+''' (for Trechos, with an empty stand-in file, as far as entering the reaches).
 ''' A valid Calcular on frmRegimeEscoamento would reach its "file not found" branch, which calls
 ''' End, so no test clicks it with valid input.
 ''' </summary>
@@ -105,6 +106,43 @@ Public Class DegrausTests
             Assert.Equal("", f.cmboxTrecho.Text)
         Finally
             f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TrechosConfirmarSemTrechoEscolhidoAvisa()
+        ' The template has only to exist (the Excel stand-in doesn't read it): one in a temporary
+        ' %APPDATA%, which Mono takes from XDG_CONFIG_HOME.
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(IO.Path.Combine(pasta, "MiviLor"))
+        IO.File.WriteAllText(IO.Path.Combine(pasta, "MiviLor", "Energia Residual --- Canais com Diferentes Declividades_20 Trechos"), "")
+        Dim antes = Environment.GetEnvironmentVariable("XDG_CONFIG_HOME")
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", pasta)
+        Dim f = Forms.frmCanaisTrechosDistintos
+        f.Show()
+        Try
+            f.txtNumeroTrechos.Text = "3"
+            f.txtProfInicialCanal.Text = "0.8"
+            f.txtLarguraFinalCanal.Text = "2"
+            f.cmdMontar.PerformClick()
+            Dim preencher = Sub()
+                                For Each caixa In {f.txtVazaoEntrada, f.txtLarguraInicialEntrada, f.txtAlturaTrechoEntrada, f.txtEnergiaResidualEntrada, f.txtProfFinalEntrada}
+                                    caixa.Text = "2"
+                                Next
+                            End Sub
+            ' With no reach picked the entry goes nowhere: it is refused instead of crashing.
+            preencher()
+            Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.cmdConfirmar.PerformClick()))
+            Assert.False(f.cmdLimparTabela.Enabled)
+            f.cmboxTrecho.SelectedItem = 1
+            preencher()
+            Assert.Empty(Responder(Sub() f.cmdConfirmar.PerformClick()))
+            Assert.Equal("2", f.lblVazaoTrecho01.Text)
+            Assert.Equal(2, f.cmboxTrecho.SelectedItem)
+        Finally
+            f.Close()
+            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", antes)
+            IO.Directory.Delete(pasta, True)
         End Try
     End Sub
 
