@@ -358,7 +358,7 @@ Friend Class frmEscPermanenteTabAsp
 			
 			cbocs_AspR_1.Items.Clear()
 			
-            lblcs_AspR_Rug1.Text = "0.04"
+            lblcs_AspR_Rug1.Text = "0.004"
             lblcs_AspR_Rug2.Text = "0.007"
             lblcs_AspR_Rug3.Text = "0.010"
 

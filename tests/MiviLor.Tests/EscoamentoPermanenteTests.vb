@@ -131,6 +131,12 @@ Public Class EscoamentoPermanenteTests
         a.optcs_AspR_9.Checked = True
         a.cmdcs_AspR_inserir.PerformClick()
         Assert.Equal("0.5", f.txtcs_variável3.Text)
+        f.cmdcs_Tab1.PerformClick()
+        a = Forms.frmEscPermanenteTabAsp
+        a.optcs_AspR_5.Checked = True
+        a.optcs_AspR_8.Checked = True
+        a.cmdcs_AspR_inserir.PerformClick()
+        Assert.Equal("0.004", f.txtcs_variável3.Text)
 
         f.cmdcs_Tab2.PerformClick()
         Dim v = Forms.frmEscPermanenteTabVisC
