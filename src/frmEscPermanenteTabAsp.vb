@@ -36,8 +36,8 @@ Friend Class frmEscPermanenteTabAsp
                         Case 0
 
                             ' Under Option Strict Off these numbers are converted to label text
-                            ' with the current culture's decimal separator. The material handlers
-                            ' assign fixed strings that always use a dot.
+                            ' with the current culture's decimal separator, as are the numbers
+                            ' the material handlers assign.
                             lblcs_AspR_Rug1.Text = 0.06
                             lblcs_AspR_Rug2.Text = 0.15
                             lblcs_AspR_Rug3.Text = 0.3
@@ -161,8 +161,7 @@ Friend Class frmEscPermanenteTabAsp
 	
 	''' <summary>
 	''' Copies the text of the label for the checked level into the steady-flow form, exactly as
-	''' shown, including any trailing space. If no level is checked, nothing is copied and the
-	''' dialog still closes.
+	''' shown. If no level is checked, nothing is copied and the dialog still closes.
 	''' </summary>
 	Private Sub cmdcs_AspR_inserir_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdcs_AspR_inserir.Click
         Const bVerdadeiro As Boolean = True
@@ -301,9 +300,8 @@ Friend Class frmEscPermanenteTabAsp
 			cbocs_AspR_1.Items.Clear()
 			
 			lblcs_AspR_Rug1.Text = " "
-			' The trailing spaces are part of the text that Insert copies.
-			lblcs_AspR_Rug2.Text = "0.015 "
-			lblcs_AspR_Rug3.Text = "0.025 "
+			lblcs_AspR_Rug2.Text = 0.015
+			lblcs_AspR_Rug3.Text = 0.025
 			
 		End If
 		
@@ -358,9 +356,9 @@ Friend Class frmEscPermanenteTabAsp
 			
 			cbocs_AspR_1.Items.Clear()
 			
-            lblcs_AspR_Rug1.Text = "0.004"
-            lblcs_AspR_Rug2.Text = "0.007"
-            lblcs_AspR_Rug3.Text = "0.010"
+            lblcs_AspR_Rug1.Text = 0.004
+            lblcs_AspR_Rug2.Text = 0.007
+            lblcs_AspR_Rug3.Text = 0.01
 
         End If
 		
@@ -384,9 +382,9 @@ Friend Class frmEscPermanenteTabAsp
 			
 			cbocs_AspR_1.Items.Clear()
 			
-            lblcs_AspR_Rug1.Text = "0.0015"
-            lblcs_AspR_Rug2.Text = "0.004"
-            lblcs_AspR_Rug3.Text = "0.005"
+            lblcs_AspR_Rug1.Text = 0.0015
+            lblcs_AspR_Rug2.Text = 0.004
+            lblcs_AspR_Rug3.Text = 0.005
 
         End If
 		
@@ -411,8 +409,8 @@ Friend Class frmEscPermanenteTabAsp
 			
 			cbocs_AspR_1.Items.Clear()
 			
-            lblcs_AspR_Rug1.Text = "0.003"
-            lblcs_AspR_Rug2.Text = "0.035"
+            lblcs_AspR_Rug1.Text = 0.003
+            lblcs_AspR_Rug2.Text = 0.035
             lblcs_AspR_Rug3.Text = ""
 
         End If

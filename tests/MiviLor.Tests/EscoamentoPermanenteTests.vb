@@ -153,6 +153,26 @@ Public Class EscoamentoPermanenteTests
     End Sub
 
     <Fact>
+    Public Sub TabelaDeAsperezaUsaAVirgulaEmPtBR()
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Try
+            Dim f = Abrir()
+            f.optcs_FUniversal.Checked = True
+            f.optcs_vpcu.Checked = True
+            f.cmdcs_Tab1.PerformClick()
+            Dim a = Forms.frmEscPermanenteTabAsp
+            a.optcs_AspR_3.Checked = True
+            a.optcs_AspR_9.Checked = True
+            a.cmdcs_AspR_inserir.PerformClick()
+            Assert.Equal("0,015", f.txtcs_variável3.Text)
+            f.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ExportaORelatorioParaOExcel()
         Dim f = Abrir()
         f.optcs_HazenWilliams.Checked = True
