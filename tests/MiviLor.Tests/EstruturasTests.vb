@@ -130,7 +130,7 @@ Public Class EstruturasTests
         f.txtVazao_degrau.Text = "2" : f.txtLargura_degrau.Text = "1" : f.txtAltura_degrau.Text = "2" : f.txtProf_Montante_degrau.Text = "1"
         Assert.Empty(Responder(Sub() f.cmdCalcular_degrau.PerformClick()))
         ' A key in the discharge box while the bar fills: the results shown are still those of Q = 2.
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtVazao_degrau, {New KeyPressEventArgs("0"c)})
+        Teclar(f.txtVazao_degrau, "0"c)
         Bombear(2500)
         Assert.False(f.cmdOk.Enabled)
         Assert.Equal({"Aviso!: Clique em Calcular para efetivar os cálculos."}, Responder(Sub() f.SSTabDegrau.SelectedIndex = 1))

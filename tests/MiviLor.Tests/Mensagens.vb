@@ -53,6 +53,13 @@ Public Module Mensagens
         Return saida.ToString()
     End Function
 
+    ''' <summary>Sends one typed key to the box's KeyPress handlers; returns the key they leave.</summary>
+    Public Function Teclar(ByVal caixa As Control, ByVal c As Char) As Char
+        Dim e As New KeyPressEventArgs(c)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(caixa, {e})
+        Return e.KeyChar
+    End Function
+
     ''' <summary>Lets timers tick for a short, bounded time.</summary>
     Public Sub Bombear(Optional ByVal ms As Integer = 100)
         Dim fim = DateTime.Now.AddMilliseconds(ms)

@@ -122,26 +122,16 @@ Public Class SecoesRegularesTests
         Assert.Equal({"1.007", "2.506", "1", "0.5029", "1.986", "0.704"},
                      {f.lblcr_resultados11.Text, f.lblcr_resultados33.Text, f.lblcr_resultados55.Text, f.lblcr_resultados66.Text, f.lblcr_resultados88.Text, f.lblcr_resultados99.Text})
         Assert.Equal("Profundidade do fluxo  (m)|0.5029", Linha(f.GridRelatorioDados, 11))
+        ' A key in the discharge box while the bar fills: the results shown are still those of Q = 2.
+        Teclar(f.txtcr_variável1, "0"c)
+        Bombear(2500)
+        Assert.False(f.cmdOk.Enabled)
+        Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.SSTabcr.SelectedIndex = 1))
+        Assert.Empty(Responder(Sub() f.cmdcr_calcular.PerformClick()))
         Bombear(2300)
         f.cmdOk.PerformClick()
         f.cmdcr_relatório.PerformClick()
         Assert.Contains("Profundidade do fluxo  (m)" & StrDup(6, vbTab) & "0.5029", LinhasExportadas(f.cmdExcel))
-    End Sub
-
-    <Fact>
-    Public Sub CriticoEditadoComABarraEnchendoNaoLiberaResultadosVelhos()
-        Forms.frmEscoamentoCritico.Close()
-        Forms.frmPrincipal.CríticoToolStripMenuItem1.PerformClick()
-        Dim f = Forms.frmEscoamentoCritico
-        f.optcr_trapezoidal.Checked = True
-        f.optcr_profundidade.Checked = True
-        Digitar({f.txtcr_variável1, f.txtcr_variável2, f.txtcr_variável3}, "2", "1.5", "1")
-        Assert.Empty(Responder(Sub() f.cmdcr_calcular.PerformClick()))
-        ' A key in the discharge box while the bar fills: the results shown are still those of Q = 2.
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtcr_variável1, {New KeyPressEventArgs("0"c)})
-        Bombear(2500)
-        Assert.False(f.cmdOk.Enabled)
-        Assert.Equal({"Aviso!: Entrada incompleta de dados!"}, Responder(Sub() f.SSTabcr.SelectedIndex = 1))
     End Sub
 
     <Fact>
